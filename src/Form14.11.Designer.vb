@@ -1,0 +1,49 @@
+Partial Public Class Form14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RunLabel11 As System.Windows.Forms.Label
+    Friend WithEvents RunLabel10 As System.Windows.Forms.Label
+    Friend WithEvents RunLabel9 As System.Windows.Forms.Label
+    Friend WithEvents RunLabel8 As System.Windows.Forms.Label
+    Friend WithEvents RunLabel7 As System.Windows.Forms.Label
+    Friend WithEvents RunLabel6 As System.Windows.Forms.Label
+    Friend WithEvents RunLabel5 As System.Windows.Forms.Label
+    Friend WithEvents RunLabel4 As System.Windows.Forms.Label
+    Friend WithEvents RunLabel3 As System.Windows.Forms.Label
+    Friend WithEvents RunLabel2 As System.Windows.Forms.Label
+    Friend WithEvents RunLabel1 As System.Windows.Forms.Label
+    Friend WithEvents PanelGainLossRuns As System.Windows.Forms.Panel
+    Friend WithEvents PCTotalLoss20 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss19 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss18 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss17 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss16 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss15 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss14 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss13 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss12 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss11 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss10 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss9 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss8 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss7 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss6 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss5 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss4 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss3 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss2 As System.Windows.Forms.Label
+    Friend WithEvents PCTotalLoss1 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss20 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss19 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss18 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss17 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss16 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss15 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss14 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss13 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss12 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss11 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss10 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss9 As System.Windows.Forms.Label
+    Friend WithEvents LabelLoss8 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelGain1 As System.Windows.Forms.Label
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Public WithEvents Label44 As System.Windows.Forms.Label
+    Public WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount20 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount19 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount18 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount17 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount16 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount15 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount14 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount13 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount12 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount11 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount10 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount9 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount8 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount7 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount6 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount5 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount4 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount3 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount2 As System.Windows.Forms.Label
+    Friend WithEvents LossRunCount1 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount20 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount19 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount18 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount17 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount16 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount15 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount14 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount13 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount12 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount11 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount10 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount9 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount8 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount7 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount6 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount5 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount4 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount3 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount2 As System.Windows.Forms.Label
+    Friend WithEvents GainRunCount1 As System.Windows.Forms.Label
+    Friend WithEvents ExitMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel17 As System.Windows.Forms.Panel
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,56 @@
+Partial Class Form14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip3 As System.Windows.Forms.ToolTip
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SetBasicStrategyMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GameRulesMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BettingStrategyMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CalcWagersMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreSetWagersMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlayStrategyMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DealtHandMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DealtHandAfterHitMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitHandMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitHandAfterHitMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UserGuide As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ImportToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SaveToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GameRulesToolStrip As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AdjustBettingToolStrip As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents CalcWagersToolStrip As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreSetWagersToolStrip As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AdjustPlayToolStrip1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents DealtHandToolStrip1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DealtHandAfterHitToolStrip1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitHandToolStrip1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitHandAfterHitToolStrip1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BasicStrategyToolStrip1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Public WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+End Class

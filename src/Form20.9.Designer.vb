@@ -1,0 +1,51 @@
+Partial Class Form20
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NoBetsGainRunLevelM As System.Windows.Forms.Label
+    Friend WithEvents NoBetsGainRunLevelK As System.Windows.Forms.Label
+    Friend WithEvents NoBetsGainRunLevelJ As System.Windows.Forms.Label
+    Friend WithEvents NoBetsGainRunLevelH As System.Windows.Forms.Label
+    Friend WithEvents NoBetsGainRunLevelI As System.Windows.Forms.Label
+    Friend WithEvents NoBetsGainRunLevelG As System.Windows.Forms.Label
+    Friend WithEvents NoBetsGainRunLevelF As System.Windows.Forms.Label
+    Friend WithEvents NoBetsGainRunLevelD As System.Windows.Forms.Label
+    Friend WithEvents NoBetsGainRunLevelE As System.Windows.Forms.Label
+    Friend WithEvents NoBetsGainRunLevelC As System.Windows.Forms.Label
+    Friend WithEvents BetAtGainLevelM As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelL As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelK As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelJ As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelI As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelH As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelG As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelF As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelE As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelD As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelC As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelB As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label55 As System.Windows.Forms.Label
+    Public WithEvents Label56 As System.Windows.Forms.Label
+    Public WithEvents Label57 As System.Windows.Forms.Label
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents Label10 As System.Windows.Forms.Label
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents Panel72 As System.Windows.Forms.Panel
+    Friend WithEvents Panel36 As System.Windows.Forms.Panel
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents LineLossLeft1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents BetAtLossLevelA As System.Windows.Forms.NumericUpDown
+    Friend WithEvents BetAtGainLevelA As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents OnGainToSameLevelButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Public WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents OnLossToSameLevelButton As System.Windows.Forms.RadioButton
+    Friend WithEvents OnLossToBetLevelAButton As System.Windows.Forms.RadioButton
+    Friend WithEvents OnLossToStartBetButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents NoDDduringGainsCheckBox As System.Windows.Forms.CheckBox
+End Class

@@ -1,0 +1,56 @@
+Partial Class Form21
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ResetTip As System.Windows.Forms.Label
+    Friend WithEvents CancelTip As System.Windows.Forms.Label
+    Friend WithEvents ButtonCancel As System.Windows.Forms.Button
+    Friend WithEvents ButtonReset As System.Windows.Forms.Button
+    Friend WithEvents ButtonGuide As System.Windows.Forms.Button
+    Friend WithEvents HelpTip1 As System.Windows.Forms.Label
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ButtonFinished As System.Windows.Forms.Button
+    Friend WithEvents FinishedTip As System.Windows.Forms.Label
+    Friend WithEvents WinProgAArrowR01 As System.Windows.Forms.Panel
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents BankrollPresetBetsLongRuns As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents WinProgAbet01 As System.Windows.Forms.NumericUpDown
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents StartPresetBetLongRuns As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WinProgAArrowR02 As System.Windows.Forms.Panel
+    Friend WithEvents WinProgAbet02 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WinProgAbet12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WinProgAArrowR11 As System.Windows.Forms.Panel
+    Friend WithEvents WinProgAbet11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WinProgAArrowR10 As System.Windows.Forms.Panel
+    Friend WithEvents WinProgAbet10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WinProgAArrowR09 As System.Windows.Forms.Panel
+    Friend WithEvents WinProgAbet09 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WinProgAArrowR08 As System.Windows.Forms.Panel
+    Friend WithEvents WinProgAbet08 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WinProgAArrowR07 As System.Windows.Forms.Panel
+    Friend WithEvents WinProgAbet07 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WinProgAArrowR06 As System.Windows.Forms.Panel
+    Friend WithEvents WinProgAbet06 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WinProgAArrowR05 As System.Windows.Forms.Panel
+    Friend WithEvents WinProgAbet05 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WinProgAArrowR04 As System.Windows.Forms.Panel
+    Friend WithEvents WinProgAbet04 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents WinProgAArrowR03 As System.Windows.Forms.Panel
+    Friend WithEvents WinProgAbet03 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LossProgAbet12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LossProgAArrowR11 As System.Windows.Forms.Panel
+    Friend WithEvents LossProgAbet11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LossProgAArrowR10 As System.Windows.Forms.Panel
+    Friend WithEvents LossProgAbet10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LossProgAArrowR09 As System.Windows.Forms.Panel
+    Friend WithEvents LossProgAbet09 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LossProgAArrowR08 As System.Windows.Forms.Panel
+    Friend WithEvents LossProgAbet08 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LossProgAArrowR07 As System.Windows.Forms.Panel
+    Friend WithEvents LossProgAbet07 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LossProgAArrowR06 As System.Windows.Forms.Panel
+    Friend WithEvents LossProgAbet06 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LossProgAArrowR05 As System.Windows.Forms.Panel
+End Class
