@@ -77,7 +77,7 @@ Partial Public Class Form14
     ''' Everything up to the save prompt runs before the user answers it, so the run is stopped and
     ''' the options are unlocked even when the close is then cancelled.
     ''' </summary>
-    Private Sub Form14_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form14_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         BetStrategyQuestion.Enabled = True
         DelayQuestion.Enabled = True

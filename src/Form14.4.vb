@@ -1,7 +1,7 @@
 Partial Public Class Form14
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form14_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form14_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         CriticalError = "No"
 
@@ -171,6 +171,21 @@ Partial Public Class Form14
 
         'LOAD DEFAULT RULES PLAY STRATEGY AND SET COLORS FOR 4DECK-DS17-PEEK-LATESURR
 
+        LOADbasicSTRATEGY()
+
+        ' These run only after the file entries and the fixed Stand entries are in place, so they
+        ' see the complete PlayStrategy table.
+        PLAYstrategyTOarray()
+
+        SETplaySTRATEGYperRULES()
+
+    End Sub
+
+    ''' <summary>
+    ''' Reads the default play strategy, basic strategy for the default rules, into PlayStrategy.
+    ''' </summary>
+    Private Sub LOADbasicSTRATEGY()
+
         Dim DS17strategy As System.IO.StreamReader
         ' The relative name resolves against the process's current working directory, not
         ' necessarily the program's folder. Each line holds one strategy code.
@@ -211,15 +226,22 @@ Partial Public Class Form14
             StrategyColor(SR) = Color.Crimson
         Next
 
-        ' These run only after the file entries and the fixed Stand entries are in place, so they
-        ' see the complete PlayStrategy table.
-        PLAYstrategyTOarray()
+    End Sub
 
+    Private Sub SetBasicStrategyMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SetBasicStrategyMenu.Click, BasicStrategyToolStrip1.Click
+
+        LOADbasicSTRATEGY()
+        Array.Clear(PlayStrategy, 1110, 34)     'no insurance
+        PLAYstrategyTOarray()
         SETplaySTRATEGYperRULES()
+        ResetSimulation = "Yes"
+
+        PlayStrategyCurrent = "Basic Play Strategy"
+        Label37.Text = "CURRENT SETUP: " & PlayStrategyCurrent
 
     End Sub
 
-    Private Sub Form14_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form14_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
         If CriticalError = "No" Then    ' TEST IF CRITICAL FILE IS NOT FOUND OR CORRUPTED
 

@@ -596,7 +596,7 @@ Partial Public Class Form14
     ''' Form10. Starting from 0, the first three calls raise it to 3 and every call from the fourth
     ''' on hides the form. The count stops at 3, so it cannot overflow.
     ''' </summary>
-    Private Sub Form14_Resize(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Form14_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If InitialStart > 2 Then
             If Form10.Visible = True Then
                 Form10.Visible = False

@@ -3,8 +3,7 @@ Partial Public Class Form2
 
     'GAME RULES PAGE
 
-    Private Sub ButtonFinished_Click_1(sender As System.Object, e As System.EventArgs)
-
+    Private Sub ButtonFinished_Click_1(sender As System.Object, e As System.EventArgs) Handles ButtonFinished.Click
         ' Index 0 is the "no preset card" entry. Both the index and the rank are zeroed so that an
         ' earlier preset card does not carry into the run.
         If PlayerCard1SelectBox.SelectedIndex = 0 Then
@@ -183,8 +182,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub CheckBox1_Click(sender As System.Object, e As System.EventArgs)
-
+    Private Sub CheckBox1_Click(sender As System.Object, e As System.EventArgs) Handles CheckBox1.Click
         ' The result depends only on CheckBox3's state, so each click swaps which one of the pair
         ' is checked. Clicking the box that is already checked moves the tick to the other box, so
         ' exactly one stays checked.
@@ -200,7 +198,7 @@ Partial Public Class Form2
         End If
 
     End Sub
-    Private Sub CheckBox3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub CheckBox3_Click(sender As System.Object, e As System.EventArgs) Handles CheckBox3.Click
         ' This mirrors CheckBox1_Click, with the two boxes' roles reversed.
         If CheckBox3.Enabled = True Then
             If CheckBox1.Checked = True Then
@@ -215,13 +213,13 @@ Partial Public Class Form2
     End Sub
 
 
-    Private Sub ButtonGuide_MouseHover(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonGuide_MouseHover(sender As System.Object, e As System.EventArgs) Handles ButtonGuide.MouseHover
         ButtonGuide.BackColor = Color.OrangeRed
     End Sub
-    Private Sub ButtonGuide_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub ButtonGuide_MouseLeave(sender As Object, e As System.EventArgs) Handles ButtonGuide.MouseLeave
         ButtonGuide.BackColor = Color.LightSalmon
     End Sub
-    Private Sub ButtonGuide_Click(sender As Object, e As System.EventArgs)
+    Private Sub ButtonGuide_Click(sender As Object, e As System.EventArgs) Handles ButtonGuide.Click
         ' The guide is placed 25,31 from this form only when it is hidden. A guide that is already
         ' open keeps its position.
         If Form10.Visible = False Then
@@ -233,18 +231,16 @@ Partial Public Class Form2
         Form10.Focus()
     End Sub
 
-    Private Sub ButtonCancel_MouseHover(sender As System.Object, e As System.EventArgs)
+    Private Sub ButtonCancel_MouseHover(sender As System.Object, e As System.EventArgs) Handles ButtonCancel.MouseHover
         CancelTip.Visible = True
         ButtonCancel.BackColor = Color.Gold
     End Sub
-    Private Sub ButtonCancel_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub ButtonCancel_MouseLeave(sender As Object, e As System.EventArgs) Handles ButtonCancel.MouseLeave
         CancelTip.Visible = False
 
         ButtonCancel.BackColor = Color.LightSteelBlue
     End Sub
-    Private Sub ButtonCancel_Click(sender As Object, e As System.EventArgs)
-
-
+    Private Sub ButtonCancel_Click(sender As Object, e As System.EventArgs) Handles ButtonCancel.Click
         ' Cancel keeps the current simulation and marks the return as coming from inside it.
         ResetSimulation = "No"
 
@@ -346,7 +342,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub RadioButton9_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub RadioButton9_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton9.CheckedChanged
         ' With one split, aces cannot be resplit, so resplit aces is cleared and locked. Leaving
         ' this choice, including for zero splits, unlocks it again without restoring the tick.
         If RadioButton9.Checked = True Then
@@ -358,7 +354,7 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub RadioButton10_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub RadioButton10_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton10.CheckedChanged
         ' Two or three splits allow both ace options.
         If RadioButton10.Checked = True Then
             CheckBox5.Enabled = True
@@ -366,15 +362,14 @@ Partial Public Class Form2
         End If
     End Sub
 
-    Private Sub RadioButton11_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub RadioButton11_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton11.CheckedChanged
         If RadioButton11.Checked = True Then
             CheckBox5.Enabled = True
             CheckBox16.Enabled = True
         End If
     End Sub
 
-    Private Sub PlayerCard1SelectBox_DropDownClosed(sender As System.Object, e As System.EventArgs)
-
+    Private Sub PlayerCard1SelectBox_DropDownClosed(sender As System.Object, e As System.EventArgs) Handles PlayerCard1SelectBox.DropDownClosed, PlayerCard2SelectBox.DropDownClosed, DealerUpCardSelectBox.DropDownClosed
         ' Any preset card forces deck penetration to "0" and locks it. The three boxes are tested
         ' with non-short-circuit Or.
         If PlayerCard1SelectBox.Text <> "NO" Or DealerUpCardSelectBox.Text <> "NO" Or PlayerCard2SelectBox.Text <> "NO" Then
@@ -385,7 +380,7 @@ Partial Public Class Form2
     End Sub
 
 
-    Private Sub PlayerCard1SelectBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub PlayerCard1SelectBox_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles PlayerCard1SelectBox.SelectedIndexChanged, PlayerCard2SelectBox.SelectedIndexChanged, DealerUpCardSelectBox.SelectedIndexChanged
         ' The box is unlocked only when all three boxes read "NO". Its value stays "0" until the
         ' player picks another one.
         If PlayerCard1SelectBox.Text = "NO" And DealerUpCardSelectBox.Text = "NO" And PlayerCard2SelectBox.Text = "NO" Then
@@ -393,5 +388,117 @@ Partial Public Class Form2
         End If
     End Sub
 
+
+    ''' <summary>
+    ''' Each time the page is shown, the settings are saved into the In fields that Cancel restores.
+    ''' </summary>
+    Private Sub Form2_VisibleChanged(sender As Object, e As System.EventArgs) Handles Me.VisibleChanged
+        If Me.Visible = False Then Exit Sub
+        If UserGuideOpened = "Yes" Then
+            Form10.Visible = True
+            Me.Focus()
+        End If
+        PermittedAfterSplitCheckIn = CheckBox6.Checked
+        OnlyOnHardCountCheckIn = CheckBox7.Checked
+        OnAnyNumCardsCheckIn = CheckBox10.Checked
+        OnlyOn1011CheckIn = CheckBox8.Checked
+        OnlyOn91011CheckIn = CheckBox9.Checked
+        NoDoubleCheckIn = NoDoubleCheckBox.Checked
+        NumOfDecksSelectIn = ComboBox1.Text
+        DeckPenetrateSelectIn = ComboBox2.Text
+        DeckPenetrateEnableIn = ComboBox2.Enabled
+        PlayerCard1SelectIn = PlayerCard1SelectBox.Text
+        PlayerCard2SelectIn = PlayerCard2SelectBox.Text
+        DealerUpCardSelectIn = DealerUpCardSelectBox.Text
+        StandSoft17CheckIn = RadioButton17.Checked
+        DrawSoft17CheckIn = RadioButton18.Checked
+        FiveCard21CheckIn = FiveCard21CheckBox.Checked
+        SixCard20CheckIn = SixCard20CheckBox.Checked
+        TiesLost17CheckIn = TiesLost17CheckBox.Checked
+        TiesLost18CheckIn = TiesLost18CheckBox.Checked
+        TiesLost19CheckIn = TiesLost19CheckBox.Checked
+        TiesLost20CheckIn = TiesLost20CheckBox.Checked
+        TiesLost21CheckIn = TiesLost21CheckBox.Checked
+        ZeroSplitCheckIn = RadioButton8.Checked
+        OneSplitCheckIn = RadioButton9.Checked
+        TwoSplitCheckIn = RadioButton10.Checked
+        ThreeSplitCheckIn = RadioButton11.Checked
+        ResplitAcesCheckIn = CheckBox5.Checked
+        DrawToSplitAcesCheckIn = CheckBox16.Checked
+        BJ32CheckIn = RadioButton16.Checked
+        BJ21CheckIn = RadioButton14.Checked
+        BJ31CheckIn = RadioButton15.Checked
+        BJ11CheckIn = RadioButton5.Checked
+        BJ65CheckIn = RadioButton19.Checked
+        BJ75CheckIn = BJPays75Check.Checked
+        NoSplitAcesCheckIn = SplitAcesNotCheck.Checked
+        WinWith5CardsCheckIn = WinWith5CardsCheckBox.Checked
+        Count21AutoWinCheckIn = Count21AutoWinCheckBox.Checked
+        BonusPaysSplitsCheckIn = BonusPaysSplitsCheckBox.Checked
+        SixCard21WinCheckIn = SixCard21WinCheckBox.Checked
+        SevenCard21WinCheckIn = SevenCard21WinCheckBox.Checked
+        SevensMixWinCheckIn = SevensMixWinCheckBox.Checked
+        Six78WinCheckIn = Six78WinCheckBox.Checked
+        SurrAfterDoubleCheckIn = SurrAfterDoubleCheckBox.Checked
+        SurrAfterDoubleEnabledIn = SurrAfterDoubleCheckBox.Enabled
+        P21vsBJPushCheckIn = P21vsBJPushCheckBox.Checked
+        P21vsBJPushEnabledIn = P21vsBJPushCheckBox.Enabled
+        Count21AutoWinEnabledIn = Count21AutoWinCheckBox.Enabled
+        BonusPaysSplitsEnabledIn = BonusPaysSplitsCheckBox.Enabled
+        SixCard20EnabledIn = SixCard20CheckBox.Enabled
+        WinWith5CardsEnabledIn = WinWith5CardsCheckBox.Enabled
+        FiveCard21EnabledIn = FiveCard21CheckBox.Enabled
+        SixCard21WinEnabledIn = SixCard21WinCheckBox.Enabled
+        SevenCard21WinEnabledIn = SevenCard21WinCheckBox.Enabled
+        SevensMixWinEnabledIn = SevensMixWinCheckBox.Enabled
+        Six78WinEnabledIn = Six78WinCheckBox.Enabled
+        BJTiePushCheckIn = RadioButton12.Checked
+        BJTiePlayerWinsCheckIn = RadioButton13.Checked
+        BJTieDealerWinsCheckIn = RadioButton20.Checked
+        PeekAor10CheckIn = RadioButton1.Checked
+        PeekAOnlyCheckIn = RadioButton2.Checked
+        PeekOn10onlyCheckIn = PeekOn10onlyCheckBox.Checked
+        NoPeekLoseOriginalCheckIn = RadioButton3.Checked
+        NoPeekLoseAllCheckIn = RadioButton4.Checked
+        NoSurrenderCheckIn = RadioButton7.Checked
+        SurrPermittedCheckIn = RadioButton6.Checked
+        SurrEarlyCheckIn = CheckBox1.Checked
+        SurrLateCheckIn = CheckBox3.Checked
+        SurrAfterSplitCheckIn = CheckBox2.Checked
+        SurrOnAnyCheckIn = CheckBox4.Checked
+        InsurAllowedCheckIn = CheckBox17.Checked
+        SurrEarlyEnableIn = CheckBox1.Enabled
+        SurrLateEnableIn = CheckBox3.Enabled
+        SurrAfterSplitEnableIn = CheckBox2.Enabled
+        SurrOnAnyEnableIn = CheckBox4.Enabled
+        SpanishDeckCheckIn = CardsCheckBox.Checked
+        Dealer22CheckIn = Dealer22CheckBox.Checked
+        Ace10SplitBJCheckIn = Ace10SplitBJCheckBox.Checked
+    End Sub
+
+    Private Sub Question1_Click(sender As Object, e As System.EventArgs) Handles Question1.Click
+        Form15.Location = Me.Location + New Size(25, 31)
+        Form15.Show()
+        Form15.Activate()
+    End Sub
+
+    Private Sub Question1_MouseHover(sender As Object, e As System.EventArgs) Handles Question1.MouseHover
+        Question1.FlatAppearance.BorderColor = Color.Black
+    End Sub
+
+    Private Sub Question1_MouseLeave(sender As Object, e As System.EventArgs) Handles Question1.MouseLeave
+        Question1.FlatAppearance.BorderColor = Color.Lavender
+    End Sub
+
+    ''' <summary>
+    ''' With no surrender, the surrender kinds are locked.
+    ''' </summary>
+    Private Sub RadioButton6_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles RadioButton6.CheckedChanged
+        CheckBox1.Enabled = RadioButton6.Checked
+        CheckBox3.Enabled = RadioButton6.Checked
+        CheckBox2.Enabled = RadioButton6.Checked
+        CheckBox4.Enabled = RadioButton6.Checked
+        SurrAfterDoubleCheckBox.Enabled = RadioButton6.Checked
+    End Sub
 
 End Class

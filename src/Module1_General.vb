@@ -70,6 +70,329 @@ Partial Module Module1_General
     Public LongRunPresetsVisible(800) As String
 #End Region
 
+#Region " Game Rules Page Settings"
+
+    ''' <summary>
+    ''' Saved settings of the game rules page (Form2), which Cancel puts back into its controls.
+    ''' </summary>
+    Public NumOfDecksSelectIn As String
+    Public DeckPenetrateSelectIn As String
+    Public PlayerCard1SelectIn As String
+    Public PlayerCard2SelectIn As String
+    Public DealerUpCardSelectIn As String
+
+    Public PermittedAfterSplitCheckIn As Boolean
+    Public OnlyOnHardCountCheckIn As Boolean
+    Public OnAnyNumCardsCheckIn As Boolean
+    Public OnlyOn1011CheckIn As Boolean
+    Public OnlyOn91011CheckIn As Boolean
+    Public NoDoubleCheckIn As Boolean
+    Public StandSoft17CheckIn As Boolean
+    Public DrawSoft17CheckIn As Boolean
+    Public FiveCard21CheckIn As Boolean
+    Public SixCard20CheckIn As Boolean
+    Public TiesLost17CheckIn As Boolean
+    Public TiesLost18CheckIn As Boolean
+    Public TiesLost19CheckIn As Boolean
+    Public TiesLost20CheckIn As Boolean
+    Public TiesLost21CheckIn As Boolean
+    Public ZeroSplitCheckIn As Boolean
+    Public OneSplitCheckIn As Boolean
+    Public TwoSplitCheckIn As Boolean
+    Public ThreeSplitCheckIn As Boolean
+    Public ResplitAcesCheckIn As Boolean
+    Public DrawToSplitAcesCheckIn As Boolean
+    Public BJ32CheckIn As Boolean
+    Public BJ21CheckIn As Boolean
+    Public BJ31CheckIn As Boolean
+    Public BJ11CheckIn As Boolean
+    Public BJ65CheckIn As Boolean
+    Public BJ75CheckIn As Boolean
+    Public NoSplitAcesCheckIn As Boolean
+    Public WinWith5CardsCheckIn As Boolean
+    Public Count21AutoWinCheckIn As Boolean
+    Public BonusPaysSplitsCheckIn As Boolean
+    Public SixCard21WinCheckIn As Boolean
+    Public SevenCard21WinCheckIn As Boolean
+    Public SevensMixWinCheckIn As Boolean
+    Public Six78WinCheckIn As Boolean
+    Public SurrAfterDoubleCheckIn As Boolean
+    Public P21vsBJPushCheckIn As Boolean
+    Public BJTiePushCheckIn As Boolean
+    Public BJTiePlayerWinsCheckIn As Boolean
+    Public BJTieDealerWinsCheckIn As Boolean
+    Public PeekAor10CheckIn As Boolean
+    Public PeekAOnlyCheckIn As Boolean
+    Public PeekOn10onlyCheckIn As Boolean
+    Public NoPeekLoseOriginalCheckIn As Boolean
+    Public NoPeekLoseAllCheckIn As Boolean
+    Public NoSurrenderCheckIn As Boolean
+    Public SurrPermittedCheckIn As Boolean
+    Public SurrEarlyCheckIn As Boolean
+    Public SurrLateCheckIn As Boolean
+    Public SurrAfterSplitCheckIn As Boolean
+    Public SurrOnAnyCheckIn As Boolean
+    Public InsurAllowedCheckIn As Boolean
+    Public SpanishDeckCheckIn As Boolean
+    Public Dealer22CheckIn As Boolean
+    Public Ace10SplitBJCheckIn As Boolean
+
+    Public DeckPenetrateEnableIn As Boolean
+    Public SurrAfterDoubleEnabledIn As Boolean
+    Public P21vsBJPushEnabledIn As Boolean
+    Public Count21AutoWinEnabledIn As Boolean
+    Public BonusPaysSplitsEnabledIn As Boolean
+    Public SixCard20EnabledIn As Boolean
+    Public WinWith5CardsEnabledIn As Boolean
+    Public FiveCard21EnabledIn As Boolean
+    Public SixCard21WinEnabledIn As Boolean
+    Public SevenCard21WinEnabledIn As Boolean
+    Public SevensMixWinEnabledIn As Boolean
+    Public Six78WinEnabledIn As Boolean
+    Public SurrEarlyEnableIn As Boolean
+    Public SurrLateEnableIn As Boolean
+    Public SurrAfterSplitEnableIn As Boolean
+    Public SurrOnAnyEnableIn As Boolean
+
+    ''' <summary>
+    ''' Rule flags and the rule summary lines shown on the pages. Flags hold "Yes" or "No".
+    ''' </summary>
+    Public Surrender As String
+    Public InsuranceAll As String
+    Public MaxNumberSplits As Integer
+    Public BasicRule1 As String
+    Public BasicRule2 As String
+    Public BasicRule3 As String
+    Public BasicRule4 As String
+    Public BasicRule5 As String
+    Public BasicRule6 As String
+    Public BasicRule7 As String
+    Public BasicRule8 As String
+    Public BasicRule9 As String
+    Public BasicRule10 As String
+    Public BasicRule11 As String
+    Public BasicRule12 As String
+
+#End Region
+
+#Region " Bet Strategy Page Settings"
+
+    ''' <summary>
+    ''' Snapshot of the bet strategy page (Form19) taken when it is shown. Cancel puts these back.
+    ''' </summary>
+    Public InRadioButton1Set As Boolean
+    Public InRadioButton2Set As Boolean
+    Public InRadioButton3Set As Boolean
+    Public InRadioButton4Set As Boolean
+    Public InBankForm19 As Decimal
+    Public InStartBetForm19 As Decimal
+
+    Public InInitialBetPos1 As Decimal
+    Public InInitialBetPos2 As Decimal
+    Public InInitialBetPos3 As Decimal
+    Public InInitialBetPos4 As Decimal
+    Public InInitialBetPos5 As Decimal
+    Public InInitialBetPos6 As Decimal
+    Public InInitialBetPos7 As Decimal
+    Public InInitialBetPos8 As Decimal
+
+    Public InInitialBetNeg1 As Decimal
+    Public InInitialBetNeg2 As Decimal
+    Public InInitialBetNeg3 As Decimal
+    Public InInitialBetNeg4 As Decimal
+    Public InInitialBetNeg5 As Decimal
+    Public InInitialBetNeg6 As Decimal
+    Public InInitialBetNeg7 As Decimal
+    Public InInitialBetNeg8 As Decimal
+
+    Public InDeviationPos1 As Decimal
+    Public InDeviationPos2 As Decimal
+    Public InDeviationPos3 As Decimal
+    Public InDeviationPos4 As Decimal
+    Public InDeviationPos5 As Decimal
+    Public InDeviationPos6 As Decimal
+    Public InDeviationPos7 As Decimal
+    Public InDeviationPos8 As Decimal
+    Public InDeviationPos9 As Decimal
+    Public InDeviationPos10 As Decimal
+    Public InDeviationPos11 As Decimal
+    Public InDeviationPos12 As Decimal
+    Public InDeviationPos13 As Decimal
+    Public InDeviationPos14 As Decimal
+    Public InDeviationPos15 As Decimal
+
+    Public InDeviationPos1Min As Decimal
+    Public InDeviationPos2Min As Decimal
+    Public InDeviationPos3Min As Decimal
+    Public InDeviationPos4Min As Decimal
+    Public InDeviationPos5Min As Decimal
+    Public InDeviationPos6Min As Decimal
+    Public InDeviationPos7Min As Decimal
+    Public InDeviationPos8Min As Decimal
+    Public InDeviationPos9Min As Decimal
+    Public InDeviationPos10Min As Decimal
+    Public InDeviationPos11Min As Decimal
+    Public InDeviationPos12Min As Decimal
+    Public InDeviationPos13Min As Decimal
+    Public InDeviationPos14Min As Decimal
+    Public InDeviationPos15Min As Decimal
+
+    Public InDeviationPos1Max As Decimal
+    Public InDeviationPos2Max As Decimal
+    Public InDeviationPos3Max As Decimal
+    Public InDeviationPos4Max As Decimal
+    Public InDeviationPos5Max As Decimal
+    Public InDeviationPos6Max As Decimal
+    Public InDeviationPos7Max As Decimal
+    Public InDeviationPos8Max As Decimal
+    Public InDeviationPos9Max As Decimal
+    Public InDeviationPos10Max As Decimal
+    Public InDeviationPos11Max As Decimal
+    Public InDeviationPos12Max As Decimal
+    Public InDeviationPos13Max As Decimal
+    Public InDeviationPos14Max As Decimal
+    Public InDeviationPos15Max As Decimal
+
+    Public InDeviationNeg1 As Decimal
+    Public InDeviationNeg2 As Decimal
+    Public InDeviationNeg3 As Decimal
+    Public InDeviationNeg4 As Decimal
+    Public InDeviationNeg5 As Decimal
+    Public InDeviationNeg6 As Decimal
+    Public InDeviationNeg7 As Decimal
+    Public InDeviationNeg8 As Decimal
+    Public InDeviationNeg9 As Decimal
+    Public InDeviationNeg10 As Decimal
+    Public InDeviationNeg11 As Decimal
+    Public InDeviationNeg12 As Decimal
+    Public InDeviationNeg13 As Decimal
+    Public InDeviationNeg14 As Decimal
+    Public InDeviationNeg15 As Decimal
+
+    Public InDeviationNeg1Min As Decimal
+    Public InDeviationNeg2Min As Decimal
+    Public InDeviationNeg3Min As Decimal
+    Public InDeviationNeg4Min As Decimal
+    Public InDeviationNeg5Min As Decimal
+    Public InDeviationNeg6Min As Decimal
+    Public InDeviationNeg7Min As Decimal
+    Public InDeviationNeg8Min As Decimal
+    Public InDeviationNeg9Min As Decimal
+    Public InDeviationNeg10Min As Decimal
+    Public InDeviationNeg11Min As Decimal
+    Public InDeviationNeg12Min As Decimal
+    Public InDeviationNeg13Min As Decimal
+    Public InDeviationNeg14Min As Decimal
+    Public InDeviationNeg15Min As Decimal
+
+    Public InDeviationNeg1Max As Decimal
+    Public InDeviationNeg2Max As Decimal
+    Public InDeviationNeg3Max As Decimal
+    Public InDeviationNeg4Max As Decimal
+    Public InDeviationNeg5Max As Decimal
+    Public InDeviationNeg6Max As Decimal
+    Public InDeviationNeg7Max As Decimal
+    Public InDeviationNeg8Max As Decimal
+    Public InDeviationNeg9Max As Decimal
+    Public InDeviationNeg10Max As Decimal
+    Public InDeviationNeg11Max As Decimal
+    Public InDeviationNeg12Max As Decimal
+    Public InDeviationNeg13Max As Decimal
+    Public InDeviationNeg14Max As Decimal
+    Public InDeviationNeg15Max As Decimal
+
+    ''' <summary>
+    ''' Values that the preset bet strategy page (Form6) restores from on Cancel.
+    ''' </summary>
+    Public InPrimaryProgression As String
+    Public InAfterWinLoss As String
+    Public InPreSetStrategyBank As Decimal
+
+#End Region
+
+#Region " Options and Export Page Settings"
+
+    ''' <summary>
+    ''' Snapshot of the shuffle options page (Form17) taken when it is shown. Cancel puts these
+    ''' back.
+    ''' </summary>
+    Public SeedNumberRandomIn As Decimal
+    Public ShuffleRandomButtonIn As Boolean
+    Public ShuffleRepeatButtonIn As Boolean
+    Public ShuffleOptionOKd As String
+
+    ''' <summary>
+    ''' Snapshots of the export page (Form16). The button states are kept as "True"/"False" text.
+    ''' </summary>
+    Public OpenDealtHandResultsIn As String
+    Public OpenSessionResultsIn As String
+    Public UseGnumericSSIn As String
+    Public UseOtherSSIn As String
+    Public GnumericInstalled As String
+    Public GnumericWindowTitle As String
+
+#End Region
+
+#Region " Dialog Responses and Page Navigation"
+
+    ''' <summary>
+    ''' Dialog responses ("OK", "Cancel", "No") and the "Save"/"Import" choice made on Form8.
+    ''' </summary>
+    Public MessageResponse As String
+    Public MessageResponse2 As String
+    Public MessageResponse3 As String
+    Public MessageResponse4 As String
+    Public SaveOrImport As String
+
+    ''' <summary>
+    ''' Pages open at NextFormLocation, where the previous page stood.
+    ''' </summary>
+    Public NextFormLocation As System.Drawing.Point
+    Public ToSimulationFrom As String
+    Public ToStrategyPageFirstTime As String
+    Public UserGuideOpened As String
+    Public SimFormShownFirstTime As String
+    Public Form6VisibilityChanged As String
+    Public ShowForm6Sequence As Integer
+    Public InitialStart As Integer
+    Public PlayStrategyCurrent As String
+
+#End Region
+
+#Region " Simulation Run and Session State"
+
+    ''' <summary>
+    ''' Run flags hold "Yes" or "No".
+    ''' </summary>
+    Public SimStop As String
+    Public SimComplete As String
+    Public ForceStop As String
+    Public NewHand As String
+    Public ResetSimulation As String
+    Public CardSimulation As String
+    Public HandStepThru As String
+
+    Public HandCount As Integer
+    Public SimulationCount As Integer
+    Public SimulationLimit As Integer
+    Public SimStopCount As Integer
+    Public TickInterval As Double
+
+    Public SessionCurrent As Integer
+    Public SessionsNextPlot As Integer
+    Public SessionsNextPlotRunning As Integer
+    Public HandsPerSessionMax As Integer
+    Public MaxGRunCnt As Integer
+    Public MaxLRunCnt As Integer
+
+    ''' <summary>
+    ''' Result file writers, closed when a run ends.
+    ''' </summary>
+    Public DealtHandResultsWriter As System.IO.StreamWriter
+    Public SessionResultsWriter As System.IO.StreamWriter
+
+#End Region
+
 #Region " Error Trapping"
 
     Public CriticalError As String

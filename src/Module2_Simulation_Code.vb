@@ -4,7 +4,7 @@ Partial Module Module2_Simulation_Code
     ''' Module fields are shared by the whole program and start at zero. They keep their values from
     ''' one simulation run to the next until something assigns them again.
     ''' </summary>
-    Public LRPresetPosition As Integer
+    Public PresetPositionLR As Integer
 
     Public CaseSelectValue As Integer
     Public GoBackToPosition As Integer
@@ -43,5 +43,42 @@ Partial Module Module2_Simulation_Code
     Public BetLevel211GainRunCount As Integer 'used to keep track of repeat gains
     Public BetLevel212GainRunCount As Integer 'used to keep track of repeat gains
     Public BetLevel213GainRunCount As Integer 'used to keep track of repeat gains
+
+    ''' <summary>
+    ''' Bet strategy selection and the preset bet strategy page settings.
+    ''' </summary>
+    Public BetStrategyToUse As String
+    Public BetStrategyUsing As String
+    Public PrimaryProgression As String
+    Public AfterWinLoss As String
+    Public PreSetStrategyBank As Double
+
+    ''' <summary>
+    ''' Money amounts of the simulation and the current bet level.
+    ''' </summary>
+    Public BALANCE As Double
+    Public BETHAND1 As Double
+    Public BETINITL As Double
+    Public MINBET As Double
+    Public WLAmountNet As Double
+    Public Progress As Double
+    Public NextBetOnProgress As Double
+    Public CurrentBetLevel As Integer
+
+    ''' <summary>
+    ''' Money management sequence: the next bet comes from Progress with these factors, then is
+    ''' capped by the loss limit and the goal.
+    ''' </summary>
+    Public GainMult As Double
+    Public GainAddSubtFactor As Double
+    Public GainBetIncrement As Double
+    Public DeficitMult As Double
+    Public DeficitAddSubtFactor As Double
+    Public DeficitBetIncrement As Double
+
+    Public INCRGOAL As Double
+    Public LOSSLIMITINCR As Double
+    Public BETHANDtoLossLimit As Double
+    Public BETHANDtoProfitGoal As Double
 
 End Module

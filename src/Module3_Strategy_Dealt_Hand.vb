@@ -1,5 +1,190 @@
 Partial Module Module3_Strategy_Dealt_Hand
 
+    ''' <summary>
+    ''' First hand of the player: card values (ace 1, ten-valued 10), low and high totals and hard
+    ''' total.
+    ''' </summary>
+    Public VH1CARD1 As Integer
+    Public VH1CARD2 As Integer
+    Public H1LOCOUNT As Integer
+    Public H1HICOUNT As Integer
+    Public H1HARDCOUNT As Integer
+    Public InsurStrategy As String
+
+    ''' <summary>
+    ''' Preset cards of the game rules page; 0 means no preset card.
+    ''' </summary>
+    Public PlayerCard1Index As Integer
+    Public PlayerCard1Rank As Integer
+    Public PlayerCard2Index As Integer
+    Public PlayerCard2Rank As Integer
+    Public DealerUpCardIndex As Integer
+    Public DealerUpCardRank As Integer
+
+    ''' <summary>
+    ''' Play strategy cells P(hand)D(dealer card): "H", "S", "D", "P" or "R".
+    ''' </summary>
+    Public P5D2 As String
+    Public P5D3 As String
+    Public P5D4 As String
+    Public P5D5 As String
+    Public P5D6 As String
+    Public P5D7 As String
+    Public P5D8 As String
+    Public P5D9 As String
+    Public P5DT As String
+    Public P5DA As String
+
+    Public P6D2 As String
+    Public P6D3 As String
+    Public P6D4 As String
+    Public P6D5 As String
+    Public P6D6 As String
+    Public P6D7 As String
+    Public P6D8 As String
+    Public P6D9 As String
+    Public P6DT As String
+    Public P6DA As String
+
+    Public P7D2 As String
+    Public P7D3 As String
+    Public P7D4 As String
+    Public P7D5 As String
+    Public P7D6 As String
+    Public P7D7 As String
+    Public P7D8 As String
+    Public P7D9 As String
+    Public P7DT As String
+    Public P7DA As String
+
+    Public P12D2 As String
+    Public P12D3 As String
+    Public P12D4 As String
+    Public P12D5 As String
+    Public P12D6 As String
+    Public P12D7 As String
+    Public P12D8 As String
+    Public P12D9 As String
+    Public P12DT As String
+    Public P12DA As String
+
+    Public P13D2 As String
+    Public P13D3 As String
+    Public P13D4 As String
+    Public P13D5 As String
+    Public P13D6 As String
+    Public P13D7 As String
+    Public P13D8 As String
+    Public P13D9 As String
+    Public P13DT As String
+    Public P13DA As String
+
+    Public P14D2 As String
+    Public P14D3 As String
+    Public P14D4 As String
+    Public P14D5 As String
+    Public P14D6 As String
+    Public P14D7 As String
+    Public P14D8 As String
+    Public P14D9 As String
+    Public P14DT As String
+    Public P14DA As String
+
+    Public P15D2 As String
+    Public P15D3 As String
+    Public P15D4 As String
+    Public P15D5 As String
+    Public P15D6 As String
+    Public P15D7 As String
+    Public P15D8 As String
+    Public P15D9 As String
+    Public P15DT As String
+    Public P15DA As String
+
+    Public P16D2 As String
+    Public P16D3 As String
+    Public P16D4 As String
+    Public P16D5 As String
+    Public P16D6 As String
+    Public P16D7 As String
+    Public P16D8 As String
+    Public P16D9 As String
+    Public P16DT As String
+    Public P16DA As String
+
+    Public P17D2 As String
+    Public P17D3 As String
+    Public P17D4 As String
+    Public P17D5 As String
+    Public P17D6 As String
+    Public P17D7 As String
+    Public P17D8 As String
+    Public P17D9 As String
+    Public P17DT As String
+    Public P17DA As String
+
+    Public P55D2 As String
+    Public P55D3 As String
+    Public P55D4 As String
+    Public P55D5 As String
+    Public P55D6 As String
+    Public P55D7 As String
+    Public P55D8 As String
+    Public P55D9 As String
+    Public P55DT As String
+    Public P55DA As String
+
+    Public PAAD2 As String
+    Public PAAD3 As String
+    Public PAAD4 As String
+    Public PAAD5 As String
+    Public PAAD6 As String
+    Public PAAD7 As String
+    Public PAAD8 As String
+    Public PAAD9 As String
+    Public PAADT As String
+    Public PAADA As String
+
+    ''' <summary>
+    ''' Insurance strategy cells against a dealer ace: "I" takes insurance, "-" does not.
+    ''' </summary>
+    Public IP5DA As String
+    Public IP6DA As String
+    Public IP7DA As String
+    Public IP8DA As String
+    Public IP9DA As String
+    Public IP10DA As String
+    Public IP11DA As String
+    Public IP12DA As String
+    Public IP13DA As String
+    Public IP14DA As String
+    Public IP15DA As String
+    Public IP16DA As String
+    Public IP17DA As String
+    Public IP18DA As String
+    Public IP19DA As String
+
+    Public IP22DA As String
+    Public IP33DA As String
+    Public IP44DA As String
+    Public IP55DA As String
+    Public IP66DA As String
+    Public IP77DA As String
+    Public IP88DA As String
+    Public IP99DA As String
+    Public IPTTDA As String
+    Public IPAADA As String
+
+    Public IPA2DA As String
+    Public IPA3DA As String
+    Public IPA4DA As String
+    Public IPA5DA As String
+    Public IPA6DA As String
+    Public IPA7DA As String
+    Public IPA8DA As String
+    Public IPA9DA As String
+    Public IPATDA As String
+
 
     ''' <summary>
     ''' Sets InsurStrategy from the first hand's two cards. Pairs and ace hands are checked before

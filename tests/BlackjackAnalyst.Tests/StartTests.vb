@@ -1,0 +1,25 @@
+Imports System.Windows.Forms
+Imports Blackjack_Analyst
+Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class StartTests
+
+    ' The program's start: the startup form shows Form14, whose Load reads the default strategy.
+    <Fact>
+    Public Sub StartShowsForm14WithDefaultStrategy()
+        Dim main As Form14 = ProgramStart.Run()
+
+        Assert.True(main.Visible)
+        Assert.Equal("CURRENT SETUP: Default Rules and Basic Play Strategy", main.Label37.Text)
+        Dim file = IO.File.ReadAllLines("4Deck-DS17-Peek-LateSurr.txt")
+        Assert.Equal(1110, file.Length)
+        For i = 0 To 1109
+            Assert.Equal(file(i), PlayStrategy(i))
+        Next
+        Assert.Equal(Drawing.Color.Orchid, StrategyColor(330))
+        Assert.Equal("S", PlayStrategy(1163))
+    End Sub
+
+End Class
