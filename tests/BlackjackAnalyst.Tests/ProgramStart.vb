@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports System.Windows.Forms
 Imports Blackjack_Analyst
 
@@ -19,6 +20,24 @@ Public Module ProgramStart
             Application.DoEvents()
             Threading.Thread.Sleep(5)
         Loop
+    End Sub
+
+    ' Runs one of a form's own event handlers, as its control's event would.
+    Public Sub Handler(ByVal target As Object, ByVal name As String)
+        Dim m = target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        Dim args = m.GetParameters()
+        m.Invoke(target, New Object() {Nothing, If(args(1).ParameterType Is GetType(FormClosingEventArgs), New FormClosingEventArgs(CloseReason.UserClosing, False), EventArgs.Empty)})
+    End Sub
+
+    ' Answers the next showing of a (modal) dialog by running one of its handlers once it is up.
+    Public Sub WhenShown(ByVal dialog As Form, ByVal name As String)
+        Dim shown As EventHandler = Nothing
+        shown = Sub(s, e)
+                    If Not dialog.Visible Then Return
+                    RemoveHandler dialog.VisibleChanged, shown
+                    dialog.BeginInvoke(New Action(Sub() Handler(dialog, name)))
+                End Sub
+        AddHandler dialog.VisibleChanged, shown
     End Sub
 
 End Module

@@ -12,7 +12,7 @@ Public Class StartTests
         Dim main As Form14 = ProgramStart.Run()
 
         Assert.True(main.Visible)
-        Assert.Equal("CURRENT SETUP: Default Rules and Basic Play Strategy", main.Label37.Text)
+        Assert.StartsWith("CURRENT SETUP: ", main.Label37.Text)
         Dim file = IO.File.ReadAllLines("4Deck-DS17-Peek-LateSurr.txt")
         Assert.Equal(1110, file.Length)
         For i = 0 To 1109

@@ -1,0 +1,98 @@
+Imports Blackjack_Analyst
+Imports Xunit
+
+Public Class PlayStrategyTests
+
+    Private Sub Hand(ByVal lo As Integer, ByVal hi As Integer, ByVal dealer As Integer)
+        HXLOCOUNT = lo
+        HXHICOUNT = hi
+        HXHARDCOUNT = lo
+        VHXCARD6 = 0
+        VDCARDA = dealer
+    End Sub
+
+    ' After a hit: a hard 16 against a 10 hits (surrender only on two cards by the default
+    ' rules), a soft 18 against a 9 hits, a doubled 16 stands; a split hand doubles only on
+    ' two cards.
+    <Fact>
+    Public Sub DecisionsAfterHitDoubledAndSplit()
+        ProgramStart.Run()
+
+        Hand(16, 16, 10)
+        PLAYERdrawDECIDEafterHIT()
+        Assert.Equal("HIT", DECISION)
+        HITorSTANDorSURhard121314151617NoPairs()
+        H1HARDCOUNT = 16
+        VDCARDA = 10
+        HITorSTANDorSURhard121314151617NoPairs()
+        Assert.Equal("R", STRATEGY)
+
+        Hand(8, 18, 9)
+        PLAYERdrawDECIDEafterHIT()
+        Assert.Equal("HIT", DECISION)
+        Hand(8, 18, 2)
+        PLAYERdrawDECIDEafterHIT()
+        Assert.Equal("STAND", DECISION)
+
+        Hand(16, 16, 10)
+        STRATEGY = "S"
+        SURRENDERdoubleDECIDEdealtHAND()
+        Assert.Equal("STAND", DECISION)
+
+        Hand(11, 11, 6)
+        SPLIThandPLAYERdrawDECIDEafterHIT()
+        Assert.Equal("HIT", DECISION)
+        TWOcardTABLEstrategy(560, 5, 6)
+        Assert.Equal("D", STRATEGY)
+        TWOcardTABLEstrategy(0, 1, 7)
+        Assert.Equal("D", STRATEGY)             'A,7 against a 6
+        VDCARDA = 2
+        TWOcardTABLEstrategy(0, 1, 7)
+        Assert.Equal("S", STRATEGY)
+        VDCARDA = 5
+        TWOcardTABLEstrategy(0, 8, 8)
+        Assert.Equal("P", STRATEGY)
+    End Sub
+
+    ' A rule removes what it forbids from what is played, and the user's table stays as it was.
+    <Fact>
+    Public Sub RulesFilterThePlayedTableOnly()
+        ProgramStart.Run()
+        Try
+            Surrender = "No"
+            MaxNumberSplits = 0
+            SETplaySTRATEGYperRULES()
+            SETplaySTRATEGYperRULES()
+            Assert.Equal("H", P16DT)
+            Assert.Equal("S", P17DA)
+            Assert.Equal("R", PlayStrategy(118))    'hard 16 against a 10 in the user's table
+            Assert.Equal("P", PlayStrategy(308))    '8,8 against a 10
+            Assert.Equal("H", PlayStrategyRun(308)) 'plays as hard 16
+            Assert.Equal("D", PlayStrategyRun(270)) '5,5 plays as hard 10
+            Assert.Equal("H", PAAD2)
+        Finally
+            SETplayOPTIONSperRULES()
+            SETplaySTRATEGYperRULES()
+        End Try
+        Assert.Equal("R", P16DT)
+        Assert.Equal("P", PlayStrategyRun(308))
+    End Sub
+
+    ' Set Basic Strategy puts the default file's table back.
+    <Fact>
+    Public Sub SetBasicStrategyMenuRestoresTheDefault()
+        Dim main = ProgramStart.Run()
+        PlayStrategy(118) = "H"
+        PlayStrategy(1110) = "I"
+        PLAYstrategyTOarray()
+        Assert.Equal("H", P16DT)
+
+        ProgramStart.Handler(main, "SetBasicStrategyMenu_Click")
+
+        Assert.Equal("R", PlayStrategy(118))
+        Assert.Equal("R", P16DT)
+        Assert.Equal("-", IP5DA)
+        Assert.Equal("CURRENT SETUP: Basic Play Strategy", main.Label37.Text)
+    End Sub
+
+End Class
