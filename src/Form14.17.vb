@@ -2,16 +2,20 @@ Partial Class Form14
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' RadioButton3 (Calculated on Result, Form13) and RadioButton5 (Calculated on Balance,
-    ''' Form18) select a calculated bet strategy. Each change, to checked or unchecked, shows the
-    ''' selected strategy's check mark in the Bet Strategy tool strip menu. A newly selected
-    ''' strategy means a new simulation at the next Start. Both have a MINIMUM and a MAXIMUM BET,
-    ''' so the "Minimum / Maximum Bet Wagered" stop points are enabled, unless graphing after the
-    ''' run has turned the stop points off (GraphAfterRun_CheckedChanged). The designer checks
+    ''' The six bet strategy radio buttons: RadioButton3 (Calculated on Result, Form13),
+    ''' RadioButton5 (Calculated on Balance, Form18), RadioButton4 (Preset for Short Runs, Form6),
+    ''' BalanceDevStratRadioButton (Preset on Balance, Form19), GainLossRunStratRadioButton (Flat
+    ''' Bets During Runs, Form20) and LongRunPreSetBetStrategy (Preset for Long Runs, Form21). Each
+    ''' change shows the selected strategy's check mark in the Bet Strategy tool strip menu, and a
+    ''' newly selected strategy means a new simulation at the next Start. Form6, Form19 and Form21
+    ''' have no minimum or maximum bet, so the "Minimum / Maximum Bet Wagered" stop points are
+    ''' cleared and disabled for them, as GraphAfterRun_CheckedChanged does; the others have both,
+    ''' unless graphing after the run has turned the stop points off. The designer checks
     ''' RadioButton3 before the other controls exist, so nothing is done until the form has its
     ''' handle.
     ''' </summary>
-    Private Sub CalculatedStrategy_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged, RadioButton5.CheckedChanged
+    Private Sub BetStrategy_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged, RadioButton5.CheckedChanged,
+                RadioButton4.CheckedChanged, BalanceDevStratRadioButton.CheckedChanged, GainLossRunStratRadioButton.CheckedChanged, LongRunPreSetBetStrategy.CheckedChanged
         If Me.IsHandleCreated = False Then Exit Sub
 
         CalcWagersToolStrip.Checked = RadioButton3.Checked
@@ -21,11 +25,18 @@ Partial Class Form14
         GainLossRunsPreSetToolStrip.Checked = GainLossRunStratRadioButton.Checked
         PresetForLongRunsToolStrip.Checked = LongRunPreSetBetStrategy.Checked
 
-        If RadioButton3.Checked = False And RadioButton5.Checked = False Then Exit Sub
+        If CType(sender, RadioButton).Checked = False Then Exit Sub
         ResetSimulation = "Yes"
         If GraphAfterRun.Checked = False Then
-            CheckBox4.Enabled = True
-            CheckBox6.Enabled = True
+            If RadioButton4.Checked = True Or BalanceDevStratRadioButton.Checked = True Or LongRunPreSetBetStrategy.Checked = True Then
+                CheckBox4.Checked = False
+                CheckBox6.Checked = False
+                CheckBox4.Enabled = False
+                CheckBox6.Enabled = False
+            Else
+                CheckBox4.Enabled = True
+                CheckBox6.Enabled = True
+            End If
         End If
     End Sub
 
