@@ -899,6 +899,7 @@ Partial Public Class Form14
         '
         'GainLossExportMenu
         '
+        Me.GainLossExportMenu.Enabled = False
         Me.GainLossExportMenu.Name = "GainLossExportMenu"
         Me.GainLossExportMenu.Size = New System.Drawing.Size(196, 22)
         Me.GainLossExportMenu.Text = "Export Results ..."
