@@ -24,7 +24,12 @@ Public Module ProgramStart
 
     ' Runs one of a form's own event handlers, as its control's event would.
     Public Sub Handler(ByVal target As Object, ByVal name As String)
-        Dim m = target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        Dim t = target.GetType()
+        Dim m = t.GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        Do While m Is Nothing     'a private handler of a base class, such as StrategyPage's
+            t = t.BaseType
+            m = t.GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public)
+        Loop
         Dim args = m.GetParameters()
         m.Invoke(target, New Object() {Nothing, If(args(1).ParameterType Is GetType(FormClosingEventArgs), New FormClosingEventArgs(CloseReason.UserClosing, False), EventArgs.Empty)})
     End Sub

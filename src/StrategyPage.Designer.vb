@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Form4
+Partial Class StrategyPage
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -30,7 +30,10 @@ Partial Class Form4
         Me.LegendH = New System.Windows.Forms.Label
         Me.LegendS = New System.Windows.Forms.Label
         Me.LegendD = New System.Windows.Forms.Label
+        Me.LegendP = New System.Windows.Forms.Label
         Me.LegendR = New System.Windows.Forms.Label
+        Me.LegendI = New System.Windows.Forms.Label
+        Me.LegendNo = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
         Me.Panel6 = New System.Windows.Forms.Panel
         Me.Label5 = New System.Windows.Forms.Label
@@ -60,9 +63,9 @@ Partial Class Form4
         Me.Label1.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label1.Location = New System.Drawing.Point(200, 4)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(484, 22)
+        Me.Label1.Size = New System.Drawing.Size(526, 22)
         Me.Label1.TabIndex = 1
-        Me.Label1.Text = "PLAY STRATEGY - DEALT HAND AFTER HIT"
+        Me.Label1.Text = "PLAY STRATEGY - DEALT HAND"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label2
@@ -79,21 +82,24 @@ Partial Class Form4
         '
         Me.GridPanel.Location = New System.Drawing.Point(200, 42)
         Me.GridPanel.Name = "GridPanel"
-        Me.GridPanel.Size = New System.Drawing.Size(484, 376)
+        Me.GridPanel.Size = New System.Drawing.Size(526, 526)
         Me.GridPanel.TabIndex = 3
         '
         'LegendPanel
         '
         Me.LegendPanel.BackColor = System.Drawing.SystemColors.Window
         Me.LegendPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.LegendPanel.Controls.Add(Me.LegendNo)
+        Me.LegendPanel.Controls.Add(Me.LegendI)
         Me.LegendPanel.Controls.Add(Me.LegendR)
+        Me.LegendPanel.Controls.Add(Me.LegendP)
         Me.LegendPanel.Controls.Add(Me.LegendD)
         Me.LegendPanel.Controls.Add(Me.LegendS)
         Me.LegendPanel.Controls.Add(Me.LegendH)
         Me.LegendPanel.Controls.Add(Me.Label4)
         Me.LegendPanel.Location = New System.Drawing.Point(20, 42)
         Me.LegendPanel.Name = "LegendPanel"
-        Me.LegendPanel.Size = New System.Drawing.Size(160, 96)
+        Me.LegendPanel.Size = New System.Drawing.Size(160, 150)
         Me.LegendPanel.TabIndex = 4
         '
         'Label4
@@ -139,25 +145,58 @@ Partial Class Form4
         Me.LegendD.Text = "D   Double down"
         Me.LegendD.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
+        'LegendP
+        '
+        Me.LegendP.BackColor = System.Drawing.Color.Orchid
+        Me.LegendP.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.LegendP.Location = New System.Drawing.Point(8, 76)
+        Me.LegendP.Name = "LegendP"
+        Me.LegendP.Size = New System.Drawing.Size(142, 16)
+        Me.LegendP.TabIndex = 9
+        Me.LegendP.Text = "P   Split"
+        Me.LegendP.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
         'LegendR
         '
         Me.LegendR.BackColor = System.Drawing.Color.Wheat
         Me.LegendR.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
-        Me.LegendR.Location = New System.Drawing.Point(8, 76)
+        Me.LegendR.Location = New System.Drawing.Point(8, 94)
         Me.LegendR.Name = "LegendR"
         Me.LegendR.Size = New System.Drawing.Size(142, 16)
-        Me.LegendR.TabIndex = 9
+        Me.LegendR.TabIndex = 10
         Me.LegendR.Text = "R   Surrender"
         Me.LegendR.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'LegendI
+        '
+        Me.LegendI.BackColor = System.Drawing.Color.Yellow
+        Me.LegendI.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.LegendI.Location = New System.Drawing.Point(8, 112)
+        Me.LegendI.Name = "LegendI"
+        Me.LegendI.Size = New System.Drawing.Size(142, 16)
+        Me.LegendI.TabIndex = 11
+        Me.LegendI.Text = "I   Insure"
+        Me.LegendI.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        '
+        'LegendNo
+        '
+        Me.LegendNo.BackColor = System.Drawing.Color.Beige
+        Me.LegendNo.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.LegendNo.Location = New System.Drawing.Point(8, 130)
+        Me.LegendNo.Name = "LegendNo"
+        Me.LegendNo.Size = New System.Drawing.Size(142, 16)
+        Me.LegendNo.TabIndex = 12
+        Me.LegendNo.Text = "-   No insurance"
+        Me.LegendNo.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label3
         '
         Me.Label3.Font = New System.Drawing.Font("Arial", 8.25!)
-        Me.Label3.Location = New System.Drawing.Point(20, 150)
+        Me.Label3.Location = New System.Drawing.Point(20, 204)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(160, 250)
-        Me.Label3.TabIndex = 10
-        Me.Label3.Text = "Click a cell to change the play of a dealt hand after it has taken a card. Each click steps to the next play its row allows. Grey rows (hard 18, 19 and soft 20) always stand. The Doubled row stands (S) or surrenders (R) a doubled hand of 9 to 17. The game rules on the right may play some letters otherwise (no surrender plays R as H or S). Finished makes the simulation play this table; Cancel puts back the table as it was when the page opened."
+        Me.Label3.TabIndex = 13
+        Me.Label3.Text = "Click a cell to change the play of that hand against the dealer's up card. Each click steps to the next play its row allows. Grey rows (hard 18, 19 and A,T) always stand. The Ins column is the insurance play when the dealer shows an ace. The game rules on the right may play some letters otherwise (no surrender plays R as H or S). Finished makes the simulation play this table; Cancel puts back the table as it was when the page opened."
         '
         'Panel6
         '
@@ -180,7 +219,7 @@ Partial Class Form4
         Me.Panel6.Margin = New System.Windows.Forms.Padding(2)
         Me.Panel6.Name = "Panel6"
         Me.Panel6.Size = New System.Drawing.Size(182, 244)
-        Me.Panel6.TabIndex = 11
+        Me.Panel6.TabIndex = 14
         '
         'Label5
         '
@@ -189,7 +228,7 @@ Partial Class Form4
         Me.Label5.Location = New System.Drawing.Point(0, 10)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(180, 14)
-        Me.Label5.TabIndex = 12
+        Me.Label5.TabIndex = 15
         Me.Label5.Text = "GAME RULES"
         Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.Label5.UseCompatibleTextRendering = True
@@ -202,7 +241,7 @@ Partial Class Form4
         Me.InfoLab71.Location = New System.Drawing.Point(0, 31)
         Me.InfoLab71.Name = "InfoLab71"
         Me.InfoLab71.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab71.TabIndex = 13
+        Me.InfoLab71.TabIndex = 16
         Me.InfoLab71.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab71.UseCompatibleTextRendering = True
         '
@@ -214,7 +253,7 @@ Partial Class Form4
         Me.InfoLab72.Location = New System.Drawing.Point(0, 48)
         Me.InfoLab72.Name = "InfoLab72"
         Me.InfoLab72.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab72.TabIndex = 14
+        Me.InfoLab72.TabIndex = 17
         Me.InfoLab72.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab72.UseCompatibleTextRendering = True
         '
@@ -226,7 +265,7 @@ Partial Class Form4
         Me.InfoLab73.Location = New System.Drawing.Point(0, 65)
         Me.InfoLab73.Name = "InfoLab73"
         Me.InfoLab73.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab73.TabIndex = 15
+        Me.InfoLab73.TabIndex = 18
         Me.InfoLab73.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab73.UseCompatibleTextRendering = True
         '
@@ -238,7 +277,7 @@ Partial Class Form4
         Me.InfoLab74.Location = New System.Drawing.Point(0, 82)
         Me.InfoLab74.Name = "InfoLab74"
         Me.InfoLab74.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab74.TabIndex = 16
+        Me.InfoLab74.TabIndex = 19
         Me.InfoLab74.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab74.UseCompatibleTextRendering = True
         '
@@ -250,7 +289,7 @@ Partial Class Form4
         Me.InfoLab75.Location = New System.Drawing.Point(0, 99)
         Me.InfoLab75.Name = "InfoLab75"
         Me.InfoLab75.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab75.TabIndex = 17
+        Me.InfoLab75.TabIndex = 20
         Me.InfoLab75.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab75.UseCompatibleTextRendering = True
         '
@@ -262,7 +301,7 @@ Partial Class Form4
         Me.InfoLab76.Location = New System.Drawing.Point(0, 116)
         Me.InfoLab76.Name = "InfoLab76"
         Me.InfoLab76.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab76.TabIndex = 18
+        Me.InfoLab76.TabIndex = 21
         Me.InfoLab76.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab76.UseCompatibleTextRendering = True
         '
@@ -274,7 +313,7 @@ Partial Class Form4
         Me.InfoLab77.Location = New System.Drawing.Point(0, 133)
         Me.InfoLab77.Name = "InfoLab77"
         Me.InfoLab77.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab77.TabIndex = 19
+        Me.InfoLab77.TabIndex = 22
         Me.InfoLab77.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab77.UseCompatibleTextRendering = True
         '
@@ -286,7 +325,7 @@ Partial Class Form4
         Me.InfoLab78.Location = New System.Drawing.Point(0, 152)
         Me.InfoLab78.Name = "InfoLab78"
         Me.InfoLab78.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab78.TabIndex = 20
+        Me.InfoLab78.TabIndex = 23
         Me.InfoLab78.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab78.UseCompatibleTextRendering = True
         '
@@ -298,7 +337,7 @@ Partial Class Form4
         Me.InfoLab79.Location = New System.Drawing.Point(0, 169)
         Me.InfoLab79.Name = "InfoLab79"
         Me.InfoLab79.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab79.TabIndex = 21
+        Me.InfoLab79.TabIndex = 24
         Me.InfoLab79.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab79.UseCompatibleTextRendering = True
         '
@@ -310,7 +349,7 @@ Partial Class Form4
         Me.InfoLab80.Location = New System.Drawing.Point(0, 186)
         Me.InfoLab80.Name = "InfoLab80"
         Me.InfoLab80.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab80.TabIndex = 22
+        Me.InfoLab80.TabIndex = 25
         Me.InfoLab80.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab80.UseCompatibleTextRendering = True
         '
@@ -322,7 +361,7 @@ Partial Class Form4
         Me.InfoLab91.Location = New System.Drawing.Point(0, 203)
         Me.InfoLab91.Name = "InfoLab91"
         Me.InfoLab91.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab91.TabIndex = 23
+        Me.InfoLab91.TabIndex = 26
         Me.InfoLab91.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab91.UseCompatibleTextRendering = True
         '
@@ -334,7 +373,7 @@ Partial Class Form4
         Me.InfoLab92.Location = New System.Drawing.Point(0, 220)
         Me.InfoLab92.Name = "InfoLab92"
         Me.InfoLab92.Size = New System.Drawing.Size(180, 14)
-        Me.InfoLab92.TabIndex = 24
+        Me.InfoLab92.TabIndex = 27
         Me.InfoLab92.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.InfoLab92.UseCompatibleTextRendering = True
         '
@@ -346,7 +385,7 @@ Partial Class Form4
         Me.ButtonFinished.Margin = New System.Windows.Forms.Padding(0)
         Me.ButtonFinished.Name = "ButtonFinished"
         Me.ButtonFinished.Size = New System.Drawing.Size(110, 42)
-        Me.ButtonFinished.TabIndex = 25
+        Me.ButtonFinished.TabIndex = 28
         Me.ButtonFinished.TabStop = False
         Me.ButtonFinished.Text = "Finished"
         Me.ButtonFinished.UseCompatibleTextRendering = True
@@ -360,7 +399,7 @@ Partial Class Form4
         Me.FinishedTip.Location = New System.Drawing.Point(741, 578)
         Me.FinishedTip.Name = "FinishedTip"
         Me.FinishedTip.Size = New System.Drawing.Size(124, 30)
-        Me.FinishedTip.TabIndex = 26
+        Me.FinishedTip.TabIndex = 29
         Me.FinishedTip.Text = "Keep changes and" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Set as PLAY STRATEGY"
         Me.FinishedTip.Visible = False
         '
@@ -373,7 +412,7 @@ Partial Class Form4
         Me.ButtonCancel.Margin = New System.Windows.Forms.Padding(0)
         Me.ButtonCancel.Name = "ButtonCancel"
         Me.ButtonCancel.Size = New System.Drawing.Size(110, 42)
-        Me.ButtonCancel.TabIndex = 27
+        Me.ButtonCancel.TabIndex = 30
         Me.ButtonCancel.TabStop = False
         Me.ButtonCancel.Text = "Cancel"
         Me.ButtonCancel.UseCompatibleTextRendering = True
@@ -387,7 +426,7 @@ Partial Class Form4
         Me.CancelTip.Location = New System.Drawing.Point(148, 591)
         Me.CancelTip.Name = "CancelTip"
         Me.CancelTip.Size = New System.Drawing.Size(119, 17)
-        Me.CancelTip.TabIndex = 28
+        Me.CancelTip.TabIndex = 31
         Me.CancelTip.Text = "Discard changes (ESC)"
         Me.CancelTip.Visible = False
         '
@@ -400,12 +439,12 @@ Partial Class Form4
         Me.ButtonGuide.Location = New System.Drawing.Point(923, 1)
         Me.ButtonGuide.Name = "ButtonGuide"
         Me.ButtonGuide.Size = New System.Drawing.Size(86, 24)
-        Me.ButtonGuide.TabIndex = 29
+        Me.ButtonGuide.TabIndex = 32
         Me.ButtonGuide.TabStop = False
         Me.ButtonGuide.Text = "User Guide"
         Me.ButtonGuide.UseVisualStyleBackColor = False
         '
-        'Form4
+        'StrategyPage
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
@@ -429,11 +468,11 @@ Partial Class Form4
         Me.MaximumSize = New System.Drawing.Size(1020, 652)
         Me.MinimizeBox = False
         Me.MinimumSize = New System.Drawing.Size(1020, 652)
-        Me.Name = "Form4"
+        Me.Name = "StrategyPage"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
-        Me.Text = "Play Strategy - Dealt Hand After Hit"
+        Me.Text = "Play Strategy - Dealt Hand"
         Me.LegendPanel.ResumeLayout(False)
         Me.Panel6.ResumeLayout(False)
         Me.ResumeLayout(False)
@@ -447,7 +486,10 @@ Partial Class Form4
     Friend WithEvents LegendH As System.Windows.Forms.Label
     Friend WithEvents LegendS As System.Windows.Forms.Label
     Friend WithEvents LegendD As System.Windows.Forms.Label
+    Friend WithEvents LegendP As System.Windows.Forms.Label
     Friend WithEvents LegendR As System.Windows.Forms.Label
+    Friend WithEvents LegendI As System.Windows.Forms.Label
+    Friend WithEvents LegendNo As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents Label5 As System.Windows.Forms.Label
