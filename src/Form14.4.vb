@@ -54,6 +54,25 @@ Partial Public Class Form14
 
         'SET BASIC PLAY RULES FOR DISPLAY AND SIMULATION
 
+        SETbasicRULESlabels()
+
+        'LOAD DEFAULT RULES PLAY STRATEGY AND SET COLORS FOR 4DECK-DS17-PEEK-LATESURR
+
+        LOADbasicSTRATEGY()
+
+        ' These run only after the file entries and the fixed Stand entries are in place, so they
+        ' see the complete PlayStrategy table.
+        PLAYstrategyTOarray()
+
+        SETplaySTRATEGYperRULES()
+
+    End Sub
+
+    ''' <summary>
+    ''' The rule summaries on Form3, Form4, Form5, Form9 and this form, from BasicRule1 to BasicRule12.
+    ''' </summary>
+    Friend Sub SETbasicRULESlabels()
+
         Form3.InfoLab71.Text = BasicRule6
         Form3.InfoLab72.Text = BasicRule7
         Form3.InfoLab73.Text = BasicRule5
@@ -168,16 +187,6 @@ Partial Public Class Form14
             Form9.InfoLab91.Text = BasicRule10
         End If
         Form9.InfoLab92.Text = BasicRule12
-
-        'LOAD DEFAULT RULES PLAY STRATEGY AND SET COLORS FOR 4DECK-DS17-PEEK-LATESURR
-
-        LOADbasicSTRATEGY()
-
-        ' These run only after the file entries and the fixed Stand entries are in place, so they
-        ' see the complete PlayStrategy table.
-        PLAYstrategyTOarray()
-
-        SETplaySTRATEGYperRULES()
 
     End Sub
 

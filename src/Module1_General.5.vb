@@ -123,43 +123,15 @@ Partial Module Module1_General
         Next
         PLAYstrategyTOarray()
         SETplaySTRATEGYperRULES()
-        RULESsummaryTOpages()
-
-        ResetSimulation = "Yes"
-        PlayStrategyCurrent = Description
-    End Sub
-
-    ''' <summary>
-    ''' The rule summaries on the play strategy pages and Form14, and the split menus, as the Game
-    ''' Rules page's Finished sets them (Form14 shows the twelfth rule in InfoLab95).
-    ''' </summary>
-    Public Sub RULESsummaryTOpages()
-        Dim Page As Form
-        For Each Page In New Form() {Form3, Form4, Form5, Form14, Form9}
-            SETinfoLAB(Page, "InfoLab71", BasicRule6)
-            SETinfoLAB(Page, "InfoLab72", BasicRule7)
-            SETinfoLAB(Page, "InfoLab73", BasicRule5)
-            SETinfoLAB(Page, "InfoLab74", If(Surrender = "Yes", BasicRule11, ""))
-            SETinfoLAB(Page, "InfoLab75", BasicRule1)
-            SETinfoLAB(Page, "InfoLab76", BasicRule3)
-            SETinfoLAB(Page, "InfoLab77", BasicRule2)
-            SETinfoLAB(Page, "InfoLab78", BasicRule4)
-            SETinfoLAB(Page, "InfoLab79", BasicRule8)
-            SETinfoLAB(Page, "InfoLab80", If(MaxNumberSplits = 0, "", BasicRule9))
-            SETinfoLAB(Page, "InfoLab91", If(MaxNumberSplits = 0, "", BasicRule10))
-            SETinfoLAB(Page, If(Page Is Form14, "InfoLab95", "InfoLab92"), BasicRule12)
-        Next
-
+        Form14.SETbasicRULESlabels()
         Dim Splits As Boolean = (Form2.RadioButton8.Checked = False)
         Form14.SplitHandMenu.Enabled = Splits
         Form14.SplitHandToolStrip1.Enabled = Splits
         Form14.SplitHandAfterHitMenu.Enabled = Splits
         Form14.SplitHandAfterHitToolStrip1.Enabled = Splits
-    End Sub
 
-    Private Sub SETinfoLAB(ByVal Page As Form, ByVal Name As String, ByVal Text As String)
-        Dim Found() As Control = Page.Controls.Find(Name, True)
-        If Found.Length > 0 Then Found(0).Text = Text
+        ResetSimulation = "Yes"
+        PlayStrategyCurrent = Description
     End Sub
 
     ''' <summary>
