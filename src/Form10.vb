@@ -1,6 +1,6 @@
 ''' <summary>
-''' The User Guide: a modeless window that its callers place, show, activate and hide. It is
-''' hidden, never closed, so the one instance keeps its place and text between showings.
+''' The User Guide: a modeless window that its callers place, show, activate and hide. Its Close
+''' button hides it, so the instance keeps its place and text between showings.
 ''' </summary>
 Public Class Form10
 
@@ -41,17 +41,6 @@ Public Class Form10
 
     Private Sub ButtonClose_Click(sender As Object, e As System.EventArgs) Handles ButtonClose.Click
         Me.Visible = False
-    End Sub
-
-    ''' <summary>
-    ''' A close asked for by the user (Alt+F4) hides the guide instead, so the instance its callers
-    ''' use is kept. Any other close, such as the program ending, goes ahead.
-    ''' </summary>
-    Private Sub Form10_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        If e.CloseReason = CloseReason.UserClosing Then
-            e.Cancel = True
-            Me.Visible = False
-        End If
     End Sub
 
     Private Shared ReadOnly GuideLines As String() = {

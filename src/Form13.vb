@@ -447,11 +447,13 @@ Partial Public Class Form13
         amount.ForeColor = shown
     End Sub
 
-    Private Sub NumericUpDown12_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown12.ValueChanged, NumericUpDown3.ValueChanged, NumericUpDown4.ValueChanged, NumericUpDown5.ValueChanged, NumericUpDown6.ValueChanged, NumericUpDown7.ValueChanged
+    Private Sub NumericUpDown12_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown12.ValueChanged, NumericUpDown3.ValueChanged, NumericUpDown4.ValueChanged, NumericUpDown5.ValueChanged, NumericUpDown6.ValueChanged, NumericUpDown7.ValueChanged,
+                NumericUpDown2.ValueChanged, NumericUpDown10.ValueChanged
         USERsetupSELECT()
     End Sub
 
-    Private Sub DomainUpDown1_Click(sender As Object, e As EventArgs) Handles DomainUpDown1.Click, DomainUpDown2.Click, DomainUpDown3.Click, DomainUpDown4.Click
+    Private Sub DomainUpDown1_Click(sender As Object, e As EventArgs) Handles DomainUpDown1.Click, DomainUpDown2.Click, DomainUpDown3.Click, DomainUpDown4.Click,
+                DomainUpDown1.SelectedItemChanged, DomainUpDown2.SelectedItemChanged, DomainUpDown3.SelectedItemChanged, DomainUpDown4.SelectedItemChanged
         USERsetupSELECT()
     End Sub
 

@@ -3,22 +3,21 @@ Imports System.Globalization
 Partial Class Form14
     Inherits System.Windows.Forms.Form
 
-    ' The dealt hand: player hand 0 is the DEALT HAND, hands 1 to 3 the SPLIT HANDs. Card values
-    ' are 1 for an ace and 10 for a ten-valued card; the texts are what the card labels show.
+    ' The dealt hand: player hand 0 is the DEALT HAND, hands 1 to 3 the SPLIT HANDs, and the
+    ' dealer's cards are kept as hand 4 (Dealer). Card values are 1 for an ace and 10 for a
+    ' ten-valued card; the texts are what the card labels show.
     Private Const MaxCards As Integer = 21
+    Private Const Dealer As Integer = 4
     Private NumHands As Integer
-    Private HandN(3) As Integer
-    Private HandCards(3, MaxCards) As Integer
-    Private HandText(3, MaxCards) As String
+    Private HandN(Dealer) As Integer
+    Private HandCards(Dealer, MaxCards) As Integer
+    Private HandText(Dealer, MaxCards) As String
     Private HandBet(3) As Double
     Private HandNet(3) As Double
     Private HandDoubled(3) As Boolean
     Private HandSplitAces(3) As Boolean
     Private HandPlay(3) As String       'first decision: H, S, D, P, R, or BJ for a natural
     Private HandEnd(3) As String        'STAND, BUST, SURRENDER or BLACKJACK
-    Private DealerN As Integer
-    Private DealerCards(MaxCards) As Integer
-    Private DealerText(MaxCards) As String
     Private InitialBet, TotalBet, InsBet, InsNet As Double
     Private PlayerNatural, DealerNatural, DealerPeeked, Shuffled As Boolean
 
@@ -69,7 +68,7 @@ Partial Class Form14
         ' Deal: player, dealer up card, player, dealer hole card. A preset card of the rules
         ' replaces the card dealt in its place.
         NumHands = 1
-        DealerN = 0
+        HandN(Dealer) = 0
         For h = 0 To 3
             HandN(h) = 0
             HandBet(h) = 0
@@ -81,15 +80,15 @@ Partial Class Form14
         Next
         HandBet(0) = BETHAND1
         ADDcard(0)
-        ADDdealerCARD()
+        ADDcard(Dealer)
         ADDcard(0)
-        ADDdealerCARD()
+        ADDcard(Dealer)
         If PlayerCard1Rank > 0 Then PRESETcard(HandCards(0, 0), HandText(0, 0), PlayerCard1Rank)
         If PlayerCard2Rank > 0 Then PRESETcard(HandCards(0, 1), HandText(0, 1), PlayerCard2Rank)
-        If DealerUpCardRank > 0 Then PRESETcard(DealerCards(0), DealerText(0), DealerUpCardRank)
+        If DealerUpCardRank > 0 Then PRESETcard(HandCards(Dealer, 0), HandText(Dealer, 0), DealerUpCardRank)
 
-        VDCARDA = DealerCards(0)
-        VDCARDB = DealerCards(1)
+        VDCARDA = HandCards(Dealer, 0)
+        VDCARDB = HandCards(Dealer, 1)
         VH1CARD1 = HandCards(0, 0)
         VH1CARD2 = HandCards(0, 1)
         H1LOCOUNT = VH1CARD1 + VH1CARD2
@@ -190,11 +189,6 @@ Partial Class Form14
     Private Sub ADDcard(ByVal h As Integer)
         HandCards(h, HandN(h)) = DRAWcard(HandText(h, HandN(h)))
         HandN(h) = HandN(h) + 1
-    End Sub
-
-    Private Sub ADDdealerCARD()
-        DealerCards(DealerN) = DRAWcard(DealerText(DealerN))
-        DealerN = DealerN + 1
     End Sub
 
     ''' <summary>
@@ -383,40 +377,20 @@ Partial Class Form14
     ''' draw.
     ''' </summary>
     Private Sub DEALERplay()
-        Dim i As Integer
         If DealerPeeked And DealerNatural Then
             ResultDealer = "BLACKJACK"
             DCOUNT = 21
             Exit Sub
         End If
         Do
-            DCOUNT1 = 0
-            DCOUNT2 = 0
-            For i = 0 To DealerN - 1
-                DCOUNT1 = DCOUNT1 + DealerCards(i)
-                If DealerCards(i) = 1 Then DCOUNT2 = 10
-            Next
-            DCOUNT2 = DCOUNT1 + DCOUNT2
+            DCOUNT1 = LOWcount(Dealer)
+            If HASace(Dealer) Then DCOUNT2 = DCOUNT1 + 10 Else DCOUNT2 = DCOUNT1
             DEALERdrawDECISION()
-            If ResultDealer <> "DRAW" Or DealerN = MaxCards Then Exit Do
-            ADDdealerCARD()
+            If ResultDealer <> "DRAW" Or HandN(Dealer) = MaxCards Then Exit Do
+            ADDcard(Dealer)
         Loop
         If ResultDealer = "BLACKJACK" Then DCOUNT = 21     'some of its exits leave DCOUNT as it was
     End Sub
-
-    ''' <summary>
-    ''' The dealer's total as shown: an ace counts 11 when that does not bust the hand.
-    ''' </summary>
-    Private Function DEALERcount() As Integer
-        Dim i, Sum As Integer
-        Dim Ace As Boolean
-        For i = 0 To DealerN - 1
-            Sum = Sum + DealerCards(i)
-            If DealerCards(i) = 1 Then Ace = True
-        Next
-        If Ace And Sum < 12 Then Return Sum + 10
-        Return Sum
-    End Function
 
     Private Sub SETTLEhand(ByVal h As Integer)
         Dim Total As Integer = BESTcount(h)
@@ -631,8 +605,8 @@ Partial Class Form14
     ''' One CSV row per dealt hand (Test mode). Hands of a split are separated by "|".
     ''' </summary>
     Private Sub WRITEhandROW()
-        Dim h, i As Integer
-        Dim Cards, Counts, Plays, Results, DCards As String
+        Dim h As Integer
+        Dim Cards, Counts, Plays, Results As String
         If RadioButton1.Checked = False Then Exit Sub
         Cards = CARDvalues(0)
         Counts = CStr(BESTcount(0))
@@ -644,12 +618,8 @@ Partial Class Form14
             Plays = Plays & " | " & HandPlay(h)
             Results = Results & " | " & HandEnd(h) & " " & CSVnum(HandNet(h))
         Next
-        DCards = ""
-        For i = 0 To DealerN - 1
-            DCards = DCards & " " & "A23456789T".Substring(DealerCards(i) - 1, 1)
-        Next
         DealtHandResultsWriter.WriteLine(String.Join(",", HANDNU, SessionCurrent, CSVnum(InitialBet), CSVnum(TotalBet), CSVnum(WLAmountNet),
-            CSVnum(BALANCE), CSVnum(Progress), Cards, Counts, Plays, Results, DCards.Trim(), DEALERcount(), ResultDealer, CSVnum(InsNet)))
+            CSVnum(BALANCE), CSVnum(Progress), Cards, Counts, Plays, Results, CARDvalues(Dealer), BESTcount(Dealer), ResultDealer, CSVnum(InsNet)))
     End Sub
 
 #End Region

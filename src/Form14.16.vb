@@ -13,16 +13,14 @@ Partial Class Form14
             FileOpenErrorSessions()
             If CriticalError = "Yes" Then Exit Sub
         End If
+        ' A newly selected bet strategy is a new simulation even when a Cancel or the User Guide has
+        ' since set ResetSimulation back to "No".
         If SELECTEDbetSTRATEGY() <> BetStrategyToUse Then ResetSimulation = "Yes"
         If ResetSimulation = "Yes" Then NEWsimulation()
 
-        ' The run inputs as they stand now (their ValueChanged handlers do not cover all of them).
-        SimulationLimit = CInt(NumericUpDown2.Value)
+        ' Only NumericUpDown2's ValueChanged keeps the hands per session, so a change of
+        ' HandsPerSessionUpDown alone is read here.
         HandsPerSessionMax = CInt(HandsPerSessionUpDown.Value)
-        INCRGOAL = SessionPGNumUpDown.Value
-        LOSSLIMITINCR = SessionLLNumUpDown.Value
-        MaxLRunCnt = CInt(SessionMaxLRunCntUpDown.Value)
-        MaxGRunCnt = CInt(SessionMaxGRunCntUpDown.Value)
 
         ' A Practice run stopped by Stop goes on counting its hands; the end path keeps the count
         ' in SimStopCount. In Test mode the end path has already set SimulationCount.
@@ -81,6 +79,15 @@ Partial Class Form14
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         NEWsimulation()
+    End Sub
+
+    ''' <summary>
+    ''' Every page disables Label57 when it opens and enables it again when it ends. A page ended by
+    ''' Finished (or Import) has asked for a new simulation, which starts here, so that a later
+    ''' Cancel or User Guide, which keep the run as it is, cannot carry the old run on.
+    ''' </summary>
+    Private Sub Label57_EnabledChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label57.EnabledChanged
+        If Label57.Enabled = True And ResetSimulation = "Yes" Then NEWsimulation()
     End Sub
 
     ''' <summary>
@@ -283,14 +290,14 @@ Partial Class Form14
         Next
 
         For i = 0 To 8
-            DCards(i).Visible = i < DealerN
-            If i < DealerN Then CARDlabel(DCards(i), DealerText(i))
+            DCards(i).Visible = i < HandN(Dealer)
+            If i < HandN(Dealer) Then CARDlabel(DCards(i), HandText(Dealer, i))
         Next
         For Each Lab In New Label() {Label81, Label8, Label26, DcardCntLab51, DcardCntLab58, InfoLab17}
             Lab.Visible = True
         Next
-        DcardCntLab51.Text = CStr(DealerCards.Take(DealerN).Sum())
-        If DEALERcount() <> DealerCards.Take(DealerN).Sum() Then DcardCntLab58.Text = CStr(DEALERcount()) Else DcardCntLab58.Text = ""
+        DcardCntLab51.Text = CStr(LOWcount(Dealer))
+        If BESTcount(Dealer) <> LOWcount(Dealer) Then DcardCntLab58.Text = CStr(BESTcount(Dealer)) Else DcardCntLab58.Text = ""
         If ResultDealer = "STAND" Then InfoLab17.Text = "STAND " & DCOUNT Else InfoLab17.Text = ResultDealer
         InfoLab10.Visible = DealerPeeked
         Label36.Visible = Shuffled

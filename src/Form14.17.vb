@@ -8,9 +8,9 @@ Partial Class Form14
     ''' Bets During Runs, Form20) and LongRunPreSetBetStrategy (Preset for Long Runs, Form21). Each
     ''' change shows the selected strategy's check mark in the Bet Strategy tool strip menu, and a
     ''' newly selected strategy means a new simulation at the next Start. Form6, Form19 and Form21
-    ''' have no minimum or maximum bet, so the "Minimum / Maximum Bet Wagered" stop points are
-    ''' cleared and disabled for them, as GraphAfterRun_CheckedChanged does; the others have both,
-    ''' unless graphing after the run has turned the stop points off. The designer checks
+    ''' have no minimum or maximum bet, so GraphAfterRun_CheckedChanged1 disables the "Minimum /
+    ''' Maximum Bet Wagered" stop points for them and enables them for the others, unless graphing
+    ''' after the run has turned the stop points off. The designer checks
     ''' RadioButton3 before the other controls exist, so nothing is done until the form has its
     ''' handle.
     ''' </summary>
@@ -27,17 +27,7 @@ Partial Class Form14
 
         If CType(sender, RadioButton).Checked = False Then Exit Sub
         ResetSimulation = "Yes"
-        If GraphAfterRun.Checked = False Then
-            If RadioButton4.Checked = True Or BalanceDevStratRadioButton.Checked = True Or LongRunPreSetBetStrategy.Checked = True Then
-                CheckBox4.Checked = False
-                CheckBox6.Checked = False
-                CheckBox4.Enabled = False
-                CheckBox6.Enabled = False
-            Else
-                CheckBox4.Enabled = True
-                CheckBox6.Enabled = True
-            End If
-        End If
+        GraphAfterRun_CheckedChanged1(sender, e)
     End Sub
 
 End Class

@@ -591,10 +591,9 @@ Partial Public Class Form14
     End Sub
 
     ''' <summary>
-    ''' There is no Handles clause, so this runs only when attached with AddHandler. While
-    ''' InitialStart is 2 or less, each call just counts up; once it passes 2, every resize hides
-    ''' Form10. Starting from 0, the first three calls raise it to 3 and every call from the fourth
-    ''' on hides the form. The count stops at 3, so it cannot overflow.
+    ''' While InitialStart is 2 or less, each call just counts up; once it passes 2, every resize
+    ''' hides Form10. Starting from 0, the first three calls raise it to 3 and every call from the
+    ''' fourth on hides the form. The count stops at 3, so it cannot overflow.
     ''' </summary>
     Private Sub Form14_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If InitialStart > 2 Then

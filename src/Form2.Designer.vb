@@ -1151,7 +1151,9 @@ Partial Class Form2
         Me.Controls.Add(Me.ButtonFinished)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.Fixed3D
         Me.MaximizeBox = False
+        Me.MaximumSize = New System.Drawing.Size(1020, 652)
         Me.MinimizeBox = False
+        Me.MinimumSize = New System.Drawing.Size(1020, 652)
         Me.Name = "Form2"
         Me.ShowIcon = False
         Me.ShowInTaskbar = False

@@ -37,6 +37,17 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
+    ''' Labels 5, 16, 17 and 18 lie over the captions that name the Loss run as primary; as on
+    ''' Cancel, they are shown while Gain (RadioButton4) is the PRIMARY RUN and hidden for Loss.
+    ''' </summary>
+    Private Sub RadioButton4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
+        Label5.Visible = RadioButton4.Checked
+        Label16.Visible = RadioButton4.Checked
+        Label17.Visible = RadioButton4.Checked
+        Label18.Visible = RadioButton4.Checked
+    End Sub
+
+    ''' <summary>
     ''' A step selector's choice, or the choice of what follows an interrupted secondary run
     ''' (RadioButton1 Revert to Start Bet / RadioButton2 Advance to Next Bet), redraws the
     ''' progression. Focus on a step redraws it too.

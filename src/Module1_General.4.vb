@@ -219,7 +219,8 @@ Partial Module Module1_General
     End Function
 
     ''' <summary>
-    ''' Gives the insurance cells their codes and colours, and hands the table to the simulation.
+    ''' Gives the insurance cells their codes and colours; SETplaySTRATEGYperRULES then hands the
+    ''' table to the simulation.
     ''' </summary>
     Public Sub PLAYstrategyTOarray()
 
@@ -231,9 +232,6 @@ Partial Module Module1_General
             STRATEGYcolorCODE()
             StrategyColor(SR) = ColorChange
         Next
-
-        Array.Copy(PlayStrategy, PlayStrategyRun, 1164)
-        STRATEGYcellsFROMrun()
 
     End Sub
 

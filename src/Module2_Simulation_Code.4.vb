@@ -4,10 +4,12 @@ Partial Module Module2_Simulation_Code
 
     ''' <summary>
     ''' State of the Calculated on Result strategy within a session. CalcHoldUntil is "GAIN" or
-    ''' "LOSS" while the MAXIMUM or MINIMUM BET is kept until that result (Form13's Max/Min...Til
-    ''' check boxes), else "". CalcSeriesNet is the net of the current Oscar's Grind series.
+    ''' "LOSS" while the MAXIMUM or MINIMUM BET (CalcHoldBet) is kept until that result (Form13's
+    ''' Max/Min...Til check boxes), else "". CalcSeriesNet is the net of the current Oscar's Grind
+    ''' series.
     ''' </summary>
     Public CalcHoldUntil As String
+    Public CalcHoldBet As Double
     Public CalcSeriesNet As Double
 
     Public Const CalcBetOverMax As String = "END OF SESSION. CALC BET > MAX BET"
@@ -31,8 +33,8 @@ Partial Module Module2_Simulation_Code
     ''' or RadioButton7: NumericUpDown3 x the net loss +/- NumericUpDown2; after a GAIN,
     ''' RadioButton8: NumericUpDown4 x the previous initial bet +/- NumericUpDown6, or
     ''' RadioButton9: NumericUpDown7 x the net gain +/- NumericUpDown10. A push keeps the bet.
-    ''' Then the loss limit cap (CheckBox1, after a loss) or profit goal cap (CheckBox2, after a
-    ''' gain), rounding up (CheckBox3) or down (CheckBox4), and the MINIMUM / MAXIMUM BET.
+    ''' Then the loss limit and profit goal caps (CALCresultCAP), rounding up (CheckBox3) or down
+    ''' (CheckBox4), and the MINIMUM / MAXIMUM BET. Every next bet, a held one too, is capped.
     ''' </summary>
     Public Sub CALCresultNEXT()
         Dim CalcBet As Double
@@ -46,13 +48,16 @@ Partial Module Module2_Simulation_Code
             If CalcSeriesNet >= BETINITL Then
                 CalcSeriesNet = 0
                 CalcHoldUntil = ""
-                BETHAND1 = BETINITL
+                BETHAND1 = CALCresultCAP(BETINITL)
                 Exit Sub
             End If
         End If
 
         ' A held MAXIMUM or MINIMUM BET stays until the awaited result comes.
-        If (CalcHoldUntil = "GAIN" And Loss) Or (CalcHoldUntil = "LOSS" And Not Loss) Then Exit Sub
+        If (CalcHoldUntil = "GAIN" And Loss) Or (CalcHoldUntil = "LOSS" And Not Loss) Then
+            BETHAND1 = CALCresultCAP(CalcHoldBet)
+            Exit Sub
+        End If
         CalcHoldUntil = ""
 
         If Loss Then
@@ -61,23 +66,15 @@ Partial Module Module2_Simulation_Code
             Else
                 CalcBet = Form13.NumericUpDown3.Value * Math.Abs(WLAmountNet) + SIGNof(Form13.DomainUpDown3) * Form13.NumericUpDown2.Value
             End If
-            ' Losing the next bet must not take the session past its loss limit.
-            If Form13.CheckBox1.Checked = True And Progress - CalcBet < 0 - LOSSLIMITINCR Then
-                CalcBet = Progress + LOSSLIMITINCR
-            End If
         Else
             If Form13.RadioButton8.Checked = True Then
                 CalcBet = Form13.NumericUpDown4.Value * BETHAND1 + SIGNof(Form13.DomainUpDown2) * Form13.NumericUpDown6.Value
             Else
                 CalcBet = Form13.NumericUpDown7.Value * WLAmountNet + SIGNof(Form13.DomainUpDown4) * Form13.NumericUpDown10.Value
             End If
-            ' Winning the next bet must not take the session past its profit goal.
-            If Form13.CheckBox2.Checked = True And Progress + CalcBet > INCRGOAL Then
-                CalcBet = INCRGOAL - Progress
-            End If
         End If
 
-        CalcBet = Math.Round(CalcBet, 2)
+        CalcBet = Math.Round(CALCresultCAP(CalcBet), 2)
         If Form13.CheckBox3.Checked = True Then
             CalcBet = Math.Ceiling(CalcBet)
         ElseIf Form13.CheckBox4.Checked = True Then
@@ -86,6 +83,7 @@ Partial Module Module2_Simulation_Code
 
         If MAXBET > 0 And CalcBet > MAXBET Then
             If (Loss And Form13.MaxBetTilGainCheckBox.Checked = True) Or (Not Loss And Form13.MaxBetTilLossCheckBox.Checked = True) Then
+                CalcHoldBet = MAXBET
                 BETHAND1 = MAXBET
                 CalcHoldUntil = If(Loss, "GAIN", "LOSS")
             Else
@@ -94,15 +92,31 @@ Partial Module Module2_Simulation_Code
             End If
         ElseIf CalcBet < MINBET Then
             If (Loss And Form13.MinBetTilGainCheckBox.Checked = True) Or (Not Loss And Form13.MinBetTilLossCheckBox.Checked = True) Then
-                BETHAND1 = MINBET
+                CalcHoldBet = MINBET
+                BETHAND1 = CALCresultCAP(MINBET)
                 CalcHoldUntil = If(Loss, "GAIN", "LOSS")
             Else
-                BETHAND1 = BETINITL
+                BETHAND1 = CALCresultCAP(BETINITL)
             End If
         Else
             BETHAND1 = CalcBet
         End If
     End Sub
+
+    ''' <summary>
+    ''' Caps a next bet so that losing it does not take the session past its loss limit (Form13's
+    ''' CheckBox1) and winning it does not take it past its profit goal (CheckBox2), whatever the
+    ''' last result was.
+    ''' </summary>
+    Private Function CALCresultCAP(ByVal CalcBet As Double) As Double
+        If Form13.CheckBox1.Checked = True And Progress - CalcBet < 0 - LOSSLIMITINCR Then
+            CalcBet = Progress + LOSSLIMITINCR
+        End If
+        If Form13.CheckBox2.Checked = True And Progress + CalcBet > INCRGOAL Then
+            CalcBet = INCRGOAL - Progress
+        End If
+        Return CalcBet
+    End Function
 
     ''' <summary>
     ''' +1 for "Add", -1 for "Subtract" (the Add/Subtract boxes of Form13 and Form18).
@@ -128,8 +142,7 @@ Partial Module Module2_Simulation_Code
 
     ''' <summary>
     ''' The next initial bet from the session's progress, by NextBetCalcForSessionBalanceProgress
-    ''' with Form18's factors. A capped bet the sub leaves below MINIMUM BET (it floors only when
-    ''' rounding) is raised to it; above MAXIMUM BET the session ends.
+    ''' with Form18's factors; above MAXIMUM BET the session ends.
     ''' </summary>
     Public Sub CALCbalanceNEXT()
         GainMult = Form18.GainMultUpDown.Value
@@ -139,9 +152,6 @@ Partial Module Module2_Simulation_Code
         DeficitAddSubtFactor = SIGNof(Form18.DeficitAddSubtUpDown)
         DeficitBetIncrement = Form18.DeficitIncrementUpDown.Value
         NextBetCalcForSessionBalanceProgress()
-        If NextBetOnProgress < MINBET Then
-            NextBetOnProgress = MINBET
-        End If
         If MAXBET > 0 And NextBetOnProgress > MAXBET Then
             BetSessionEnd = CalcBetOverMax
             BETHAND1 = BETINITL

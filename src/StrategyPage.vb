@@ -79,7 +79,6 @@ Partial Public Class StrategyPage
         ToStrategyPageFirstTime = "No"
         CancelTip.Visible = False
         Me.Hide()
-        Me.DialogResult = DialogResult.Cancel
         Form14.Label57.Enabled = True
     End Sub
 

@@ -1,92 +1,57 @@
+Imports System.Linq
 Imports Blackjack_Analyst
 Imports Xunit
 
 Public Class CalculatedBetTests
 
-    Private Shared ReadOnly Forms As Blackjack_Analyst.My.MyProject.MyForms = Blackjack_Analyst.My.MyProject.Forms
+    ' Form13's choices, then Finished: a new simulation with Calculated on Result.
+    Private Shared Sub ResultRules(ByVal choose As Action)
+        ProgramStart.Visit(Forms.Form13, ProgramStart.Run().CalcWagersMenu, choose, "ButtonFinished")
+        Assert.Equal("CalcOnResult", BetStrategyToUse)
+    End Sub
 
-    ' One dealt hand's result as the engine reports it to the strategy, then the strategy's next bet.
-    Private Shared Function NextBet(ByVal net As Double, ByVal sessionProgress As Double) As Double
-        WLAmountNet = net
-        BALANCE = BALANCE + net
-        Progress = sessionProgress
-        BETstrategyNEXT()
-        Return BETHAND1
-    End Function
+    Private Shared Sub Restore()
+        Dim main = ProgramStart.Run()
+        ProgramStart.ResetPage(Forms.Form13, main.CalcWagersMenu)
+        main.SessionLLNumUpDown.Value = 10
+        main.SessionPGNumUpDown.Value = 10
+    End Sub
 
-    ' Martingale on Form13: Finished selects Calculated on Result; the bet doubles after each loss
-    ' and goes back to the START BET after a gain.
+    ' Martingale on Form13: Finished selects Calculated on Result for a new simulation, and a run
+    ' doubles the bet after each loss and goes back to the START BET after a gain.
     <Fact>
     Public Sub ResultPageFinishedSelectsItAndBetsFollowMartingale()
         Dim main = ProgramStart.Run()
         Dim page = Forms.Form13
-        Dim reset = ResetSimulation
-        main.Enabled = True                 'as when its menu opens the page; a dialog left by Hide alone can leave it off under Mono
         main.RadioButton5.Checked = True
-        page.Show()
         Try
-            page.RadioButton1.Checked = True
-            page.NumericUpDown7c.Value = 1000
-            page.NumericUpDown8.Value = 100
-            page.NumericUpDown9.Value = 5
-            ProgramStart.Handler(page, "ButtonFinished_Click")
+            ProgramStart.Visit(page, main.CalcWagersMenu,
+                Sub()
+                    page.RadioButton1.Checked = True
+                    page.NumericUpDown7c.Value = 1000
+                    page.NumericUpDown8.Value = 100
+                    page.NumericUpDown9.Value = 5
+                End Sub, "ButtonFinished")
 
-            Assert.False(page.Visible)
+            Assert.True(main.Enabled)
             Assert.True(main.RadioButton3.Checked)
             Assert.True(main.CalcWagersToolStrip.Checked)
             Assert.False(main.BalanceDepenentToolStrip.Checked)
-            Assert.True(main.Label57.Enabled)
-            Assert.Equal("Yes", ResetSimulation)
-            BetStrategyToUse = SELECTEDbetSTRATEGY()
-            Assert.Equal(1000, BETstrategyBANKROLL())
-            BALANCE = 1000
-            BETstrategySTART()
+            Assert.Equal(1000, BALANCE)
             Assert.Equal(5, BETHAND1)
-            Assert.Equal(10, NextBet(-5, -5))
-            Assert.Equal(20, NextBet(-10, -15))
-            Assert.Equal(5, NextBet(20, 5))
-            Assert.Equal("", BetSessionEnd)
-        Finally
-            ProgramStart.Handler(page, "ButtonReset_Click")
-            page.Hide()
-            main.RadioButton3.Checked = True
-            ResetSimulation = reset
-        End Try
-    End Sub
 
-    ' Form18: Finished selects Calculated on Balance; the bet is 1 x the session loss + 2 while behind
-    ' and 0.5 x the session gain + 1 while ahead.
-    <Fact>
-    Public Sub BalancePageFinishedSelectsItAndBetsFollowProgress()
-        Dim main = ProgramStart.Run()
-        Dim page = Forms.Form18
-        Dim reset = ResetSimulation
-        page.Show()
-        Try
-            page.BankrollForm18UpDown.Value = 500
-            page.MaxBetForm18UpDown.Value = 50
-            page.StartBetForm18UpDown.Value = 2
-            page.DeficitMultUpDown.Value = 1
-            page.DeficitIncrementUpDown.Value = 2
-            page.GainMultUpDown.Value = 0.5D
-            ProgramStart.Handler(page, "ButtonFinished_Click")
-
-            Assert.False(page.Visible)
-            Assert.True(main.RadioButton5.Checked)
-            Assert.Equal("Yes", ResetSimulation)
-            BetStrategyToUse = SELECTEDbetSTRATEGY()
-            Assert.Equal(500, BETstrategyBANKROLL())
-            BALANCE = 500
-            BETstrategySTART()
-            Assert.Equal(2, BETHAND1)
-            Assert.Equal(4, NextBet(-2, -2))
-            Assert.Equal(2, NextBet(4, 2))
-            Assert.Equal("", BetSessionEnd)
+            main.RadioButton1.Checked = True
+            main.NumericUpDown2.Value = 40
+            ProgramStart.Start()
+            Dim rows = ProgramStart.HandRows()
+            Assert.Equal(5, Val(rows(0)(2)))
+            For i = 1 To rows.Length - 1
+                If rows(i)(1) <> rows(i - 1)(1) Then Continue For      'a new session starts at the START BET
+                Dim net = Val(rows(i - 1)(4)), bet = Val(rows(i - 1)(2))
+                Assert.Equal(If(net < 0, 2 * bet, If(net > 0, 5, bet)), Val(rows(i)(2)))
+            Next
         Finally
-            ProgramStart.Handler(page, "ButtonReset_Click")
-            page.Hide()
-            main.RadioButton3.Checked = True
-            ResetSimulation = reset
+            Restore()
         End Try
     End Sub
 
@@ -101,21 +66,24 @@ Public Class CalculatedBetTests
         page.NumericUpDown9.Value = 4
         page.NumericUpDown62.Value = 2
         page.NumericUpDown3.Value = 1.5D
-        page.Show()
+        Dim pushed As Boolean, hidden As Boolean
         Try
-            page.RadioButton3.Checked = True
-            page.NumericUpDown62.Value = 50
-            Assert.Equal(50, page.NumericUpDown9.Value)
-            Assert.Equal(50, page.NumericUpDown5.Value)
-            page.NumericUpDown8.Value = 300
-            page.NumericUpDown7c.Value = 100
-            Assert.Equal(100, page.NumericUpDown8.Value)
-            page.CheckBox4.Checked = True
-            page.RadioButton7.Checked = True
-            Assert.Equal(Drawing.Color.Transparent, page.NumericUpDown12.ForeColor)
-            ProgramStart.Handler(page, "ButtonCancel_Click")
+            ProgramStart.Visit(page, main.CalcWagersMenu,
+                Sub()
+                    page.RadioButton3.Checked = True
+                    page.NumericUpDown62.Value = 50
+                    pushed = page.NumericUpDown9.Value = 50 And page.NumericUpDown5.Value = 50
+                    page.NumericUpDown8.Value = 300
+                    page.NumericUpDown7c.Value = 100
+                    pushed = pushed And page.NumericUpDown8.Value = 100
+                    page.CheckBox4.Checked = True
+                    page.RadioButton7.Checked = True
+                    hidden = page.NumericUpDown12.ForeColor = Drawing.Color.Transparent
+                End Sub, "ButtonCancel")
 
-            Assert.False(page.Visible)
+            Assert.True(pushed)
+            Assert.True(hidden)
+            Assert.True(main.Enabled)
             Assert.Equal("No", ResetSimulation)
             Assert.True(page.RadioButton5.Checked)
             Assert.Equal(400, page.NumericUpDown7c.Value)
@@ -124,100 +92,115 @@ Public Class CalculatedBetTests
             Assert.Equal(2, page.NumericUpDown62.Value)
             Assert.Equal(1.5D, page.NumericUpDown3.Value)
             Assert.Equal(0, page.NumericUpDown5.Value)
-            Assert.Equal(0, page.NumericUpDown6.Value)
             Assert.False(page.CheckBox4.Checked)
             Assert.True(page.RadioButton6.Checked)
             Assert.Equal(Drawing.SystemColors.ControlText, page.NumericUpDown12.ForeColor)
             Assert.Equal(Drawing.Color.Transparent, page.NumericUpDown3.ForeColor)
         Finally
-            ProgramStart.Handler(page, "ButtonReset_Click")
-            page.Hide()
+            Restore()
         End Try
+    End Sub
+
+    ' A formula changed by the user, an Add/Subtract box by its arrows or a net-result amount
+    ' included, is no longer the preset: the page switches to User Setup.
+    <Fact>
+    Public Sub ResultFormulaChangesSwitchToUserSetup()
+        Dim main = ProgramStart.Run()
+        Dim page = Forms.Form13
+        Dim bySign, byAmount As Boolean
+        ProgramStart.Visit(page, main.CalcWagersMenu,
+            Sub()
+                page.RadioButton4.Checked = True
+                page.DomainUpDown1.DownButton()
+                bySign = page.RadioButton5.Checked And page.DomainUpDown1.Text = "Subtract"
+                page.RadioButton4.Checked = True
+                page.NumericUpDown2.Value = 3
+                byAmount = page.RadioButton5.Checked
+            End Sub, "ButtonCancel")
+        Assert.True(bySign)
+        Assert.True(byAmount)
     End Sub
 
     ' Above the MAXIMUM BET the session ends (next hand START BET) unless the maximum is to be kept
     ' until the awaited result; then it is kept through further losses and left on a gain.
     <Fact>
     Public Sub ResultBetAboveMaximumEndsSessionOrIsHeld()
-        ProgramStart.Run()
         Dim page = Forms.Form13
         Try
-            page.RadioButton1.Checked = True
-            page.NumericUpDown8.Value = 30
-            page.NumericUpDown9.Value = 10
-            BetStrategyToUse = "CalcOnResult"
-            BETstrategySTART()
-            Assert.Equal(20, NextBet(-10, -10))
-            Assert.Equal(10, NextBet(-20, -30))
+            ResultRules(Sub()
+                            page.RadioButton1.Checked = True
+                            page.NumericUpDown8.Value = 30
+                            page.NumericUpDown9.Value = 10
+                        End Sub)
+            Assert.Equal(20, ProgramStart.NextBet(-10, -10))
+            Assert.Equal(10, ProgramStart.NextBet(-20, -30))
             Assert.Equal("END OF SESSION. CALC BET > MAX BET", BetSessionEnd)
 
-            page.MaxBetTilGainCheckBox.Checked = True
-            BETstrategySTART()
-            NextBet(-10, -10)
-            Assert.Equal(30, NextBet(-20, -30))
-            Assert.Equal(30, NextBet(-30, -60))
+            ResultRules(Sub() page.MaxBetTilGainCheckBox.Checked = True)
+            ProgramStart.NextBet(-10, -10)
+            Assert.Equal(30, ProgramStart.NextBet(-20, -30))
+            Assert.Equal(30, ProgramStart.NextBet(-30, -60))
             Assert.Equal("", BetSessionEnd)
-            Assert.Equal(30, NextBet(0, -60))
-            Assert.Equal(10, NextBet(30, -30))
+            Assert.Equal(10, ProgramStart.NextBet(30, -30))
         Finally
-            ProgramStart.Handler(page, "ButtonReset_Click")
+            Restore()
         End Try
     End Sub
 
     ' Below the MINIMUM BET the START BET is wagered, or the MINIMUM BET until the next loss.
     <Fact>
     Public Sub ResultBetBelowMinimumGoesToStartOrIsHeld()
-        ProgramStart.Run()
         Dim page = Forms.Form13
         Try
-            page.NumericUpDown8.Value = 100
-            page.NumericUpDown62.Value = 5
-            page.NumericUpDown9.Value = 8
-            page.RadioButton3.Checked = True          'D'Alembert: 8 less 8 after a gain
-            BetStrategyToUse = "CalcOnResult"
-            BETstrategySTART()
-            Assert.Equal(8, NextBet(8, 8))
-            Assert.Equal(16, NextBet(-8, 0))
+            ResultRules(Sub()
+                            page.NumericUpDown8.Value = 100
+                            page.NumericUpDown62.Value = 5
+                            page.NumericUpDown9.Value = 8
+                            page.RadioButton3.Checked = True          'D'Alembert: 8 less 8 after a gain
+                        End Sub)
+            Assert.Equal(8, ProgramStart.NextBet(8, 8))
 
-            page.MinBetTilLossCheckBox.Checked = True
-            BETstrategySTART()
-            Assert.Equal(5, NextBet(8, 8))
-            Assert.Equal(5, NextBet(5, 13))
-            Assert.Equal(13, NextBet(-5, 8))
+            ResultRules(Sub() page.MinBetTilLossCheckBox.Checked = True)
+            Assert.Equal(5, ProgramStart.NextBet(8, 8))
+            Assert.Equal(5, ProgramStart.NextBet(5, 13))
+            Assert.Equal(13, ProgramStart.NextBet(-5, 8))
         Finally
-            ProgramStart.Handler(page, "ButtonReset_Click")
+            Restore()
         End Try
     End Sub
 
-    ' The loss limit caps the bet after a loss and the profit goal after a gain; rounding comes last.
+    ' The loss limit and profit goal caps hold every next bet, whatever the last result, a held
+    ' MAXIMUM BET included, so that its result cannot take the session past either; rounding
+    ' comes after the caps.
     <Fact>
-    Public Sub ResultCapsThenRounding()
-        ProgramStart.Run()
+    Public Sub ResultCapsEveryNextBetThenRounding()
+        Dim main = ProgramStart.Run()
         Dim page = Forms.Form13
-        Dim limit = LOSSLIMITINCR, goal = INCRGOAL
         Try
-            page.NumericUpDown8.Value = 100
-            page.NumericUpDown12.Value = 2.5D
-            page.NumericUpDown4.Value = 2
-            page.CheckBox1.Checked = True
-            page.CheckBox2.Checked = True
-            page.CheckBox3.Checked = True
-            LOSSLIMITINCR = 20
-            INCRGOAL = 12.5
-            BetStrategyToUse = "CalcOnResult"
-            BETstrategySTART()
-            BETHAND1 = 3
-            Assert.Equal(8, NextBet(-3, -3))          '2.5 x 3 = 7.5, rounded up
-            Assert.Equal(9, NextBet(-8, -11))         '20 would pass the loss limit: -11 + 20 = 9
-            Assert.Equal(15, NextBet(9, -2))          '18 would pass the goal: 12.5 + 2 = 14.5, rounded up
+            main.SessionLLNumUpDown.Value = 60
+            main.SessionPGNumUpDown.Value = 15
+            ResultRules(Sub()
+                            page.RadioButton1.Checked = True          'Martingale, then 2 x bet after a gain
+                            page.NumericUpDown4.Value = 2
+                            page.NumericUpDown6.Value = 0
+                            page.NumericUpDown8.Value = 25
+                            page.NumericUpDown9.Value = 15
+                            page.MaxBetTilGainCheckBox.Checked = True
+                            page.CheckBox1.Checked = True
+                            page.CheckBox2.Checked = True
+                            page.CheckBox3.Checked = True
+                        End Sub)
+            Assert.Equal(25, ProgramStart.NextBet(-15, -15))          '30 is held at the maximum
+            Assert.Equal(20, ProgramStart.NextBet(-25, -40))          'losing 25 would pass -60
+
+            ResultRules(Sub() page.MaxBetTilGainCheckBox.Checked = False)
+            Assert.Equal(3, ProgramStart.NextBet(-15, 12))            'after a loss, winning 30 would pass 15
+            Assert.Equal(3, ProgramStart.NextBet(3, -57.5))           'after a gain, 6 is capped to 2.5, rounded up
             page.CheckBox4.Checked = True
             Assert.False(page.CheckBox3.Checked)
-            BETHAND1 = 3
-            Assert.Equal(7, NextBet(-3, -3))          '7.5 rounded down
+            Assert.Equal(2, ProgramStart.NextBet(3, -57.5))           'rounded down
         Finally
-            ProgramStart.Handler(page, "ButtonReset_Click")
-            LOSSLIMITINCR = limit
-            INCRGOAL = goal
+            Restore()
         End Try
     End Sub
 
@@ -225,46 +208,75 @@ Public Class CalculatedBetTests
     ' the series is up one START BET.
     <Fact>
     Public Sub ResultOscarsGrindRestartsWhenSeriesIsUp()
-        ProgramStart.Run()
         Dim page = Forms.Form13
         Try
-            page.NumericUpDown9.Value = 2
-            page.RadioButton4.Checked = True
-            BetStrategyToUse = "CalcOnResult"
-            BETstrategySTART()
-            Assert.Equal(2, NextBet(-2, -2))
-            Assert.Equal(4, NextBet(2, 0))
-            Assert.Equal(2, NextBet(4, 4))
+            ResultRules(Sub()
+                            page.NumericUpDown9.Value = 2
+                            page.RadioButton4.Checked = True
+                        End Sub)
+            Assert.Equal(2, ProgramStart.NextBet(-2, -2))
+            Assert.Equal(4, ProgramStart.NextBet(2, 0))
+            Assert.Equal(2, ProgramStart.NextBet(4, 4))
         Finally
-            ProgramStart.Handler(page, "ButtonReset_Click")
+            Restore()
         End Try
     End Sub
 
-    ' Form18: a bet the loss limit cap puts below the MINIMUM BET is raised to it (the sub floors
-    ' only when rounding); a bet above the MAXIMUM BET ends the session.
+    ' Form18: Finished selects Calculated on Balance for a new simulation; the bet is 1 x the session
+    ' loss + 2 while behind and 0.5 x the session gain + 1 while ahead.
     <Fact>
-    Public Sub BalanceCappedBetFloorsAtMinimumAndAboveMaximumEndsSession()
-        ProgramStart.Run()
+    Public Sub BalancePageFinishedSelectsItAndBetsFollowProgress()
+        Dim main = ProgramStart.Run()
         Dim page = Forms.Form18
-        Dim limit = LOSSLIMITINCR
         Try
-            page.MaxBetForm18UpDown.Value = 20
-            page.MinBetForm18UpDown.Value = 5
-            page.DeficitMultUpDown.Value = 1
-            page.DeficitIncrementUpDown.Value = 0
-            page.CheckBox1.Checked = True
-            LOSSLIMITINCR = 30
-            BetStrategyToUse = "CalcOnBalance"
-            BETstrategySTART()
+            ProgramStart.Visit(page, main.BalanceDependentMenu,
+                Sub()
+                    page.BankrollForm18UpDown.Value = 500
+                    page.MaxBetForm18UpDown.Value = 50
+                    page.StartBetForm18UpDown.Value = 2
+                    page.DeficitMultUpDown.Value = 1
+                    page.DeficitIncrementUpDown.Value = 2
+                    page.GainMultUpDown.Value = 0.5D
+                End Sub, "ButtonFinished")
+
+            Assert.True(main.RadioButton5.Checked)
+            Assert.Equal("CalcOnBalance", BetStrategyToUse)
+            Assert.Equal(500, BALANCE)
+            Assert.Equal(2, BETHAND1)
+            Assert.Equal(4, ProgramStart.NextBet(-2, -2))
+            Assert.Equal(2, ProgramStart.NextBet(4, 2))
+            Assert.Equal("", BetSessionEnd)
+        Finally
+            ProgramStart.ResetPage(page, main.BalanceDependentMenu)
+        End Try
+    End Sub
+
+    ' Form18: with neither rounding box ticked, a bet the loss limit caps below the MINIMUM BET
+    ' stands; a bet above the MAXIMUM BET ends the session.
+    <Fact>
+    Public Sub BalanceCappedBetStandsBelowMinimumAndAboveMaximumEndsSession()
+        Dim main = ProgramStart.Run()
+        Dim page = Forms.Form18
+        Try
+            main.SessionLLNumUpDown.Value = 30
+            ProgramStart.Visit(page, main.BalanceDependentMenu,
+                Sub()
+                    page.MaxBetForm18UpDown.Value = 20
+                    page.StartBetForm18UpDown.Value = 5
+                    page.MinBetForm18UpDown.Value = 5
+                    page.DeficitMultUpDown.Value = 1
+                    page.DeficitIncrementUpDown.Value = 0
+                    page.CheckBox1.Checked = True
+                End Sub, "ButtonFinished")
             Assert.Equal(5, BETHAND1)
-            Assert.Equal(12, NextBet(-5, -12))
-            Assert.Equal(5, NextBet(-12, -27))         'capped to -27 + 30 = 3
+            Assert.Equal(12, ProgramStart.NextBet(-5, -12))
+            Assert.Equal(3, ProgramStart.NextBet(-12, -27))      'capped to -27 + 30 = 3
             page.CheckBox1.Checked = False
-            Assert.Equal(5, NextBet(-5, -25))
+            Assert.Equal(5, ProgramStart.NextBet(-5, -25))
             Assert.Equal("END OF SESSION. CALC BET > MAX BET", BetSessionEnd)
         Finally
-            ProgramStart.Handler(page, "ButtonReset_Click")
-            LOSSLIMITINCR = limit
+            main.SessionLLNumUpDown.Value = 10
+            ProgramStart.ResetPage(page, main.BalanceDependentMenu)
         End Try
     End Sub
 

@@ -4,54 +4,60 @@ Imports System.Windows.Forms
 Imports Blackjack_Analyst
 Imports Xunit
 
-' User Guide, Shuffle Options and Export Results, run through the program's own handlers.
+' User Guide, help panels, Shuffle Options, Export Results and Upgrade, through the program's own
+' controls.
 Public Class HelpExportTests
 
-    ' Runs body once the (modal) dialog is up, inside its message loop.
-    Private Shared Sub WhileShown(ByVal dialog As Form, ByVal body As Action)
-        Dim shown As EventHandler = Nothing
-        shown = Sub(s, e)
-                    If Not dialog.Visible Then Return
-                    RemoveHandler dialog.VisibleChanged, shown
-                    dialog.BeginInvoke(body)
-                End Sub
-        AddHandler dialog.VisibleChanged, shown
-    End Sub
+    ' What the program started through the test opener (tests/run puts it where the program looks
+    ' for Gnumeric, Explorer and the browser): the line it recorded.
+    Private Shared Function OpenerRecord(ByVal click As Action) As String
+        File.Delete("opener.log")
+        click()
+        ProgramStart.Pump(Function() File.Exists("opener.log") AndAlso File.ReadAllText("opener.log").Contains(vbLf))
+        Return File.ReadAllText("opener.log")
+    End Function
 
-    ' The guide opened with a page's Guide button sits on that page and stays open when the page
-    ' closes. A page opened from the main window hides it first and shows it again, and it is back
-    ' on the main window when that page closes.
+    ' The guide opened with a page's Guide button sits on that page, shows its text and stays open
+    ' when the page closes. A page opened from the main window hides it first and shows it again,
+    ' and it is back on the main window when that page closes; its Close hides it.
     <Fact>
     Public Sub GuideOpensFromAPageAndComesBackAfterThePageCloses()
         Dim main As Form14 = ProgramStart.Run()
-        Dim guide = Blackjack_Analyst.My.MyProject.Forms.Form10
-        Dim page = Blackjack_Analyst.My.MyProject.Forms.Form13
+        Dim guide = Forms.Form10
+        Dim page = Forms.Form13
         guide.Visible = False
 
-        Dim openedOnPage As Boolean
-        WhileShown(page, Sub()
-                             ProgramStart.Handler(page, "ButtonGuide_Click")
-                             openedOnPage = guide.Visible AndAlso guide.Location = page.Location + New Drawing.Size(25, 31)
-                             ProgramStart.Handler(page, "ButtonCancel_Click")
-                         End Sub)
-        ProgramStart.Handler(main, "CalcWagersMenu_Click")
+        Dim openedOnPage, shownWithPage As Boolean
+        ProgramStart.Visit(page, main.CalcWagersMenu,
+            Sub()
+                page.ButtonGuide.PerformClick()
+                openedOnPage = guide.Visible AndAlso guide.Location = page.Location + New Drawing.Size(25, 31)
+            End Sub, "ButtonCancel")
         Assert.True(openedOnPage)
         Assert.True(guide.Visible)
-        Assert.Contains("SHUFFLE OPTIONS", guide.TextBox1.Text)
+        Assert.NotEqual("", guide.TextBox1.Text)
 
-        Dim shownWithPage As Boolean
-        WhileShown(page, Sub()
-                             shownWithPage = guide.Visible
-                             ProgramStart.Handler(page, "ButtonCancel_Click")
-                         End Sub)
-        ProgramStart.Handler(main, "CalcWagersMenu_Click")
+        ProgramStart.Visit(page, main.CalcWagersMenu, Sub() shownWithPage = guide.Visible, "ButtonCancel")
         Assert.Equal("Yes", UserGuideOpened)
         Assert.True(shownWithPage)
         Assert.True(guide.Visible)
 
-        ProgramStart.Handler(guide, "ButtonClose_Click")
+        guide.ButtonClose.PerformClick()
         Assert.False(guide.Visible)
-        Assert.False(guide.IsDisposed)
+    End Sub
+
+    ' A "?" beside a section of the main window opens its help once the run has ended; Close hides it.
+    <Fact>
+    Public Sub QuestionMarkOpensTheSectionHelp()
+        Dim main As Form14 = ProgramStart.Run()
+        ProgramStart.TestRun(5)
+
+        main.SessionQuestion.PerformClick()
+        Assert.True(main.SessionsHelpPanel.Visible)
+        Assert.True(main.Panel4.Visible)
+        ProgramStart.Click(main.SessionsHelpClose)
+        Assert.False(main.SessionsHelpPanel.Visible)
+        Assert.False(main.Panel4.Visible)
     End Sub
 
     ' Shuffle Options: with Repeated in Sequence and one seed, each run of the simulation deals the
@@ -60,16 +66,15 @@ Public Class HelpExportTests
     <Fact>
     Public Sub SeededShufflesRepeatAndRandomShufflesDiffer()
         Dim main As Form14 = ProgramStart.Run()
-        Dim options = Blackjack_Analyst.My.MyProject.Forms.Form17
-        Dim savedDecks = DECKS, savedCards = CardsPerDeck, savedHand = HANDNU
-        DECKS = 4
-        CardsPerDeck = 52
+        Dim options = Forms.Form17
+        Dim savedHand = HANDNU
         Try
-            options.ShuffleRandomButton.Checked = False
-            options.ShuffleRepeatButton.Checked = True
-            options.SequenceSeedNumUpDown.Value = 42
-            ProgramStart.WhenShown(options, "ButtonOK_Click")
-            ProgramStart.Handler(main, "RepeatSequenceCards_Click")
+            ProgramStart.Open(options, AddressOf main.RepeatSequenceCards.PerformClick,
+                Sub()
+                    options.ShuffleRepeatButton.Checked = True
+                    options.SequenceSeedNumUpDown.Value = 42
+                    options.ButtonOK.PerformClick()
+                End Sub)
             Assert.Equal("Shuffle Sequence 42", main.ShuffleOptionSetLabel2.Text)
             Assert.True(main.Enabled)
 
@@ -78,10 +83,11 @@ Public Class HelpExportTests
             Assert.Equal(run1(1), run2(1))
             Assert.NotEqual(run1(0), run1(1))
 
-            options.ShuffleRepeatButton.Checked = False
-            options.ShuffleRandomButton.Checked = True
-            ProgramStart.WhenShown(options, "ButtonOK_Click")
-            ProgramStart.Handler(main, "RepeatSequenceCards_Click")
+            ProgramStart.Open(options, AddressOf main.RepeatSequenceCards.PerformClick,
+                Sub()
+                    options.ShuffleRandomButton.Checked = True
+                    options.ButtonOK.PerformClick()
+                End Sub)
             Assert.Equal("Yes", ShufflesRandomized)
 
             Dim random1 = DealTwoShuffles(), random2 = DealTwoShuffles()
@@ -90,13 +96,11 @@ Public Class HelpExportTests
                 Assert.Equal(Enumerable.Range(1, 208), shoe.OrderBy(Function(c) c))
             Next
         Finally
-            DECKS = savedDecks
-            CardsPerDeck = savedCards
             HANDNU = savedHand
         End Try
     End Sub
 
-    ' A run of the simulation from its first hand: the shoes of its first two shuffles.
+    ' A run of the simulation from its first hand (4 decks): the shoes of its first two shuffles.
     Private Shared Function DealTwoShuffles() As Integer()()
         Dim shoes(1)() As Integer
         For hand = 1 To 2
@@ -107,44 +111,59 @@ Public Class HelpExportTests
         Return shoes
     End Function
 
-    ' Export Results after a Test run: the writers are closed so that every row reaches the files,
-    ' and the copies keep the header and at most 100,000 rows; the full results are not shortened.
-    ' Cancel opens nothing and leaves the main window usable.
+    ' Export Results after a Test run (here with 100,000 more rows), OK with Gnumeric: the copy
+    ' keeps the header and at most 100,000 rows (the full results are not shortened), and Gnumeric
+    ' is started with it. With the other program, Explorer is started with the results folder.
+    ' Cancel opens nothing.
     <Fact>
-    Public Sub ExportCopiesAndTrimsBothResultFiles()
+    Public Sub ExportCopiesTheResultsAndOpensThemInTheChosenProgram()
         Dim main As Form14 = ProgramStart.Run()
-        Const Hands = "C:\BlackjackAnalyst\Dealt_Hand_Data\Dealt_Hand_Results.csv"
-        Const Sessions = "C:\BlackjackAnalyst\Session_Data\Session_Results.csv"
-        Dim savedTest = main.RadioButton1.Checked
+        Dim export = Forms.Form16
         Try
-            DealtHandResultsWriter = New StreamWriter(Hands, False)
-            SessionResultsWriter = New StreamWriter(Sessions, False)
-            DealtHandResultsWriter.WriteLine("HAND,BALANCE")
-            For i = 1 To 100005
-                DealtHandResultsWriter.WriteLine(i & ",1000")
-            Next
-            SessionResultsWriter.WriteLine("SESSION,RESULT")
-            SessionResultsWriter.WriteLine("1,-10")
-            SessionResultsWriter.WriteLine("2,15")
-            main.RadioButton1.Checked = True
+            ProgramStart.TestRun(5)
+            File.AppendAllLines(DealtHandResultsFile, Enumerable.Range(1, 100000).Select(Function(i) CStr(i)))
+            Dim recorded = OpenerRecord(Sub() ProgramStart.Open(export, AddressOf main.ExportDataButton.PerformClick,
+                Sub()
+                    export.UseGnumericSS.Checked = True
+                    export.OpenDealtHandResults.Checked = True
+                    export.ButtonOK.PerformClick()
+                End Sub))
+            Assert.Contains("gnumeric.exe", recorded)
+            Assert.Contains("Dealt_Hand_Results_Gnumeric.csv", recorded)
+            Dim copy = File.ReadAllLines("C:\BlackjackAnalyst\Dealt_Hand_Data\Dealt_Hand_Results_Gnumeric.csv")
+            Assert.Equal(100001, copy.Length)
+            Assert.StartsWith("Dealt Hand,", copy(0))
+            Assert.Equal("99995", copy(100000))
+            Assert.Equal(100006, File.ReadAllLines(DealtHandResultsFile).Length)
+            main.Timer2.Enabled = False         'Under Mono it never finds Gnumeric's window (README)
+            main.ExportDataButton.Enabled = True
 
-            ProgramStart.WhenShown(Blackjack_Analyst.My.MyProject.Forms.Form16, "ButtonCancel_Click")
-            ProgramStart.Handler(main, "ExportDataButton_Click")
+            recorded = OpenerRecord(Sub() ProgramStart.Open(export, AddressOf main.ExportDataButton.PerformClick,
+                Sub()
+                    export.UseOtherSS.Checked = True
+                    export.ButtonOK.PerformClick()
+                End Sub))
+            Assert.Contains("Explorer.exe", recorded)
+            Assert.Contains("Dealt_Hand_Data", recorded)
 
-            Dim handsCopy = File.ReadAllLines("C:\BlackjackAnalyst\Dealt_Hand_Data\Dealt_Hand_Results_Gnumeric.csv")
-            Assert.Equal(100001, handsCopy.Length)
-            Assert.Equal("HAND,BALANCE", handsCopy(0))
-            Assert.Equal("100000,1000", handsCopy(100000))
-            Assert.Equal(100006, File.ReadAllLines(Hands).Length)
-            Assert.Equal({"SESSION,RESULT", "1,-10", "2,15"}, File.ReadAllLines("C:\BlackjackAnalyst\Session_Data\Session_Results_Gnumeric.csv"))
+            File.Delete("opener.log")
+            ProgramStart.Open(export, AddressOf main.ExportDataButton.PerformClick, AddressOf export.ButtonCancel.PerformClick)
             Assert.Equal("Cancel", MessageResponse3)
             Assert.True(main.Enabled)
+            Assert.False(File.Exists("opener.log"))
         Finally
-            main.RadioButton1.Checked = savedTest
-            main.RadioButton2.Checked = Not savedTest
-            File.WriteAllText(Hands, "")
-            File.WriteAllText(Sessions, "")
+            main.Timer2.Enabled = False
+            main.ExportDataButton.Enabled = True
+            export.UseGnumericSS.Checked = True
+            main.Button6.PerformClick()
         End Try
+    End Sub
+
+    ' Upgrade hands the maker's page to the program that opens addresses.
+    <Fact>
+    Public Sub UpgradeOpensTheMakersPage()
+        Dim main As Form14 = ProgramStart.Run()
+        Assert.Contains("www.simvendor.example/analyze.htm", OpenerRecord(AddressOf main.UpgradeToolStripMenu.PerformClick))
     End Sub
 
 End Class

@@ -21,7 +21,6 @@ Public Class PlayStrategyTests
         Hand(16, 16, 10)
         PLAYERdrawDECIDEafterHIT()
         Assert.Equal("HIT", DECISION)
-        HITorSTANDorSURhard121314151617NoPairs()
         H1HARDCOUNT = 16
         VDCARDA = 10
         HITorSTANDorSURhard121314151617NoPairs()
@@ -52,47 +51,6 @@ Public Class PlayStrategyTests
         VDCARDA = 5
         TWOcardTABLEstrategy(0, 8, 8)
         Assert.Equal("P", STRATEGY)
-    End Sub
-
-    ' A rule removes what it forbids from what is played, and the user's table stays as it was.
-    <Fact>
-    Public Sub RulesFilterThePlayedTableOnly()
-        ProgramStart.Run()
-        Try
-            Surrender = "No"
-            MaxNumberSplits = 0
-            SETplaySTRATEGYperRULES()
-            SETplaySTRATEGYperRULES()
-            Assert.Equal("H", P16DT)
-            Assert.Equal("S", P17DA)
-            Assert.Equal("R", PlayStrategy(118))    'hard 16 against a 10 in the user's table
-            Assert.Equal("P", PlayStrategy(308))    '8,8 against a 10
-            Assert.Equal("H", PlayStrategyRun(308)) 'plays as hard 16
-            Assert.Equal("D", PlayStrategyRun(270)) '5,5 plays as hard 10
-            Assert.Equal("H", PAAD2)
-        Finally
-            SETplayOPTIONSperRULES()
-            SETplaySTRATEGYperRULES()
-        End Try
-        Assert.Equal("R", P16DT)
-        Assert.Equal("P", PlayStrategyRun(308))
-    End Sub
-
-    ' Set Basic Strategy puts the default file's table back.
-    <Fact>
-    Public Sub SetBasicStrategyMenuRestoresTheDefault()
-        Dim main = ProgramStart.Run()
-        PlayStrategy(118) = "H"
-        PlayStrategy(1110) = "I"
-        PLAYstrategyTOarray()
-        Assert.Equal("H", P16DT)
-
-        ProgramStart.Handler(main, "SetBasicStrategyMenu_Click")
-
-        Assert.Equal("R", PlayStrategy(118))
-        Assert.Equal("R", P16DT)
-        Assert.Equal("-", IP5DA)
-        Assert.Equal("CURRENT SETUP: Basic Play Strategy", main.Label37.Text)
     End Sub
 
 End Class

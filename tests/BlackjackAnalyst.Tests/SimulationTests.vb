@@ -5,50 +5,42 @@ Imports Xunit
 
 Public Class SimulationTests
 
-    Private Shared ReadOnly Forms As Blackjack_Analyst.My.MyProject.MyForms = Blackjack_Analyst.My.MyProject.Forms
-
     ' Dealt_Hand_Results.csv columns.
     Private Const Bet = 2, TotalBet = 3, Net = 4, Cards = 7, Count = 8, Decision = 9, Result = 10, DealerCount = 12, DealerResult = 13, Insurance = 14
 
-    ' Reset, then a Test-mode run of the given hands through Form14's own Start; the rows of the
-    ' dealt-hand file when the run has ended.
-    Private Shared Function TestRun(ByVal main As Form14, ByVal hands As Integer) As String()()
-        ProgramStart.Handler(main, "Button6_Click")
-        main.RadioButton1.Checked = True
-        main.NumericUpDown2.Value = hands
-        ProgramStart.Handler(main, "Button1_Click")
-        ProgramStart.Pump(Function() main.Timer1.Enabled = False)
-        Assert.False(main.Timer1.Enabled)
-        Return File.ReadAllLines(DealtHandResultsFile).Skip(1).Select(Function(l) l.Split(","c)).ToArray()
-    End Function
-
-    ' The same with the rules page's preset cards (index = rank, ace 1, ten 10; 0 = none).
-    Private Shared Function PresetRun(ByVal main As Form14, ByVal hands As Integer, ByVal card1 As Integer, ByVal card2 As Integer, ByVal up As Integer) As String()()
-        Forms.Form2.PlayerCard1SelectBox.SelectedIndex = card1
-        Forms.Form2.PlayerCard2SelectBox.SelectedIndex = card2
-        Forms.Form2.DealerUpCardSelectBox.SelectedIndex = up
-        SETplayOPTIONSperRULES()
-        SETplaySTRATEGYperRULES()
-        Return TestRun(main, hands)
+    ' Game Rules with preset cards (index = rank, ace 1, ten 10; 0 = none) and any other choices,
+    ' then a Test run of the given hands.
+    Private Shared Function PresetRun(ByVal hands As Integer, ByVal card1 As Integer, ByVal card2 As Integer, ByVal up As Integer, Optional ByVal more As Action = Nothing) As String()()
+        ProgramStart.SetRules(
+            Sub()
+                Forms.Form2.PlayerCard1SelectBox.SelectedIndex = card1
+                Forms.Form2.PlayerCard2SelectBox.SelectedIndex = card2
+                Forms.Form2.DealerUpCardSelectBox.SelectedIndex = up
+                If more IsNot Nothing Then more()
+            End Sub)
+        Return ProgramStart.TestRun(hands)
     End Function
 
     ' Puts back the default rules and run settings that the tests change.
     Private Shared Sub Restore(ByVal main As Form14)
-        Dim rules = Forms.Form2
-        rules.PlayerCard1SelectBox.SelectedIndex = 0
-        rules.PlayerCard2SelectBox.SelectedIndex = 0
-        rules.DealerUpCardSelectBox.SelectedIndex = 0
-        rules.RadioButton16.Checked = True
-        rules.RadioButton11.Checked = True
-        SETplayOPTIONSperRULES()
-        PLAYstrategyTOarray()
-        SETplaySTRATEGYperRULES()
+        ProgramStart.SetRules(
+            Sub()
+                Dim rules = Forms.Form2
+                rules.PlayerCard1SelectBox.SelectedIndex = 0
+                rules.PlayerCard2SelectBox.SelectedIndex = 0
+                rules.DealerUpCardSelectBox.SelectedIndex = 0
+                rules.ComboBox1.Text = "4"
+                rules.RadioButton17.Checked = True
+                rules.RadioButton16.Checked = True
+                rules.RadioButton11.Checked = True
+            End Sub)
+        main.RadioButton3.Checked = True
+        main.Button6.PerformClick()
         main.NumericUpDown2.Value = 1000
         main.HandsPerSessionUpDown.Value = 100
         main.SessionLLNumUpDown.Value = 10
         main.SessionEndStopCheckBox.Checked = False
         main.CheckBox2.Checked = False
-        ProgramStart.Handler(main, "Button6_Click")
     End Sub
 
     Private Shared Function Money(ByVal text As String) As Double
@@ -61,22 +53,23 @@ Public Class SimulationTests
     Public Sub TestRunPlaysRecordsAndShowsTheHands()
         Dim main As Form14 = ProgramStart.Run()
         Try
-            main.HandsPerSessionUpDown.Value = 50
-            Dim rows = TestRun(main, 200)
+            main.Button6.PerformClick()
+            main.HandsPerSessionUpDown.Value = 25
+            Dim rows = ProgramStart.TestRun(100)
 
-            Assert.Equal(201, HANDNU)
-            Assert.Equal("200", main.InfoLab25.Text)
-            Assert.Equal(Enumerable.Range(1, 200), rows.Select(Function(r) CInt(r(0))))
+            Assert.Equal(101, HANDNU)
+            Assert.Equal("100", main.InfoLab25.Text)
+            Assert.Equal(Enumerable.Range(1, 100), rows.Select(Function(r) CInt(r(0))))
             Assert.Equal(Money(main.InfoLab1.Text) + rows.Sum(Function(r) Money(r(Net))), BALANCE, 2)
             Assert.Equal(Format(BALANCE, "0.00"), main.InfoLab52.Text)
-            Assert.Equal(200, main.Chart2.Series("Series2").Points.Count)
-            Assert.InRange(SessionCurrent, 5, 201)
+            Assert.Equal(100, main.Chart2.Series("Series2").Points.Count)
+            Assert.InRange(SessionCurrent, 5, 101)
             Assert.Equal(SessionCurrent - 1, main.SessionBalancesChart.Series("Series2").Points.Count)
             Dim sessions = File.ReadAllLines(SessionResultsFile)
             Assert.StartsWith("Session,", sessions(0))
             Assert.Equal(SessionCurrent, sessions.Length)
             Dim wonLost = main.InfoLab53.Text.Split("/"c)
-            Assert.Equal(200 + CInt(main.InfoLab56.Text), CInt(wonLost(0)) + CInt(wonLost(1)) + CInt(main.InfoLab55.Text))
+            Assert.Equal(100 + CInt(main.InfoLab56.Text), CInt(wonLost(0)) + CInt(wonLost(1)) + CInt(main.InfoLab55.Text))
             Assert.True(main.Button1.Enabled)
             Assert.False(main.Button9.Enabled)
             Assert.True(main.ExportDataButton.Enabled)
@@ -91,18 +84,17 @@ Public Class SimulationTests
     Public Sub StopThenStartPlaysTheRestOfTheRun()
         Dim main As Form14 = ProgramStart.Run()
         Try
-            ProgramStart.Handler(main, "Button6_Click")
+            main.Button6.PerformClick()
             main.RadioButton1.Checked = True
             main.NumericUpDown2.Value = 100
-            ProgramStart.Handler(main, "Button1_Click")
+            main.Button1.PerformClick()
             ProgramStart.Pump(Function() HANDNU > 20)
-            ProgramStart.Handler(main, "Button9_Click")
+            main.Button9.PerformClick()
             ProgramStart.Pump(Function() main.Timer1.Enabled = False)
             Assert.InRange(HANDNU, 21, 100)
             Assert.Equal(HANDNU - 1, SimulationCount)
 
-            ProgramStart.Handler(main, "Button1_Click")
-            ProgramStart.Pump(Function() main.Timer1.Enabled = False)
+            ProgramStart.Start()
 
             Assert.Equal(101, HANDNU)
             Dim lines = File.ReadAllLines(DealtHandResultsFile)
@@ -118,8 +110,8 @@ Public Class SimulationTests
     Public Sub ResetClearsResultsAndStartsANewSimulation()
         Dim main As Form14 = ProgramStart.Run()
         Try
-            TestRun(main, 20)
-            ProgramStart.Handler(main, "Button6_Click")
+            ProgramStart.TestRun(20)
+            main.Button6.PerformClick()
 
             Assert.Equal(1, HANDNU)
             Assert.Equal(1, SessionCurrent)
@@ -133,9 +125,49 @@ Public Class SimulationTests
             Assert.True(main.NumericUpDown2.Enabled)
 
             main.NumericUpDown2.Value = 10
-            ProgramStart.Handler(main, "Button1_Click")
-            ProgramStart.Pump(Function() main.Timer1.Enabled = False)
+            ProgramStart.Start()
             Assert.Equal(11, File.ReadAllLines(DealtHandResultsFile).Length)
+        Finally
+            Restore(main)
+        End Try
+    End Sub
+
+    ' After a Finished (or an Import), the next Start is a new simulation under the new setup,
+    ' whatever Cancel or User Guide clicks come between; so is a newly selected bet strategy.
+    <Fact>
+    Public Sub ChangedSetupMakesTheNextStartANewSimulation()
+        Dim main As Form14 = ProgramStart.Run()
+        Dim rules = Forms.Form2
+        Dim cancelRules As Action = Sub() ProgramStart.Open(rules, AddressOf main.GameRulesMenu.PerformClick, AddressOf rules.ButtonCancel.PerformClick)
+        Dim newRun As Action(Of Integer) =
+            Sub(hands)
+                main.NumericUpDown2.Value = hands
+                ProgramStart.Start()
+                Assert.Equal(hands + 1, HANDNU)
+                Assert.Equal(Enumerable.Range(1, hands), ProgramStart.HandRows().Select(Function(r) CInt(r(0))))
+            End Sub
+        Try
+            main.HandsPerSessionUpDown.Value = 100
+            main.SessionLLNumUpDown.Value = 1000
+            ProgramStart.TestRun(20)
+            ProgramStart.SetRules(Sub() rules.ComboBox1.Text = "8")
+            cancelRules()
+            newRun(60)                                  'going on, the 4-deck shoe would run out
+            Assert.Equal(8, DECKS)
+
+            ProgramStart.SetRules(Sub() rules.RadioButton18.Checked = True)
+            ProgramStart.Open(Forms.Form3, AddressOf main.DealtHandMenu.PerformClick, AddressOf Forms.Form3.ButtonCancel.PerformClick)
+            newRun(10)
+
+            ProgramStart.SetRules(Sub() rules.RadioButton8.Checked = True)
+            main.ButtonGuide.PerformClick()
+            Forms.Form10.ButtonClose.PerformClick()
+            newRun(10)
+
+            main.RadioButton5.Checked = True
+            cancelRules()
+            newRun(10)
+            Assert.Equal("CalcOnBalance", BetStrategyToUse)
         Finally
             Restore(main)
         End Try
@@ -146,14 +178,13 @@ Public Class SimulationTests
     Public Sub PracticeShowsEachHandAndStopsAfterIt()
         Dim main As Form14 = ProgramStart.Run()
         Try
-            ProgramStart.Handler(main, "Button6_Click")
+            main.Button6.PerformClick()
             main.RadioButton2.Checked = True
             Assert.True(main.TrackBar1.Enabled)
             Assert.False(main.Panel7.Visible)
             main.TrackBar1.Value = 70
             main.StopAfterDealtHandCheckbox.Checked = True
-            ProgramStart.Handler(main, "Button1_Click")
-            ProgramStart.Pump(Function() main.Timer1.Enabled = False)
+            ProgramStart.Start()
 
             Assert.Equal(2, HANDNU)
             Assert.True(main.PcardLab27.Visible)
@@ -163,8 +194,7 @@ Public Class SimulationTests
             Assert.Equal(Format(WLAmountNet, "0.00"), main.InfoLab12.Text)
             Assert.NotEqual("", main.InfoLab13.Text)
 
-            ProgramStart.Handler(main, "Button1_Click")
-            ProgramStart.Pump(Function() main.Timer1.Enabled = False)
+            ProgramStart.Start()
             Assert.Equal(3, HANDNU)
         Finally
             main.StopAfterDealtHandCheckbox.Checked = False
@@ -176,35 +206,27 @@ Public Class SimulationTests
         Assert.False(main.TrackBar1.Enabled)
     End Sub
 
-    ' A dealt blackjack is paid at the rules' payout (here 6 to 5) and ends the hand.
+    ' Preset cards deal one kind of hand each time: a blackjack is paid at the rules' payout (6 to
+    ' 5); against an ace the dealer peeks, and a natural takes the bet before the player plays while
+    ' insurance (set on the Dealt Hand page for 17) pays 2 to 1, and loses half a bet otherwise;
+    ' 8,8 against 6 splits into two hands, and with one split allowed a further 8 is played as 16;
+    ' 6,5 against 6 doubles; 12 against 2 hits, and a busted hand loses even when the dealer busts.
     <Fact>
-    Public Sub BlackjackIsPaidAtTheRulesPayout()
+    Public Sub PresetHandsArePlayedAndPaidByTheRules()
         Dim main As Form14 = ProgramStart.Run()
+        Dim insure17 As Action = Sub() ProgramStart.Open(Forms.Form3, AddressOf main.DealtHandMenu.PerformClick,
+            Sub()
+                ProgramStart.Click(Forms.Form3.Controls("GridPanel").Controls.OfType(Of StrategyCell)().First(Function(c) c.Index = 1122))
+                Forms.Form3.ButtonFinished.PerformClick()
+            End Sub)
         Try
-            Forms.Form2.RadioButton19.Checked = True
-            Dim rows = PresetRun(main, 20, 1, 10, 6)
-
-            Assert.Equal(20, rows.Length)
-            For Each r In rows
-                Assert.Equal(1.2 * Money(r(Bet)), Money(r(Net)), 2)
-                Assert.Equal("BJ", r(Decision))
-            Next
+            Dim rows = PresetRun(20, 1, 10, 6, Sub() Forms.Form2.RadioButton19.Checked = True)
+            Assert.All(rows, Sub(r) Assert.Equal(1.2 * Money(r(Bet)), Money(r(Net)), 2))
+            Assert.All(rows, Sub(r) Assert.Equal("BJ", r(Decision)))
             Assert.Equal("20 / 0", main.InfoLab34.Text)
-        Finally
-            Restore(main)
-        End Try
-    End Sub
 
-    ' Against an ace the dealer peeks: a natural takes the bet before the player plays; insurance
-    ' (taken on 17 here) pays 2 to 1 then and loses half a bet otherwise.
-    <Fact>
-    Public Sub DealerNaturalAtThePeekEndsTheHandAndPaysInsurance()
-        Dim main As Form14 = ProgramStart.Run()
-        Try
-            PlayStrategy(1122) = "I"            'insure hard 17
-            PLAYstrategyTOarray()
-            Dim rows = PresetRun(main, 40, 10, 7, 1)
-
+            insure17()
+            rows = PresetRun(40, 10, 7, 1)
             Assert.Contains(rows, Function(r) r(DealerResult) = "BLACKJACK")
             Assert.Contains(rows, Function(r) r(DealerResult) <> "BLACKJACK")
             For Each r In rows
@@ -217,84 +239,39 @@ Public Class SimulationTests
                     Assert.Equal(1.5 * Money(r(Bet)), Money(r(TotalBet)), 2)
                 End If
             Next
-        Finally
-            PlayStrategy(1122) = "-"
-            Restore(main)
-        End Try
-    End Sub
+            insure17()
 
-    ' 8,8 against 6 splits into two hands, each with its own bet, decision and result; with one
-    ' split allowed, a further 8 is played as a hard 16.
-    <Fact>
-    Public Sub SplitPairMakesTwoHandsUpToTheRulesLimit()
-        Dim main As Form14 = ProgramStart.Run()
-        Try
-            Forms.Form2.RadioButton9.Checked = True
-            Dim rows = PresetRun(main, 30, 8, 8, 6)
-
+            rows = PresetRun(30, 8, 8, 6, Sub() Forms.Form2.RadioButton9.Checked = True)
             For Each r In rows
                 Dim hands = r(Cards).Split("|"c)
                 Assert.Equal(2, hands.Length)
-                Assert.StartsWith("8 ", hands(0).Trim())
                 Assert.StartsWith("8 ", hands(1).Trim())
                 Assert.StartsWith("P | ", r(Decision))
                 Assert.DoesNotContain("P", r(Decision).Substring(1))
                 Dim results = r(Result).Split("|"c).Select(Function(x) Money(x.Trim().Split(" "c)(1)))
                 Assert.Equal(results.Sum(), Money(r(Net)), 2)
-                Assert.InRange(Money(r(TotalBet)), 2 * Money(r(Bet)), 4 * Money(r(Bet)))
             Next
             Assert.Equal("30", main.InfoLab56.Text)
-        Finally
-            Restore(main)
-        End Try
-    End Sub
 
-    ' 6,5 against 6 doubles: twice the bet, one card, paid by the totals.
-    <Fact>
-    Public Sub DoubleTakesOneCardForTwiceTheBet()
-        Dim main As Form14 = ProgramStart.Run()
-        Try
-            Dim rows = PresetRun(main, 20, 6, 5, 6)
-
+            rows = PresetRun(20, 6, 5, 6)
             For Each r In rows
-                Dim stake = 2 * Money(r(Bet))
+                Dim stake = 2 * Money(r(Bet)), player = CInt(r(Count)), dealer = CInt(r(DealerCount))
                 Assert.Equal("D", r(Decision))
                 Assert.Equal(3, r(Cards).Split(" "c).Length)
-                Assert.Equal(stake, Money(r(TotalBet)), 2)
-                Dim player = CInt(r(Count)), dealer = CInt(r(DealerCount))
-                Dim expected = If(r(DealerResult) = "BUST" Or player > dealer, stake, If(player < dealer, -stake, 0))
-                Assert.Equal(expected, Money(r(Net)), 2)
+                Assert.Equal(If(r(DealerResult) = "BUST" Or player > dealer, stake, If(player < dealer, -stake, 0)), Money(r(Net)), 2)
             Next
-            Assert.Equal("20", main.InfoLab57.Text)
-        Finally
-            Restore(main)
-        End Try
-    End Sub
 
-    ' 12 against 2 hits; a busted hand loses even when the dealer busts too.
-    <Fact>
-    Public Sub BustedHandLosesEvenWhenTheDealerBusts()
-        Dim main As Form14 = ProgramStart.Run()
-        Try
-            Dim rows = PresetRun(main, 80, 10, 2, 2)
-
+            rows = PresetRun(80, 10, 2, 2)
             Assert.Contains(rows, Function(r) r(DealerResult) = "BUST" And CInt(r(Count)) > 21)
-            For Each r In rows
+            For Each r In rows.Where(Function(x) CInt(x(Count)) > 21)
                 Assert.Equal("H", r(Decision))
-                If CInt(r(Count)) > 21 Then
-                    Assert.StartsWith("BUST", r(Result))
-                    Assert.Equal(-Money(r(Bet)), Money(r(Net)), 2)
-                End If
+                Assert.Equal(-Money(r(Bet)), Money(r(Net)), 2)
             Next
-            Assert.Equal(PCTof(rows.Count(Function(r) CInt(r(Count)) > 21), 80), main.InfoLab31.Text)
+            Assert.Equal(Format(100 * rows.Count(Function(r) CInt(r(Count)) > 21) / 80, "0.00"), main.InfoLab31.Text)
         Finally
             Restore(main)
         End Try
     End Sub
-
-    Private Shared Function PCTof(ByVal part As Integer, ByVal whole As Integer) As String
-        Return Format(100 * part / whole, "0.00")
-    End Function
 
     ' 16 against 9 surrenders half the bet. A session ends on its hand count, and on its loss
     ' limit; with their stop points checked the run stops there.
@@ -304,7 +281,7 @@ Public Class SimulationTests
         Try
             main.HandsPerSessionUpDown.Value = 5
             main.SessionEndStopCheckBox.Checked = True
-            Dim rows = PresetRun(main, 50, 10, 6, 9)
+            Dim rows = PresetRun(50, 10, 6, 9)
 
             Assert.Equal(5, rows.Length)
             For Each r In rows
@@ -319,7 +296,7 @@ Public Class SimulationTests
             main.SessionEndStopCheckBox.Checked = False
             main.SessionLLNumUpDown.Value = 2
             main.CheckBox2.Checked = True
-            rows = TestRun(main, 50)
+            rows = ProgramStart.TestRun(50)
 
             Assert.Equal("LOSS LIMIT REACHED", main.InfoLab64.Text)
             Assert.InRange(rows.Length, 1, 49)

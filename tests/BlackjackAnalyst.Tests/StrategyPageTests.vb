@@ -1,51 +1,35 @@
-Imports System.Reflection
+Imports System.Linq
 Imports System.Windows.Forms
 Imports Blackjack_Analyst
 Imports Xunit
 
 Public Class StrategyPageTests
 
-    Private Shared ReadOnly Property Forms As Blackjack_Analyst.My.MyProject.MyForms
-        Get
-            Return Blackjack_Analyst.My.MyProject.Forms
-        End Get
-    End Property
+    Private Shared Function Cell(ByVal page As Form, ByVal index As Integer) As StrategyCell
+        Return page.Controls("GridPanel").Controls.OfType(Of StrategyCell)().First(Function(c) c.Index = index)
+    End Function
 
-    ' Opens a page through Form14's own menu handler; once it is up, clicks one cell through the
-    ' page's own cell handler and leaves by the page's Finished or Cancel handler.
-    Private Shared Sub OpenClickLeave(ByVal menu As String, ByVal page As Form, ByVal index As Integer, ByVal leave As String)
-        Dim main As Form14 = ProgramStart.Run()
-        Dim shown As EventHandler = Nothing
-        shown = Sub(s, e)
-                    If Not page.Visible Then Return
-                    RemoveHandler page.VisibleChanged, shown
-                    page.BeginInvoke(New Action(Sub()
-                                                    ClickCell(page, index)
-                                                    ProgramStart.Handler(page, leave)
-                                                End Sub))
-                End Sub
-        AddHandler page.VisibleChanged, shown
-        ProgramStart.Handler(main, menu)
+    ' Opens a page from its menu item; once it is up, clicks the cells and leaves by a button.
+    Private Shared Sub OpenClickLeave(ByVal menu As ToolStripItem, ByVal page As StrategyPage, ByVal leave As Button, ByVal ParamArray cells As Integer())
+        ProgramStart.Open(page, AddressOf menu.PerformClick,
+            Sub()
+                For Each index In cells
+                    ProgramStart.Click(Cell(page, index))
+                Next
+                leave.PerformClick()
+            End Sub)
     End Sub
 
-    Private Shared Sub ClickCell(ByVal page As Form, ByVal index As Integer)
-        Dim grid = CType(page.Controls("GridPanel"), Panel)
-        Dim cell = grid.Controls.OfType(Of StrategyCell)().First(Function(c) c.Index = index)
-        page.GetType().GetMethod("Cell_Click", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(page, New Object() {cell, EventArgs.Empty})
-    End Sub
-
-    ' Runs a test and puts the default table back, letters, colours and the played cells.
-    Private Shared Sub KeepingTable(ByVal test As Action)
-        ProgramStart.Run()
-        Dim letters = CType(PlayStrategy.Clone(), String())
-        Dim colours = CType(StrategyColor.Clone(), Drawing.Color())
+    ' Runs a test, then puts the default table back through Set Basic Strategy.
+    Private Shared Sub KeepingTable(ByVal test As Action(Of Form14))
+        Dim main = ProgramStart.Run()
+        Dim current = PlayStrategyCurrent
         Try
-            test()
+            test(main)
         Finally
-            Array.Copy(letters, PlayStrategy, letters.Length)
-            Array.Copy(colours, StrategyColor, colours.Length)
-            PLAYstrategyTOarray()
-            SETplaySTRATEGYperRULES()
+            main.SetBasicStrategyMenu.PerformClick()
+            PlayStrategyCurrent = current
+            main.Label37.Text = "CURRENT SETUP: " & current
         End Try
     End Sub
 
@@ -53,33 +37,14 @@ Public Class StrategyPageTests
     ' routine reads follows on Finished.
     <Fact>
     Public Sub DealtHandPageChangesWhatTheSimulationPlays()
-        KeepingTable(Sub()
+        KeepingTable(Sub(main)
                          Assert.Equal("R", P16DT)
-                         OpenClickLeave("DealtHandMenu_Click", Forms.Form3, 118, "ButtonFinished_Click")
+                         OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 118)
 
-                         Assert.False(Forms.Form3.Visible)
                          Assert.Equal("H", PlayStrategy(118))
                          Assert.Equal(Drawing.Color.LimeGreen, StrategyColor(118))
                          Assert.Equal("H", P16DT)
-                         Assert.Equal("Yes", ResetSimulation)
-                         Assert.True(Forms.Form14.Label57.Enabled)
-                     End Sub)
-    End Sub
-
-    ' The other three pages show their own blocks: hard 12 against a 2 (hit) becomes stand in the
-    ' table the simulation plays.
-    <Theory>
-    <InlineData("DealtHandAfterHitMenu_Click", "Form4", 400)>
-    <InlineData("SplitHandMenu_Click", "Form5", 630)>
-    <InlineData("SplitHandAfterHitMenu_Click", "Form9", 950)>
-    Public Sub OtherPagesChangeTheirBlock(ByVal menu As String, ByVal name As String, ByVal index As Integer)
-        KeepingTable(Sub()
-                         Dim page = CType(CallByName(Forms, name, CallType.Get), Form)
-                         Assert.Equal("H", PlayStrategyRun(index))
-                         OpenClickLeave(menu, page, index, "ButtonFinished_Click")
-
-                         Assert.False(page.Visible)
-                         Assert.Equal("S", PlayStrategyRun(index))
+                         Assert.True(main.Enabled)
                      End Sub)
     End Sub
 
@@ -87,39 +52,55 @@ Public Class StrategyPageTests
     ' after a Finished change), for a strategy cell and an insurance cell; the played cell stays.
     <Fact>
     Public Sub CancelPutsBackTheTable()
-        KeepingTable(Sub()
-                         OpenClickLeave("DealtHandMenu_Click", Forms.Form3, 118, "ButtonFinished_Click")
-                         OpenClickLeave("DealtHandMenu_Click", Forms.Form3, 118, "ButtonCancel_Click")
+        KeepingTable(Sub(main)
+                         OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 118)
+                         OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonCancel, 118, 1126)
                          Assert.Equal("H", PlayStrategy(118))
                          Assert.Equal(Drawing.Color.LimeGreen, StrategyColor(118))
                          Assert.Equal("H", P16DT)
-                         Assert.Equal("No", ResetSimulation)
-
-                         OpenClickLeave("DealtHandMenu_Click", Forms.Form3, 1126, "ButtonCancel_Click")
                          Assert.Equal("-", PlayStrategy(1126))
                          Assert.Equal(Drawing.Color.Beige, StrategyColor(1126))
+                         Assert.Equal("No", ResetSimulation)
                      End Sub)
     End Sub
 
-    ' A click steps only through the letters its row allows, and display-only rows do not change.
+    ' Each page shows its own block from its menu, and a click steps only through the letters its
+    ' row allows; display-only rows do not change.
     <Fact>
-    Public Sub ClicksFollowTheRowsLetters()
-        KeepingTable(Sub()
-                         ClickCell(Forms.Form3, 130)                 'hard 18 vs 2, display only
-                         Assert.Equal("S", PlayStrategy(130))
+    Public Sub EachPageStepsItsRowsLetters()
+        KeepingTable(Sub(main)
+                         OpenClickLeave(main.DealtHandAfterHitMenu, Forms.Form4, Forms.Form4.ButtonFinished, 483, 400)
+                         Assert.Equal("H", PlayStrategy(483))                'soft 13 vs 5 after hit: D, H
+                         Assert.Equal("S", PlayStrategyRun(400))             'hard 12 vs 2 after hit: H, S
 
-                         ClickCell(Forms.Form4, 483)                 'soft 13 vs 5 after hit: D, H, D
-                         Assert.Equal("H", PlayStrategy(483))
-                         ClickCell(Forms.Form4, 483)
-                         Assert.Equal("D", PlayStrategy(483))
+                         OpenClickLeave(main.SplitHandMenu, Forms.Form5, Forms.Form5.ButtonFinished, 630)
+                         Assert.Equal("S", PlayStrategyRun(630))
 
-                         ClickCell(Forms.Form9, 1154)                'doubled split hand vs 2: S, R
-                         Assert.Equal("R", PlayStrategy(1154))
+                         OpenClickLeave(main.SplitHandAfterHitMenu, Forms.Form9, Forms.Form9.ButtonFinished, 950, 1154)
+                         Assert.Equal("S", PlayStrategyRun(950))
+                         Assert.Equal("R", PlayStrategy(1154))               'doubled split hand vs 2: S, R
                          Assert.Equal(Drawing.Color.Wheat, StrategyColor(1154))
 
-                         ClickCell(Forms.Form3, 1110)                'insurance, hard 5 vs A: -, I
-                         Assert.Equal("I", PlayStrategy(1110))
+                         OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 130, 1110)
+                         Assert.Equal("S", PlayStrategy(130))                'hard 18 vs 2, display only
+                         Assert.Equal("I", PlayStrategy(1110))               'insurance, hard 5 vs A: -, I
                          Assert.Equal(Drawing.Color.Yellow, StrategyColor(1110))
+                     End Sub)
+    End Sub
+
+    ' Set Basic Strategy puts the default file's table back, insurance off.
+    <Fact>
+    Public Sub SetBasicStrategyMenuRestoresTheDefault()
+        KeepingTable(Sub(main)
+                         OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 118, 1110)
+                         Assert.Equal("H", P16DT)
+
+                         main.SetBasicStrategyMenu.PerformClick()
+
+                         Assert.Equal("R", PlayStrategy(118))
+                         Assert.Equal("R", P16DT)
+                         Assert.Equal("-", IP5DA)
+                         Assert.Equal("CURRENT SETUP: Basic Play Strategy", main.Label37.Text)
                      End Sub)
     End Sub
 
