@@ -13,8 +13,7 @@ Partial Class Form14
             FileOpenErrorSessions()
             If CriticalError = "Yes" Then Exit Sub
         End If
-        ' A newly selected bet strategy is a new simulation even when a Cancel or the User Guide has
-        ' since set ResetSimulation back to "No".
+        ' A newly selected bet strategy counts even after a Cancel set ResetSimulation back to "No".
         If SELECTEDbetSTRATEGY() <> BetStrategyToUse Then ResetSimulation = "Yes"
         If ResetSimulation = "Yes" Then NEWsimulation()
 
@@ -82,9 +81,9 @@ Partial Class Form14
     End Sub
 
     ''' <summary>
-    ''' Every page disables Label57 when it opens and enables it again when it ends. A page ended by
-    ''' Finished (or Import) has asked for a new simulation, which starts here, so that a later
-    ''' Cancel or User Guide, which keep the run as it is, cannot carry the old run on.
+    ''' Every page disables Label57 when it opens and enables it when it ends: the new simulation a
+    ''' Finished (or Import) asked for starts here, before a Cancel or the User Guide sets
+    ''' ResetSimulation back to "No".
     ''' </summary>
     Private Sub Label57_EnabledChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label57.EnabledChanged
         If Label57.Enabled = True And ResetSimulation = "Yes" Then NEWsimulation()

@@ -37,8 +37,7 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Labels 5, 16, 17 and 18 lie over the captions that name the Loss run as primary; as on
-    ''' Cancel, they are shown while Gain (RadioButton4) is the PRIMARY RUN and hidden for Loss.
+    ''' Labels 5, 16, 17 and 18, over the Loss captions, show while Gain is the PRIMARY RUN (as on Cancel).
     ''' </summary>
     Private Sub RadioButton4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         Label5.Visible = RadioButton4.Checked

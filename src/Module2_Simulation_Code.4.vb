@@ -104,9 +104,8 @@ Partial Module Module2_Simulation_Code
     End Sub
 
     ''' <summary>
-    ''' Caps a next bet so that losing it does not take the session past its loss limit (Form13's
-    ''' CheckBox1) and winning it does not take it past its profit goal (CheckBox2), whatever the
-    ''' last result was.
+    ''' Caps a next bet so that neither losing nor winning it passes the session's loss limit
+    ''' (Form13's CheckBox1) or profit goal (CheckBox2).
     ''' </summary>
     Private Function CALCresultCAP(ByVal CalcBet As Double) As Double
         If Form13.CheckBox1.Checked = True And Progress - CalcBet < 0 - LOSSLIMITINCR Then

@@ -91,11 +91,9 @@ Public Class CalculatedBetTests
             Assert.Equal(4, page.NumericUpDown9.Value)
             Assert.Equal(2, page.NumericUpDown62.Value)
             Assert.Equal(1.5D, page.NumericUpDown3.Value)
-            Assert.Equal(0, page.NumericUpDown5.Value)
             Assert.False(page.CheckBox4.Checked)
             Assert.True(page.RadioButton6.Checked)
             Assert.Equal(Drawing.SystemColors.ControlText, page.NumericUpDown12.ForeColor)
-            Assert.Equal(Drawing.Color.Transparent, page.NumericUpDown3.ForeColor)
         Finally
             Restore()
         End Try

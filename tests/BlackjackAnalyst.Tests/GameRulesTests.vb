@@ -6,19 +6,6 @@ Imports Xunit
 
 Public Class GameRulesTests
 
-    ' The default rules, as Finished applies them.
-    Private Shared Sub DefaultRules()
-        ProgramStart.SetRules(
-            Sub()
-                Dim rules = Forms.Form2
-                rules.RadioButton17.Checked = True
-                rules.RadioButton6.Checked = True
-                rules.RadioButton11.Checked = True
-                rules.PeekOn10onlyCheckBox.Checked = False
-                rules.BJPays75Check.Checked = False
-            End Sub)
-    End Sub
-
     ' Game Rules from the menu, the page whole under Mono, Finished and Form7's OK: the rules go to
     ' the rule fields and the summaries, and the table the simulation plays loses what they forbid
     ' while the user's table stays.
@@ -54,7 +41,14 @@ Public Class GameRulesTests
             Assert.Equal("H", PlayStrategyRun(308)) '8,8 against a 10 plays as hard 16
             Assert.Equal("D", PlayStrategyRun(270)) '5,5 plays as hard 10
         Finally
-            DefaultRules()
+            ProgramStart.SetRules(
+                Sub()
+                    rules.RadioButton17.Checked = True
+                    rules.RadioButton6.Checked = True
+                    rules.RadioButton11.Checked = True
+                    rules.PeekOn10onlyCheckBox.Checked = False
+                    rules.BJPays75Check.Checked = False
+                End Sub)
         End Try
         Assert.True(rules.CheckBox3.Enabled)
         Assert.Equal("R", P16DT)

@@ -8,8 +8,7 @@ Imports Xunit
 ' controls.
 Public Class HelpExportTests
 
-    ' What the program started through the test opener (tests/run puts it where the program looks
-    ' for Gnumeric, Explorer and the browser): the line it recorded.
+    ' What the test opener (see tests/run) recorded when click made the program start it.
     Private Shared Function OpenerRecord(ByVal click As Action) As String
         File.Delete("opener.log")
         click()
@@ -53,11 +52,9 @@ Public Class HelpExportTests
         ProgramStart.TestRun(5)
 
         main.SessionQuestion.PerformClick()
-        Assert.True(main.SessionsHelpPanel.Visible)
-        Assert.True(main.Panel4.Visible)
+        Assert.True(main.SessionsHelpPanel.Visible And main.Panel4.Visible)
         ProgramStart.Click(main.SessionsHelpClose)
-        Assert.False(main.SessionsHelpPanel.Visible)
-        Assert.False(main.Panel4.Visible)
+        Assert.False(main.SessionsHelpPanel.Visible Or main.Panel4.Visible)
     End Sub
 
     ' Shuffle Options: with Repeated in Sequence and one seed, each run of the simulation deals the

@@ -10,11 +10,9 @@ Public Class PresetBetTests
         box.SelectedIndex = box.Items.IndexOf(choice)
     End Sub
 
-    ' Form6 with a loss column 5, 10, 20, To Start, gain rows 7, 9, To Start after 5 and 12 after
-    ' 10, and Advance to Next Bet: Finished selects Preset for Short Runs for a new simulation; the
-    ' bets go down the column on losses and along a row on gains, a To Start step goes back to the
-    ' Start bet, and a loss that interrupts a row goes to the next column step. The page draws the
-    ' steps that can be reached.
+    ' Form6 with a loss column 5, 10, 20, gain rows 7, 9 after 5 and 12 after 10, and Advance to
+    ' Next Bet: Finished selects Preset for Short Runs; losses go down the column, gains along a
+    ' row, To Start back to the Start bet, and a loss in a row to the next column step.
     <Fact>
     Public Sub ShortRunsPageFinishedSelectsItAndBetsFollowTheGrid()
         Dim main = ProgramStart.Run()

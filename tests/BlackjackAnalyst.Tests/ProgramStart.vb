@@ -10,11 +10,7 @@ Imports Xunit
 ' (My.Forms), shared by all tests.
 Public Module ProgramStart
 
-    Friend ReadOnly Property Forms As Blackjack_Analyst.My.MyProject.MyForms
-        Get
-            Return Blackjack_Analyst.My.MyProject.Forms
-        End Get
-    End Property
+    Friend ReadOnly Property Forms As Blackjack_Analyst.My.MyProject.MyForms = Blackjack_Analyst.My.MyProject.Forms
 
     Public Function Run() As Form14
         Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
@@ -36,8 +32,7 @@ Public Module ProgramStart
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {EventArgs.Empty})
     End Sub
 
-    ' What went wrong in answers: a dialog its answer left open (WhenShown ends it, so that the test
-    ' fails instead of waiting), or an exception.
+    ' What went wrong in answers: an exception, or a dialog left open (ended, so the test fails, not waits).
     Public ReadOnly Faults As New List(Of String)
 
     ' Answers the next showing of a (modal) dialog: runs answer inside its message loop once it is up.
@@ -89,8 +84,7 @@ Public Module ProgramStart
             End Sub)
     End Sub
 
-    ' A page from its menu item: choose makes the choices, then the page's own button (Finished,
-    ' Cancel) is clicked.
+    ' A page from its menu item: choose makes the choices, then the named button ends the page.
     Public Sub Visit(ByVal page As Form, ByVal menu As ToolStripItem, ByVal choose As Action, ByVal button As String)
         Open(page, AddressOf menu.PerformClick,
             Sub()
@@ -99,8 +93,7 @@ Public Module ProgramStart
             End Sub)
     End Sub
 
-    ' Puts a bet strategy page back to its defaults (Reset, Finished) and the main window back to
-    ' Calculated on Result.
+    ' A bet strategy page back to its defaults (Reset, Finished), and Calculated on Result.
     Public Sub ResetPage(ByVal page As Form, ByVal menu As ToolStripItem)
         Visit(page, menu, Sub() CType(page.Controls.Find("ButtonReset", True)(0), Button).PerformClick(), "ButtonFinished")
         Run().RadioButton3.Checked = True

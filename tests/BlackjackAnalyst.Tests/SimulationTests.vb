@@ -43,24 +43,19 @@ Public Class SimulationTests
         main.CheckBox2.Checked = False
     End Sub
 
-    Private Shared Function Money(ByVal text As String) As Double
-        Return Val(text)
-    End Function
-
     ' Start in Test mode plays the hands: the counts, the balance, both charts and both CSV files
     ' agree with each other.
     <Fact>
     Public Sub TestRunPlaysRecordsAndShowsTheHands()
         Dim main As Form14 = ProgramStart.Run()
         Try
-            main.Button6.PerformClick()
             main.HandsPerSessionUpDown.Value = 25
             Dim rows = ProgramStart.TestRun(100)
 
             Assert.Equal(101, HANDNU)
             Assert.Equal("100", main.InfoLab25.Text)
             Assert.Equal(Enumerable.Range(1, 100), rows.Select(Function(r) CInt(r(0))))
-            Assert.Equal(Money(main.InfoLab1.Text) + rows.Sum(Function(r) Money(r(Net))), BALANCE, 2)
+            Assert.Equal(Val(main.InfoLab1.Text) + rows.Sum(Function(r) Val(r(Net))), BALANCE, 2)
             Assert.Equal(Format(BALANCE, "0.00"), main.InfoLab52.Text)
             Assert.Equal(100, main.Chart2.Series("Series2").Points.Count)
             Assert.InRange(SessionCurrent, 5, 101)
@@ -221,7 +216,7 @@ Public Class SimulationTests
             End Sub)
         Try
             Dim rows = PresetRun(20, 1, 10, 6, Sub() Forms.Form2.RadioButton19.Checked = True)
-            Assert.All(rows, Sub(r) Assert.Equal(1.2 * Money(r(Bet)), Money(r(Net)), 2))
+            Assert.All(rows, Sub(r) Assert.Equal(1.2 * Val(r(Bet)), Val(r(Net)), 2))
             Assert.All(rows, Sub(r) Assert.Equal("BJ", r(Decision)))
             Assert.Equal("20 / 0", main.InfoLab34.Text)
 
@@ -232,11 +227,11 @@ Public Class SimulationTests
             For Each r In rows
                 If r(DealerResult) = "BLACKJACK" Then
                     Assert.Equal("T 7", r(Cards))
-                    Assert.Equal(Money(r(Bet)), Money(r(Insurance)), 2)
-                    Assert.Equal(0, Money(r(Net)), 2)
+                    Assert.Equal(Val(r(Bet)), Val(r(Insurance)), 2)
+                    Assert.Equal(0, Val(r(Net)), 2)
                 Else
-                    Assert.Equal(-Money(r(Bet)) / 2, Money(r(Insurance)), 2)
-                    Assert.Equal(1.5 * Money(r(Bet)), Money(r(TotalBet)), 2)
+                    Assert.Equal(-Val(r(Bet)) / 2, Val(r(Insurance)), 2)
+                    Assert.Equal(1.5 * Val(r(Bet)), Val(r(TotalBet)), 2)
                 End If
             Next
             insure17()
@@ -248,24 +243,24 @@ Public Class SimulationTests
                 Assert.StartsWith("8 ", hands(1).Trim())
                 Assert.StartsWith("P | ", r(Decision))
                 Assert.DoesNotContain("P", r(Decision).Substring(1))
-                Dim results = r(Result).Split("|"c).Select(Function(x) Money(x.Trim().Split(" "c)(1)))
-                Assert.Equal(results.Sum(), Money(r(Net)), 2)
+                Dim results = r(Result).Split("|"c).Select(Function(x) Val(x.Trim().Split(" "c)(1)))
+                Assert.Equal(results.Sum(), Val(r(Net)), 2)
             Next
             Assert.Equal("30", main.InfoLab56.Text)
 
             rows = PresetRun(20, 6, 5, 6)
             For Each r In rows
-                Dim stake = 2 * Money(r(Bet)), player = CInt(r(Count)), dealer = CInt(r(DealerCount))
+                Dim stake = 2 * Val(r(Bet)), player = CInt(r(Count)), dealer = CInt(r(DealerCount))
                 Assert.Equal("D", r(Decision))
                 Assert.Equal(3, r(Cards).Split(" "c).Length)
-                Assert.Equal(If(r(DealerResult) = "BUST" Or player > dealer, stake, If(player < dealer, -stake, 0)), Money(r(Net)), 2)
+                Assert.Equal(If(r(DealerResult) = "BUST" Or player > dealer, stake, If(player < dealer, -stake, 0)), Val(r(Net)), 2)
             Next
 
             rows = PresetRun(80, 10, 2, 2)
             Assert.Contains(rows, Function(r) r(DealerResult) = "BUST" And CInt(r(Count)) > 21)
             For Each r In rows.Where(Function(x) CInt(x(Count)) > 21)
                 Assert.Equal("H", r(Decision))
-                Assert.Equal(-Money(r(Bet)), Money(r(Net)), 2)
+                Assert.Equal(-Val(r(Bet)), Val(r(Net)), 2)
             Next
             Assert.Equal(Format(100 * rows.Count(Function(r) CInt(r(Count)) > 21) / 80, "0.00"), main.InfoLab31.Text)
         Finally
@@ -286,7 +281,7 @@ Public Class SimulationTests
             Assert.Equal(5, rows.Length)
             For Each r In rows
                 Assert.Equal("R", r(Decision))
-                Assert.Equal(-Money(r(Bet)) / 2, Money(r(Net)), 2)
+                Assert.Equal(-Val(r(Bet)) / 2, Val(r(Net)), 2)
             Next
             Assert.Equal("END OF SESSION. MAX HANDS DEALT", main.InfoLab64.Text)
             Assert.Equal(2, SessionCurrent)
@@ -301,7 +296,7 @@ Public Class SimulationTests
             Assert.Equal("LOSS LIMIT REACHED", main.InfoLab64.Text)
             Assert.InRange(rows.Length, 1, 49)
             Assert.True(Progress <= -2)
-            Assert.True(Money(rows(rows.Length - 1)(6)) <= -2 And (rows.Length = 1 OrElse Money(rows(rows.Length - 2)(6)) > -2))
+            Assert.True(Val(rows(rows.Length - 1)(6)) <= -2 And (rows.Length = 1 OrElse Val(rows(rows.Length - 2)(6)) > -2))
             Assert.Equal("0 / 1", main.InfoLab59.Text)
         Finally
             Restore(main)
