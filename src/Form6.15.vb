@@ -37,7 +37,8 @@ Partial Public Class Form6
     End Sub
 
     ''' <summary>
-    ''' Labels 5, 16, 17 and 18, over the Loss captions, show while Gain is the PRIMARY RUN (as on Cancel).
+    ''' Labels 5, 16, 17 and 18, over the Loss captions, show while Gain is the PRIMARY RUN
+    ''' (as on Cancel).
     ''' </summary>
     Private Sub RadioButton4_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         Label5.Visible = RadioButton4.Checked
