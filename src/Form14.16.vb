@@ -221,6 +221,7 @@ Partial Class Form14
         Dim r, n As Integer
         Dim GainCount, LossCount As Integer
         Dim Gains, Losses As Double
+        Dim AllGains As Double = TotalGainsInRunsOf.Sum(), AllLosses As Double = TotalLossesInRunsOf.Sum()
         For r = 1 To 20
             GainCount = 0 : LossCount = 0 : Gains = 0 : Losses = 0
             For n = r To If(r = 20, 1150, r)
@@ -238,8 +239,8 @@ Partial Class Form14
             RunLabels(1, r).Text = CStr(LossCount)
             RunLabels(2, r).Text = Format(Gains, "0.00")
             RunLabels(3, r).Text = Format(Losses, "0.00")
-            RunLabels(4, r).Text = PCT(Gains, TotalGainsInRunsOf.Sum())
-            RunLabels(5, r).Text = PCT(Losses, TotalLossesInRunsOf.Sum())
+            RunLabels(4, r).Text = PCT(Gains, AllGains)
+            RunLabels(5, r).Text = PCT(Losses, AllLosses)
         Next
     End Sub
 
