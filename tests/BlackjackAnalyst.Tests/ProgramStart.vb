@@ -93,6 +93,17 @@ Public Module ProgramStart
             End Sub)
     End Sub
 
+    ' A play strategy page from its menu item: clicks the cells, then leaves by a button.
+    Public Sub OpenClickLeave(ByVal menu As ToolStripItem, ByVal page As StrategyPage, ByVal leave As Button, ByVal ParamArray cells As Integer())
+        Open(page, AddressOf menu.PerformClick,
+            Sub()
+                For Each index In cells
+                    Click(page.Controls("GridPanel").Controls.OfType(Of StrategyCell)().First(Function(c) c.Index = index))
+                Next
+                leave.PerformClick()
+            End Sub)
+    End Sub
+
     ' A bet strategy page back to its defaults (Reset, Finished), and Calculated on Result.
     Public Sub ResetPage(ByVal page As Form, ByVal menu As ToolStripItem)
         Visit(page, menu, Sub() CType(page.Controls.Find("ButtonReset", True)(0), Button).PerformClick(), "ButtonFinished")

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Linq
 Imports System.Windows.Forms
 Imports Blackjack_Analyst
 Imports Xunit
@@ -41,11 +40,7 @@ Public Class SetupTests
             Assert.Equal("Save", SaveOrImport)
 
             ProgramStart.SetRules(Sub() Forms.Form2.RadioButton18.Checked = True)
-            ProgramStart.Open(Forms.Form3, AddressOf main.DealtHandMenu.PerformClick,
-                Sub()
-                    ProgramStart.Click(Forms.Form3.Controls("GridPanel").Controls.OfType(Of StrategyCell)().First(Function(c) c.Index = 100))
-                    Forms.Form3.ButtonFinished.PerformClick()
-                End Sub)
+            ProgramStart.OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 100)
             Forms.Form19.DeviationUpDown1.Value = deviation + 4
             main.RadioButton4.Checked = True
             ProgramStart.TestRun(5)

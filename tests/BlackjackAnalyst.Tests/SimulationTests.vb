@@ -209,11 +209,7 @@ Public Class SimulationTests
     <Fact>
     Public Sub PresetHandsArePlayedAndPaidByTheRules()
         Dim main As Form14 = ProgramStart.Run()
-        Dim insure17 As Action = Sub() ProgramStart.Open(Forms.Form3, AddressOf main.DealtHandMenu.PerformClick,
-            Sub()
-                ProgramStart.Click(Forms.Form3.Controls("GridPanel").Controls.OfType(Of StrategyCell)().First(Function(c) c.Index = 1122))
-                Forms.Form3.ButtonFinished.PerformClick()
-            End Sub)
+        Dim insure17 As Action = Sub() ProgramStart.OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 1122)
         Try
             Dim rows = PresetRun(20, 1, 10, 6, Sub() Forms.Form2.RadioButton19.Checked = True)
             Assert.All(rows, Sub(r) Assert.Equal(1.2 * Val(r(Bet)), Val(r(Net)), 2))

@@ -1,24 +1,8 @@
-Imports System.Linq
 Imports System.Windows.Forms
 Imports Blackjack_Analyst
 Imports Xunit
 
 Public Class StrategyPageTests
-
-    Private Shared Function Cell(ByVal page As Form, ByVal index As Integer) As StrategyCell
-        Return page.Controls("GridPanel").Controls.OfType(Of StrategyCell)().First(Function(c) c.Index = index)
-    End Function
-
-    ' Opens a page from its menu item; once it is up, clicks the cells and leaves by a button.
-    Private Shared Sub OpenClickLeave(ByVal menu As ToolStripItem, ByVal page As StrategyPage, ByVal leave As Button, ByVal ParamArray cells As Integer())
-        ProgramStart.Open(page, AddressOf menu.PerformClick,
-            Sub()
-                For Each index In cells
-                    ProgramStart.Click(Cell(page, index))
-                Next
-                leave.PerformClick()
-            End Sub)
-    End Sub
 
     ' Runs a test, then puts the default table back through Set Basic Strategy.
     Private Shared Sub KeepingTable(ByVal test As Action(Of Form14))
@@ -39,7 +23,7 @@ Public Class StrategyPageTests
     Public Sub DealtHandPageChangesWhatTheSimulationPlays()
         KeepingTable(Sub(main)
                          Assert.Equal("R", P16DT)
-                         OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 118)
+                         ProgramStart.OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 118)
 
                          Assert.Equal("H", PlayStrategy(118))
                          Assert.Equal(Drawing.Color.LimeGreen, StrategyColor(118))
@@ -53,8 +37,8 @@ Public Class StrategyPageTests
     <Fact>
     Public Sub CancelPutsBackTheTable()
         KeepingTable(Sub(main)
-                         OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 118)
-                         OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonCancel, 118, 1126)
+                         ProgramStart.OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 118)
+                         ProgramStart.OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonCancel, 118, 1126)
                          Assert.Equal("H", PlayStrategy(118))
                          Assert.Equal(Drawing.Color.LimeGreen, StrategyColor(118))
                          Assert.Equal("H", P16DT)
@@ -69,19 +53,19 @@ Public Class StrategyPageTests
     <Fact>
     Public Sub EachPageStepsItsRowsLetters()
         KeepingTable(Sub(main)
-                         OpenClickLeave(main.DealtHandAfterHitMenu, Forms.Form4, Forms.Form4.ButtonFinished, 483, 400)
+                         ProgramStart.OpenClickLeave(main.DealtHandAfterHitMenu, Forms.Form4, Forms.Form4.ButtonFinished, 483, 400)
                          Assert.Equal("H", PlayStrategy(483))                'soft 13 vs 5 after hit: D, H
                          Assert.Equal("S", PlayStrategyRun(400))             'hard 12 vs 2 after hit: H, S
 
-                         OpenClickLeave(main.SplitHandMenu, Forms.Form5, Forms.Form5.ButtonFinished, 630)
+                         ProgramStart.OpenClickLeave(main.SplitHandMenu, Forms.Form5, Forms.Form5.ButtonFinished, 630)
                          Assert.Equal("S", PlayStrategyRun(630))
 
-                         OpenClickLeave(main.SplitHandAfterHitMenu, Forms.Form9, Forms.Form9.ButtonFinished, 950, 1154)
+                         ProgramStart.OpenClickLeave(main.SplitHandAfterHitMenu, Forms.Form9, Forms.Form9.ButtonFinished, 950, 1154)
                          Assert.Equal("S", PlayStrategyRun(950))
                          Assert.Equal("R", PlayStrategy(1154))               'doubled split hand vs 2: S, R
                          Assert.Equal(Drawing.Color.Wheat, StrategyColor(1154))
 
-                         OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 130, 1110)
+                         ProgramStart.OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 130, 1110)
                          Assert.Equal("S", PlayStrategy(130))                'hard 18 vs 2, display only
                          Assert.Equal("I", PlayStrategy(1110))               'insurance, hard 5 vs A: -, I
                          Assert.Equal(Drawing.Color.Yellow, StrategyColor(1110))
@@ -92,7 +76,7 @@ Public Class StrategyPageTests
     <Fact>
     Public Sub SetBasicStrategyMenuRestoresTheDefault()
         KeepingTable(Sub(main)
-                         OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 118, 1110)
+                         ProgramStart.OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 118, 1110)
                          Assert.Equal("H", P16DT)
 
                          main.SetBasicStrategyMenu.PerformClick()
