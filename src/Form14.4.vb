@@ -196,9 +196,9 @@ Partial Public Class Form14
     Private Sub LOADbasicSTRATEGY()
 
         Dim DS17strategy As System.IO.StreamReader
-        ' The relative name resolves against the process's current working directory, not
-        ' necessarily the program's folder. Each line holds one strategy code.
-        DS17strategy = New System.IO.StreamReader("4Deck-DS17-Peek-LateSurr.txt")
+        ' The name resolves against the program's folder, whatever the process's current working
+        ' directory is. Each line holds one strategy code.
+        DS17strategy = New System.IO.StreamReader(System.IO.Path.Combine(My.Application.Info.DirectoryPath, "4Deck-DS17-Peek-LateSurr.txt"))
         Dim SR As Integer
         ' This fills indexes 0 to 1109, which is 1110 lines. A line past the end of the file reads
         ' as Nothing, which matches no code and is coloured Wheat.

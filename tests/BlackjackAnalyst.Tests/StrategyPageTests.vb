@@ -72,14 +72,20 @@ Public Class StrategyPageTests
                      End Sub)
     End Sub
 
-    ' Set Basic Strategy puts the default file's table back, insurance off.
+    ' Set Basic Strategy puts the default file's table back, insurance off, from the program's
+    ' folder whatever folder it was started in.
     <Fact>
     Public Sub SetBasicStrategyMenuRestoresTheDefault()
         KeepingTable(Sub(main)
                          ProgramStart.OpenClickLeave(main.DealtHandMenu, Forms.Form3, Forms.Form3.ButtonFinished, 118, 1110)
                          Assert.Equal("H", P16DT)
 
-                         main.SetBasicStrategyMenu.PerformClick()
+                         Environment.CurrentDirectory = IO.Path.GetTempPath()
+                         Try
+                             main.SetBasicStrategyMenu.PerformClick()
+                         Finally
+                             ProgramStart.Run()
+                         End Try
 
                          Assert.Equal("R", PlayStrategy(118))
                          Assert.Equal("R", P16DT)
