@@ -279,7 +279,7 @@ STOPTIMEModeHand:       '############ END OF SIMULATION ########################
                 BettingStrategyMenu.Enabled = True
                 PlayStrategyMenu.Enabled = True
                 If SimStop = "Yes" Then
-                    SimulationCount = SimStopCount
+                    HandCount = SimStopCount
                 Else
                     HandCount = 0
                 End If

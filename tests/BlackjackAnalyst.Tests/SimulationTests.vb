@@ -169,11 +169,13 @@ Public Class SimulationTests
     End Sub
 
     ' Practice shows the cards in place of the graphs; Stop After Dealt Hand stops after each hand.
+    ' After a Stop in Practice, a Test run plays all its hands.
     <Fact>
     Public Sub PracticeShowsEachHandAndStopsAfterIt()
         Dim main As Form14 = ProgramStart.Run()
         Try
             main.Button6.PerformClick()
+            main.NumericUpDown2.Value = 30
             main.RadioButton2.Checked = True
             Assert.True(main.TrackBar1.Enabled)
             Assert.False(main.Panel7.Visible)
@@ -191,6 +193,16 @@ Public Class SimulationTests
 
             ProgramStart.Start()
             Assert.Equal(3, HANDNU)
+
+            main.StopAfterDealtHandCheckbox.Checked = False
+            main.Button1.PerformClick()
+            ProgramStart.Pump(Function() HANDNU > 5)
+            main.Button9.PerformClick()
+            ProgramStart.Pump(Function() Not main.Timer1.Enabled)
+            Dim stopped = HANDNU
+            main.RadioButton1.Checked = True
+            ProgramStart.Start()
+            Assert.Equal(stopped + 30, HANDNU)
         Finally
             main.StopAfterDealtHandCheckbox.Checked = False
             main.TrackBar1.Value = 50
