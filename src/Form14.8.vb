@@ -158,6 +158,7 @@ Partial Public Class Form14
         ExportDataButton.Text = "Export in Progress"
         ExportDataButton.BackColor = Color.Magenta
 
+        Static GnumericSeen As Boolean
         ' "0" only starts the loop. Afterwards it holds the last title read, so normally one pass
         ' is made per tick.
         Dim WindowTitle As String = "0"
@@ -173,21 +174,25 @@ Partial Public Class Form14
                 ' next statement instead of ending the tick.
                 On Error Resume Next
                 ListView1.Items.Add(MyProcess.MainWindowTitle)
-                ' watch for the Gnumeric spreadsheet window. As soon as it closes then return Export button to normal function, 
-                ' disable the timer function, and break out of the loop
+                ' watch for the Gnumeric spreadsheet window. While it is open, note it and break out of the loop;
+                ' once it has been seen and then closes, return Export button to normal function and disable the timer function
                 WindowTitle = MyProcess.MainWindowTitle
                 ' The match is exact and case-sensitive under the default binary comparison.
                 If WindowTitle = GnumericWindowTitle Then
-                    Timer2.Enabled = False
-                    ExportDataButton.Enabled = True
-                    ExportDataButton.Text = "Export Results"
-                    ' Pink matches the colour MouseLeave restores.
-                    ExportDataButton.BackColor = Color.Pink
+                    GnumericSeen = True
                     ' Exit Sub leaves both the For Each and the While loop.
                     Exit Sub
                 End If
             Next
         End While
+        If GnumericSeen Then
+            GnumericSeen = False
+            Timer2.Enabled = False
+            ExportDataButton.Enabled = True
+            ExportDataButton.Text = "Export Results"
+            ' Pink matches the colour MouseLeave restores.
+            ExportDataButton.BackColor = Color.Pink
+        End If
 
     End Sub
 
