@@ -1,8 +1,8 @@
 Public Class Form15
     ''' <summary>
-    ''' The border is reset whenever this help form gains focus.
+    ''' The border is reset whenever this help form is activated.
     ''' </summary>
-    Private Sub Form15_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles Me.GotFocus
+    Private Sub Form15_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
         'return the border of Question1 on Form2 to the color of the background
         Form2.Question1.FlatAppearance.BorderColor = Color.Lavender
     End Sub
