@@ -9,8 +9,9 @@ Public Class Form16
     ''' names and warning line, because CheckedChanged does not fire when the selection is
     ''' unchanged.
     ''' </summary>
-    Private Sub Form16_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub Form16_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
         'This code is executed each time the form is shown.
+        If Not Me.Visible Then Exit Sub
 
         'Store the settings shown on the form
         'The settings will be restored if the 'cancel' button is selected.
