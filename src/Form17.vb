@@ -1,6 +1,6 @@
 Public Class Form17
     Private Sub Form17_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
-        ' Disabled on the main window while this dialog is open. OK enables it again.
+        ' Disabled on the main window while this dialog is open. OK and Cancel enable it again.
         Form14.Label57.Enabled = False
         ' Snapshot of the current choices, which Cancel puts back.
         SeedNumberRandomIn = SequenceSeedNumUpDown.Value
@@ -52,6 +52,7 @@ Public Class Form17
         ShuffleRepeatButton.Checked = ShuffleRepeatButtonIn
         Label1.Focus()
         Me.Hide()
+        Form14.Label57.Enabled = True
     End Sub
 
     Private Sub ButtonOK_MouseHover(sender As Object, e As System.EventArgs) Handles ButtonOK.MouseHover
