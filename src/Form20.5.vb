@@ -8,6 +8,10 @@ Partial Public Class Form20
     ''' </summary>
     Private Sub BetAtLossLevelF_ValueChanged(sender As System.Object, e As System.EventArgs) Handles BetAtLossLevelF.ValueChanged
         If BetAtLossLevelF.Value = 0 Then
+            ' This raises G's ValueChanged only if G was non-zero. That handler runs before the
+            ' next line here and clears the level after G the same way, so zeroing F clears every
+            ' later level that still has a bet, one after another.
+            BetAtLossLevelG.Value = 0
             ' All thirteen go-to fields are reset to 13 before their minimum is raised, so no
             ' routing the user chose survives the level being switched off. 13 is above every
             ' minimum this form sets, so these assignments never fall below Minimum.
@@ -57,10 +61,6 @@ Partial Public Class Form20
             LossesGoToAtLevelF.Visible = False
             LabelLossesGoToAtF.Visible = False
 
-            ' This raises G's ValueChanged only if G was non-zero. That handler runs before the
-            ' next line here and clears the level after G the same way, so zeroing F clears every
-            ' later level that still has a bet, one after another.
-            BetAtLossLevelG.Value = 0
             NoBetsLossRunLevelG.Visible = False
             BetAtLossLevelG.Visible = False
             LossLevelLetterG.Visible = False
@@ -107,6 +107,8 @@ Partial Public Class Form20
     ''' </summary>
     Private Sub BetAtLossLevelG_ValueChanged(sender As System.Object, e As System.EventArgs) Handles BetAtLossLevelG.ValueChanged
         If BetAtLossLevelG.Value = 0 Then
+            ' Runs H's handler, and through it the later levels, only when H was non-zero.
+            BetAtLossLevelH.Value = 0
             ' Same order as for F: the reset comes before the floor is set, and 13 stays above the
             ' floor of 8.
             LossesGoToAtLevelA.Value = 13
@@ -150,8 +152,6 @@ Partial Public Class Form20
             LossesGoToAtLevelG.Visible = False
             LabelLossesGoToAtG.Visible = False
 
-            ' Runs H's handler, and through it the later levels, only when H was non-zero.
-            BetAtLossLevelH.Value = 0
             NoBetsLossRunLevelH.Visible = False
             BetAtLossLevelH.Visible = False
             LossLevelLetterH.Visible = False
@@ -188,6 +188,7 @@ Partial Public Class Form20
     ''' </summary>
     Private Sub BetAtLossLevelH_ValueChanged(sender As System.Object, e As System.EventArgs) Handles BetAtLossLevelH.ValueChanged
         If BetAtLossLevelH.Value = 0 Then
+            BetAtLossLevelI.Value = 0
             ' Reset before the floor is set, as for F. 13 stays above the floor of 7.
             LossesGoToAtLevelA.Value = 13
             LossesGoToAtLevelB.Value = 13
@@ -228,7 +229,6 @@ Partial Public Class Form20
             LossesGoToAtLevelH.Visible = False
             LabelLossesGoToAtH.Visible = False
 
-            BetAtLossLevelI.Value = 0
             NoBetsLossRunLevelI.Visible = False
             BetAtLossLevelI.Visible = False
             LossLevelLetterI.Visible = False
@@ -261,6 +261,8 @@ Partial Public Class Form20
 
     Private Sub BetAtLossLevelI_ValueChanged(sender As System.Object, e As System.EventArgs) Handles BetAtLossLevelI.ValueChanged
         If BetAtLossLevelI.Value = 0 Then
+            ' Runs J's handler only when J was non-zero.
+            BetAtLossLevelJ.Value = 0
             ' Reset before the floor is set. 13 stays above the floor of 6.
             LossesGoToAtLevelA.Value = 13
             LossesGoToAtLevelB.Value = 13
@@ -299,8 +301,6 @@ Partial Public Class Form20
             LossesGoToAtLevelI.Visible = False
             LabelLossesGoToAtI.Visible = False
 
-            ' Runs J's handler only when J was non-zero.
-            BetAtLossLevelJ.Value = 0
             NoBetsLossRunLevelJ.Visible = False
             BetAtLossLevelJ.Visible = False
             LossLevelLetterJ.Visible = False
@@ -338,6 +338,8 @@ Partial Public Class Form20
     ''' </summary>
     Private Sub BetAtLossLevelJ_ValueChanged(sender As System.Object, e As System.EventArgs) Handles BetAtLossLevelJ.ValueChanged
         If BetAtLossLevelJ.Value = 0 Then
+            ' Runs K's handler only when K was non-zero.
+            BetAtLossLevelK.Value = 0
             ' Reset before the floor is set. 13 stays above the floor of 5.
             LossesGoToAtLevelA.Value = 13
             LossesGoToAtLevelB.Value = 13
@@ -376,8 +378,6 @@ Partial Public Class Form20
             LossesGoToAtLevelJ.Visible = False
             LabelLossesGoToAtJ.Visible = False
 
-            ' Runs K's handler only when K was non-zero.
-            BetAtLossLevelK.Value = 0
             NoBetsLossRunLevelK.Visible = False
             BetAtLossLevelK.Visible = False
             LossLevelLetterK.Visible = False
@@ -415,6 +415,8 @@ Partial Public Class Form20
     ''' </summary>
     Private Sub BetAtLossLevelK_ValueChanged(sender As System.Object, e As System.EventArgs) Handles BetAtLossLevelK.ValueChanged
         If BetAtLossLevelK.Value = 0 Then
+            ' Runs L's handler only when L was non-zero.
+            BetAtLossLevelL.Value = 0
             ' Reset before the floor is set. 13 stays above the floor of 4.
             LossesGoToAtLevelA.Value = 13
             LossesGoToAtLevelB.Value = 13
@@ -452,8 +454,6 @@ Partial Public Class Form20
             LossesGoToAtLevelK.Visible = False
             LabelLossesGoToAtK.Visible = False
 
-            ' Runs L's handler only when L was non-zero.
-            BetAtLossLevelL.Value = 0
             NoBetsLossRunLevelL.Visible = False
             BetAtLossLevelL.Visible = False
             LossLevelLetterL.Visible = False
@@ -491,6 +491,8 @@ Partial Public Class Form20
     ''' </summary>
     Private Sub BetAtLossLevelL_ValueChanged(sender As System.Object, e As System.EventArgs) Handles BetAtLossLevelL.ValueChanged
         If BetAtLossLevelL.Value = 0 Then
+            ' Runs M's handler only when M was non-zero. M's handler ends the chain of clearing.
+            BetAtLossLevelM.Value = 0
             ' Reset before the floor is set. 13 stays above the floor of 3.
             LossesGoToAtLevelA.Value = 13
             LossesGoToAtLevelB.Value = 13
@@ -527,8 +529,6 @@ Partial Public Class Form20
             LossesGoToAtLevelL.Visible = False
             LabelLossesGoToAtL.Visible = False
 
-            ' Runs M's handler only when M was non-zero. M's handler ends the chain of clearing.
-            BetAtLossLevelM.Value = 0
             NoBetsLossRunLevelM.Visible = False
             BetAtLossLevelM.Visible = False
             LossLevelLetterM.Visible = False

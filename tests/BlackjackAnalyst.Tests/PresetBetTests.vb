@@ -129,7 +129,8 @@ Public Class PresetBetTests
     ' Form20 with loss level A (bet 5, two losses, then B) and B (bet 10, one loss, then A): Finished
     ' selects Flat Bets During Runs; the first loss enters A, the run count reached at A moves to B,
     ' B's count sends the run back to A, and a gain ends the loss run at the START BET, or, as
-    ' Panel2 may say, at the same letter in gain runs.
+    ' Panel2 may say, at the same letter in gain runs. Clearing B clears C too, and no go-to
+    ' level is left to choose.
     <Fact>
     Public Sub FlatRunsPageFinishedSelectsItAndLevelsFollowTheRunCounts()
         Dim main = ProgramStart.Run()
@@ -169,6 +170,13 @@ Public Class PresetBetTests
             Assert.Equal(10, ProgramStart.NextBet(-5, -12))
             Assert.Equal(6, ProgramStart.NextBet(10, -2))
             Assert.Equal(202, CurrentBetLevel)
+
+            ProgramStart.Visit(page, main.GainLossRunsPreSetMenu,
+                Sub()
+                    page.BetAtLossLevelC.Value = 7
+                    page.BetAtLossLevelB.Value = 0
+                    Assert.Equal(13, page.LossesGoToAtLevelA.Minimum)
+                End Sub, "ButtonCancel")
         Finally
             ProgramStart.ResetPage(page, main.GainLossRunsPreSetMenu)
         End Try
