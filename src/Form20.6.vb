@@ -342,6 +342,11 @@ Partial Public Class Form20
     Private Sub BetAtGainLevelB_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetAtGainLevelB.ValueChanged
         If BetAtGainLevelB.Value = 0 Then 'No bet at this gain level, so all subsequent (gain) levels are also gone. The "go to in run levels" and the
             'margin bets are cleared, so the initial margin bet is not displayed and doesn't reappear at a higher level.
+            ' Assigning 0 here raises BetAtGainLevelC_ValueChanged when C held a non-zero bet.
+            ' That handler runs its own zero branch and zeroes D, whose handler zeroes E, and so
+            ' on up the chain. One cleared level therefore clears every level above it. If C
+            ' already holds 0, no event fires and nothing cascades.
+            BetAtGainLevelC.Value = 0 'Make the next level bet box invisible (and inactive).
             GainsGoToAtLevelA.Value = 13 'Reset.
             ' All thirteen go-to boxes, A to M, are reset, including those of levels below the one
             ' cleared.
@@ -391,12 +396,7 @@ Partial Public Class Form20
             GainsNumAtLevelB.Visible = False 'Make the "number of actual margin bets" button invisible.
             GainsGoToAtLevelB.Visible = False 'Make the "go to in run level" "tick box" invisible.
             LabelGainsGoToAtB.Visible = False 'Make the margin bet level label invisible.
-            ' Assigning 0 here raises BetAtGainLevelC_ValueChanged when C held a non-zero bet.
-            ' That handler runs its own zero branch and zeroes D, whose handler zeroes E, and so
-            ' on up the chain. One cleared level therefore clears every level above it. If C
-            ' already holds 0, no event fires and nothing cascades.
-            BetAtGainLevelC.Value = 0 'Make the next level bet box invisible (and inactive).
-            ' This must come after the assignment above. If C's handler ran, it made
+            ' This must come after C's bet is zeroed above. If C's handler ran, it made
             ' NoBetsGainRunLevelC visible, and this line hides it again.
             NoBetsGainRunLevelC.Visible = False 'Make the "looks like a bet, but is not a bet" buttons (for 0 bet and all "go to in run levels") invisible.
             BetAtGainLevelC.Visible = False 'Make the next level bet box invisible (and inactive).
@@ -447,6 +447,8 @@ Partial Public Class Form20
     Private Sub BetAtGainLevelC_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetAtGainLevelC.ValueChanged
         If BetAtGainLevelC.Value = 0 Then 'No bet at this gain level, so all subsequent (gain) levels are also gone. The "go to in run levels" and the
             'margin bets are cleared, so the initial margin bet is not displayed and doesn't reappear at a higher level.
+            ' If D held a bet, this runs D's handler and cascades to E and beyond.
+            BetAtGainLevelD.Value = 0 'Make the next level bet box invisible (and inactive).
             GainsGoToAtLevelA.Value = 13 'Reset.
             GainsGoToAtLevelB.Value = 13 'Reset.
             GainsGoToAtLevelC.Value = 13 'Reset.
@@ -489,9 +491,7 @@ Partial Public Class Form20
             GainsNumAtLevelC.Visible = False 'Make the "number of actual margin bets" button invisible.
             GainsGoToAtLevelC.Visible = False 'Make the "go to in run level" "tick box" invisible.
             LabelGainsGoToAtC.Visible = False 'Make the margin bet level label invisible.
-            ' If D held a bet, this runs D's handler and cascades to E and beyond.
-            BetAtGainLevelD.Value = 0 'Make the next level bet box invisible (and inactive).
-            ' Comes after the assignment above so that D's handler cannot leave this button
+            ' Comes after D's bet is zeroed above so that D's handler cannot leave this button
             ' showing.
             NoBetsGainRunLevelD.Visible = False 'Make the "looks like a bet, but is not a bet" buttons (for 0 bet and all "go to in run levels") invisible.
             BetAtGainLevelD.Visible = False 'Make the next level bet box invisible (and inactive).
@@ -532,6 +532,8 @@ Partial Public Class Form20
     Private Sub BetAtGainLevelD_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetAtGainLevelD.ValueChanged
         If BetAtGainLevelD.Value = 0 Then 'No bet at this gain level, so all subsequent (gain) levels are also gone. The "go to in run levels" and the
             'margin bets are cleared, so the initial margin bet is not displayed and doesn't reappear at a higher level.
+            ' If E held a bet, this runs E's handler and cascades upward.
+            BetAtGainLevelE.Value = 0 'Make the next level bet box invisible (and inactive).
             GainsGoToAtLevelA.Value = 13 'Reset.
             GainsGoToAtLevelB.Value = 13 'Reset.
             GainsGoToAtLevelC.Value = 13 'Reset.
@@ -573,9 +575,7 @@ Partial Public Class Form20
             GainsNumAtLevelD.Visible = False 'Make the "number of actual margin bets" button invisible.
             GainsGoToAtLevelD.Visible = False 'Make the "go to in run level" "tick box" invisible.
             LabelGainsGoToAtD.Visible = False 'Make the margin bet level label invisible.
-            ' If E held a bet, this runs E's handler and cascades upward.
-            BetAtGainLevelE.Value = 0 'Make the next level bet box invisible (and inactive).
-            ' Comes after the assignment above so that E's handler cannot leave this button
+            ' Comes after E's bet is zeroed above so that E's handler cannot leave this button
             ' showing.
             NoBetsGainRunLevelE.Visible = False 'Make the "looks like a bet, but is not a bet" buttons (for 0 bet and all "go to in run levels") invisible.
             BetAtGainLevelE.Visible = False 'Make the next level bet box invisible (and inactive).
@@ -616,6 +616,8 @@ Partial Public Class Form20
     Private Sub BetAtGainLevelE_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetAtGainLevelE.ValueChanged
         If BetAtGainLevelE.Value = 0 Then 'No bet at this gain level, so all subsequent (gain) levels are also gone. The "go to in run levels" and the
             'margin bets are cleared, so the initial margin bet is not displayed and doesn't reappear at a higher level.
+            ' If F held a bet, this runs F's handler and cascades upward.
+            BetAtGainLevelF.Value = 0 'Make the next level bet box invisible (and inactive).
             GainsGoToAtLevelA.Value = 13 'Reset.
             GainsGoToAtLevelB.Value = 13 'Reset.
             GainsGoToAtLevelC.Value = 13 'Reset.
@@ -656,9 +658,7 @@ Partial Public Class Form20
             GainsNumAtLevelE.Visible = False 'Make the "number of actual margin bets" button invisible.
             GainsGoToAtLevelE.Visible = False 'Make the "go to in run level" "tick box" invisible.
             LabelGainsGoToAtE.Visible = False 'Make the margin bet level label invisible.
-            ' If F held a bet, this runs F's handler and cascades upward.
-            BetAtGainLevelF.Value = 0 'Make the next level bet box invisible (and inactive).
-            ' Comes after the assignment above so that F's handler cannot leave this button
+            ' Comes after F's bet is zeroed above so that F's handler cannot leave this button
             ' showing.
             NoBetsGainRunLevelF.Visible = False 'Make the "looks like a bet, but is not a bet" buttons (for 0 bet and all "go to in run levels") invisible.
             BetAtGainLevelF.Visible = False 'Make the next level bet box invisible (and inactive).

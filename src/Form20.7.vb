@@ -11,6 +11,10 @@ Partial Public Class Form20
         ' Levels are enabled in letter order. Only the highest enabled level's bet can reveal the
         ' next one, so zeroing a level has to clear everything after it.
         If BetAtGainLevelF.Value = 0 Then
+            ' Writing 0 to G's bet raises G's ValueChanged only if G was non-zero. G's handler
+            ' then clears G and writes 0 to H, so the reset ripples up to M. If G is already 0, no
+            ' event fires and nothing beyond G is touched.
+            BetAtGainLevelG.Value = 0
             ' Every target is set to 13 before any minimum is raised. 13 is above every minimum
             ' used here (at most 9), so the later Minimum writes never find a value below the new
             ' floor.
@@ -65,10 +69,6 @@ Partial Public Class Form20
             GainsGoToAtLevelF.Visible = False
             LabelGainsGoToAtF.Visible = False
 
-            ' Writing 0 to G's bet raises G's ValueChanged only if G was non-zero. G's handler
-            ' then clears G and writes 0 to H, so the reset ripples up to M. If G is already 0, no
-            ' event fires and nothing beyond G is touched.
-            BetAtGainLevelG.Value = 0
             ' G's no-bets label stays hidden along with its bet, because G cannot be reached while
             ' F is zero.
             NoBetsGainRunLevelG.Visible = False
@@ -116,6 +116,8 @@ Partial Public Class Form20
     ''' </summary>
     Private Sub BetAtGainLevelG_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetAtGainLevelG.ValueChanged
         If BetAtGainLevelG.Value = 0 Then
+            ' Cascades into H's handler only when H's bet was non-zero.
+            BetAtGainLevelH.Value = 0
             GainsGoToAtLevelA.Value = 13
             GainsGoToAtLevelB.Value = 13
             GainsGoToAtLevelC.Value = 13
@@ -159,8 +161,6 @@ Partial Public Class Form20
             GainsGoToAtLevelG.Visible = False
             LabelGainsGoToAtG.Visible = False
 
-            ' Cascades into H's handler only when H's bet was non-zero.
-            BetAtGainLevelH.Value = 0
             NoBetsGainRunLevelH.Visible = False
             BetAtGainLevelH.Visible = False
             GainLevelLetterH.Visible = False
@@ -201,6 +201,8 @@ Partial Public Class Form20
     ''' </summary>
     Private Sub BetAtGainLevelH_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetAtGainLevelH.ValueChanged
         If BetAtGainLevelH.Value = 0 Then
+            ' Cascades into I's handler only when I's bet was non-zero.
+            BetAtGainLevelI.Value = 0
             GainsGoToAtLevelA.Value = 13
             GainsGoToAtLevelB.Value = 13
             GainsGoToAtLevelC.Value = 13
@@ -243,8 +245,6 @@ Partial Public Class Form20
             GainsGoToAtLevelH.Visible = False
             LabelGainsGoToAtH.Visible = False
 
-            ' Cascades into I's handler only when I's bet was non-zero.
-            BetAtGainLevelI.Value = 0
             NoBetsGainRunLevelI.Visible = False
             BetAtGainLevelI.Visible = False
             GainLevelLetterI.Visible = False
@@ -281,6 +281,8 @@ Partial Public Class Form20
 
     Private Sub BetAtGainLevelI_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetAtGainLevelI.ValueChanged
         If BetAtGainLevelI.Value = 0 Then
+            ' Cascades into J's handler only when J's bet was non-zero.
+            BetAtGainLevelJ.Value = 0
             GainsGoToAtLevelA.Value = 13
             GainsGoToAtLevelB.Value = 13
             GainsGoToAtLevelC.Value = 13
@@ -321,8 +323,6 @@ Partial Public Class Form20
             GainsGoToAtLevelI.Visible = False
             LabelGainsGoToAtI.Visible = False
 
-            ' Cascades into J's handler only when J's bet was non-zero.
-            BetAtGainLevelJ.Value = 0
             NoBetsGainRunLevelJ.Visible = False
             BetAtGainLevelJ.Visible = False
             GainLevelLetterJ.Visible = False
@@ -362,6 +362,8 @@ Partial Public Class Form20
     ''' </summary>
     Private Sub BetAtGainLevelJ_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetAtGainLevelJ.ValueChanged
         If BetAtGainLevelJ.Value = 0 Then
+            ' Cascades into K's handler only when K's bet was non-zero.
+            BetAtGainLevelK.Value = 0
             GainsGoToAtLevelA.Value = 13
             GainsGoToAtLevelB.Value = 13
             GainsGoToAtLevelC.Value = 13
@@ -402,8 +404,6 @@ Partial Public Class Form20
             GainsGoToAtLevelJ.Visible = False
             LabelGainsGoToAtJ.Visible = False
 
-            ' Cascades into K's handler only when K's bet was non-zero.
-            BetAtGainLevelK.Value = 0
             NoBetsGainRunLevelK.Visible = False
             BetAtGainLevelK.Visible = False
             GainLevelLetterK.Visible = False
@@ -443,6 +443,8 @@ Partial Public Class Form20
     ''' </summary>
     Private Sub BetAtGainLevelK_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetAtGainLevelK.ValueChanged
         If BetAtGainLevelK.Value = 0 Then
+            ' Cascades into L's handler only when L's bet was non-zero.
+            BetAtGainLevelL.Value = 0
             GainsGoToAtLevelA.Value = 13
             GainsGoToAtLevelB.Value = 13
             GainsGoToAtLevelC.Value = 13
@@ -482,8 +484,6 @@ Partial Public Class Form20
             GainsGoToAtLevelK.Visible = False
             LabelGainsGoToAtK.Visible = False
 
-            ' Cascades into L's handler only when L's bet was non-zero.
-            BetAtGainLevelL.Value = 0
             NoBetsGainRunLevelL.Visible = False
             BetAtGainLevelL.Visible = False
             GainLevelLetterL.Visible = False
@@ -523,6 +523,8 @@ Partial Public Class Form20
     ''' </summary>
     Private Sub BetAtGainLevelL_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetAtGainLevelL.ValueChanged
         If BetAtGainLevelL.Value = 0 Then
+            ' Cascades into M's handler only when M's bet was non-zero.
+            BetAtGainLevelM.Value = 0
             GainsGoToAtLevelA.Value = 13
             GainsGoToAtLevelB.Value = 13
             GainsGoToAtLevelC.Value = 13
@@ -561,8 +563,6 @@ Partial Public Class Form20
             GainsGoToAtLevelL.Visible = False
             LabelGainsGoToAtL.Visible = False
 
-            ' Cascades into M's handler only when M's bet was non-zero.
-            BetAtGainLevelM.Value = 0
             NoBetsGainRunLevelM.Visible = False
             BetAtGainLevelM.Visible = False
             GainLevelLetterM.Visible = False

@@ -176,6 +176,9 @@ Public Class PresetBetTests
                     page.BetAtLossLevelC.Value = 7
                     page.BetAtLossLevelB.Value = 0
                     Assert.Equal(13, page.LossesGoToAtLevelA.Minimum)
+                    page.BetAtGainLevelC.Value = 7
+                    page.BetAtGainLevelB.Value = 0
+                    Assert.Equal(13, page.GainsGoToAtLevelA.Minimum)
                 End Sub, "ButtonCancel")
         Finally
             ProgramStart.ResetPage(page, main.GainLossRunsPreSetMenu)
