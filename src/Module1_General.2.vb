@@ -39,17 +39,17 @@ Partial Module Module1_General
             DECISION = "BUST"
             Exit Sub
 
-        ElseIf SixCard20 = "Yes" And VHXCARD6 > 0 And HXHICOUNT < 21 Then
+        ElseIf SixCard20 = "Yes" And VHXCARD6 > 0 And HXHICOUNT < 22 Then
 
             ' With SixCard20 = "Yes", a sixth card (VHXCARD6 > 0) stands on a total under 21
-            ' before any strategy table is consulted.
+            ' before any strategy table is consulted; a soft 21 stands on 21.
             HXSTANDCOUNT = HXHICOUNT
             DECISION = "STAND"
             Exit Sub
 
         ElseIf SixCard20 = "Yes" And VHXCARD6 > 0 And HXLOCOUNT < 21 Then
 
-            ' Reached only when HXHICOUNT is 21 or more, so the six-card stand falls back to
+            ' Reached only when HXHICOUNT is 22 or more, so the six-card stand falls back to
             ' HXLOCOUNT: HXHICOUNT 25 and HXLOCOUNT 15 stands on 15.
             HXSTANDCOUNT = HXLOCOUNT
             DECISION = "STAND"
@@ -201,7 +201,7 @@ Partial Module Module1_General
             DECISION = "BUST"
             Exit Sub
 
-        ElseIf SixCard20 = "Yes" And VHXCARD6 > 0 And HXHICOUNT < 21 Then
+        ElseIf SixCard20 = "Yes" And VHXCARD6 > 0 And HXHICOUNT < 22 Then
 
             HXSTANDCOUNT = HXHICOUNT
             DECISION = "STAND"

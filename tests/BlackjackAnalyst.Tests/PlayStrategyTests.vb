@@ -12,8 +12,8 @@ Public Class PlayStrategyTests
     End Sub
 
     ' After a hit: a hard 16 against a 10 hits (surrender only on two cards by the default
-    ' rules), a soft 18 against a 9 hits, a doubled 16 stands; a split hand doubles only on
-    ' two cards.
+    ' rules), a soft 18 against a 9 hits, a doubled 16 stands; with "6 cards under 21 stand" a
+    ' sixth card making a soft 21 stands on 21; a split hand doubles only on two cards.
     <Fact>
     Public Sub DecisionsAfterHitDoubledAndSplit()
         ProgramStart.Run()
@@ -37,6 +37,21 @@ Public Class PlayStrategyTests
         STRATEGY = "S"
         SURRENDERdoubleDECIDEdealtHAND()
         Assert.Equal("STAND", DECISION)
+
+        Dim sixCard = SixCard20
+        Try
+            SixCard20 = "Yes"
+            Hand(11, 21, 10)
+            VHXCARD6 = 2
+            PLAYERdrawDECIDEafterHIT()
+            Assert.Equal(21, HXSTANDCOUNT)
+            Hand(11, 21, 10)
+            VHXCARD6 = 2
+            SPLIThandPLAYERdrawDECIDEafterHIT()
+            Assert.Equal(21, HXSTANDCOUNT)
+        Finally
+            SixCard20 = sixCard
+        End Try
 
         Hand(11, 11, 6)
         SPLIThandPLAYERdrawDECIDEafterHIT()
