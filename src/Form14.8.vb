@@ -163,20 +163,18 @@ Partial Public Class Form14
         ' is made per tick.
         Dim WindowTitle As String = "0"
         While WindowTitle = "0"
-            Dim MyProcess As New System.Diagnostics.Process
             ' The list is rebuilt from scratch on each pass. Processes without a main window add
             ' empty titles.
             ListView1.Items.Clear()
             Dim CurrentProcess As System.Diagnostics.Process
             For Each CurrentProcess In System.Diagnostics.Process.GetProcesses(My.Computer.Name)
-                MyProcess = CurrentProcess
                 ' An error from reading a process, such as one that has exited, moves on to the
                 ' next statement instead of ending the tick.
                 On Error Resume Next
-                ListView1.Items.Add(MyProcess.MainWindowTitle)
+                ListView1.Items.Add(CurrentProcess.MainWindowTitle)
                 ' watch for the Gnumeric spreadsheet window. While it is open, note it and break out of the loop;
                 ' once it has been seen and then closes, return Export button to normal function and disable the timer function
-                WindowTitle = MyProcess.MainWindowTitle
+                WindowTitle = CurrentProcess.MainWindowTitle
                 ' The match is exact and case-sensitive under the default binary comparison.
                 If WindowTitle = GnumericWindowTitle Then
                     GnumericSeen = True
