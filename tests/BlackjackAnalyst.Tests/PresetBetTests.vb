@@ -179,6 +179,15 @@ Public Class PresetBetTests
                     page.BetAtGainLevelC.Value = 7
                     page.BetAtGainLevelB.Value = 0
                     Assert.Equal(13, page.GainsGoToAtLevelA.Minimum)
+                    page.BetAtGainLevelF.Value = 7
+                    page.BetAtGainLevelG.Value = 7
+                    page.BetAtGainLevelH.Value = 7
+                    page.BetAtGainLevelF.Value = 0
+                    Assert.Equal(9, page.GainsGoToAtLevelA.Minimum)
+                    page.BetAtGainLevelG.Value = 7
+                    page.BetAtGainLevelH.Value = 7
+                    page.BetAtGainLevelG.Value = 0
+                    Assert.Equal(8, page.GainsGoToAtLevelA.Minimum)
                 End Sub, "ButtonCancel")
         Finally
             ProgramStart.ResetPage(page, main.GainLossRunsPreSetMenu)
