@@ -130,7 +130,8 @@ Public Class PresetBetTests
     ' selects Flat Bets During Runs; the first loss enters A, the run count reached at A moves to B,
     ' B's count sends the run back to A, and a gain ends the loss run at the START BET, or, as
     ' Panel2 may say, at the same letter in gain runs. Clearing B clears C too, and no go-to
-    ' level is left to choose.
+    ' level is left to choose; clearing gain F or G while later levels are on leaves the go-to
+    ' floor that F or G sets.
     <Fact>
     Public Sub FlatRunsPageFinishedSelectsItAndLevelsFollowTheRunCounts()
         Dim main = ProgramStart.Run()
